@@ -1,0 +1,19 @@
+Public Class uc_daybook
+
+    ''' <summary>
+    ''' Swaps this panel for Uc_account1 on frmMain.
+    ''' </summary>
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+        Me.Hide()
+        frmMain.Uc_account1.Show()
+    End Sub
+    Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
+        ' Now.Date is today at midnight, so it never exceeds the MaxDate set on load.
+        dtpFrom.Value = Now.Date
+    End Sub
+
+    Private Sub uc_daybook_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Blocks choosing any date after today.
+        dtpFrom.MaxDate = Date.Today
+    End Sub
+End Class

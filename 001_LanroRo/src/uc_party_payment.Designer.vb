@@ -1,0 +1,210 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class uc_party_payment
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.dtpTo = New System.Windows.Forms.DateTimePicker()
+        Me.lblName = New System.Windows.Forms.Label()
+        Me.dtpFrom = New System.Windows.Forms.DateTimePicker()
+        Me.lblSearch = New System.Windows.Forms.Label()
+        Me.lblFrom = New System.Windows.Forms.Label()
+        Me.lblTo = New System.Windows.Forms.Label()
+        Me.lblSupplier_Ledger = New System.Windows.Forms.Label()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.btnReset = New System.Windows.Forms.Button()
+        Me.btnView_report = New System.Windows.Forms.Button()
+        Me.txtb_name = New System.Windows.Forms.TextBox()
+        Me.Panel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.White
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.txtb_name)
+        Me.Panel1.Controls.Add(Me.dtpTo)
+        Me.Panel1.Controls.Add(Me.lblName)
+        Me.Panel1.Controls.Add(Me.dtpFrom)
+        Me.Panel1.Controls.Add(Me.lblSearch)
+        Me.Panel1.Controls.Add(Me.lblFrom)
+        Me.Panel1.Controls.Add(Me.lblTo)
+        Me.Panel1.Location = New System.Drawing.Point(50, 40)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(660, 115)
+        Me.Panel1.TabIndex = 116
+        '
+        'dtpTo
+        '
+        Me.dtpTo.CalendarFont = New System.Drawing.Font("Calisto MT", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dtpTo.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpTo.Location = New System.Drawing.Point(507, 55)
+        Me.dtpTo.Name = "dtpTo"
+        Me.dtpTo.Size = New System.Drawing.Size(97, 20)
+        Me.dtpTo.TabIndex = 126
+        '
+        'lblName
+        '
+        Me.lblName.AutoSize = True
+        Me.lblName.BackColor = System.Drawing.Color.White
+        Me.lblName.Font = New System.Drawing.Font("Calisto MT", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblName.Location = New System.Drawing.Point(170, 30)
+        Me.lblName.Name = "lblName"
+        Me.lblName.Size = New System.Drawing.Size(101, 17)
+        Me.lblName.TabIndex = 118
+        Me.lblName.Text = "Customer Name"
+        '
+        'dtpFrom
+        '
+        Me.dtpFrom.CalendarFont = New System.Drawing.Font("Calisto MT", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dtpFrom.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpFrom.Location = New System.Drawing.Point(377, 54)
+        Me.dtpFrom.Name = "dtpFrom"
+        Me.dtpFrom.Size = New System.Drawing.Size(97, 20)
+        Me.dtpFrom.TabIndex = 125
+        '
+        'lblSearch
+        '
+        Me.lblSearch.AutoSize = True
+        Me.lblSearch.BackColor = System.Drawing.Color.White
+        Me.lblSearch.Font = New System.Drawing.Font("Calisto MT", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSearch.Location = New System.Drawing.Point(45, 52)
+        Me.lblSearch.Name = "lblSearch"
+        Me.lblSearch.Size = New System.Drawing.Size(91, 20)
+        Me.lblSearch.TabIndex = 117
+        Me.lblSearch.Text = "Search  by :"
+        '
+        'lblFrom
+        '
+        Me.lblFrom.AutoSize = True
+        Me.lblFrom.BackColor = System.Drawing.Color.White
+        Me.lblFrom.Font = New System.Drawing.Font("Calisto MT", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblFrom.Location = New System.Drawing.Point(374, 30)
+        Me.lblFrom.Name = "lblFrom"
+        Me.lblFrom.Size = New System.Drawing.Size(40, 17)
+        Me.lblFrom.TabIndex = 119
+        Me.lblFrom.Text = "From"
+        '
+        'lblTo
+        '
+        Me.lblTo.AutoSize = True
+        Me.lblTo.BackColor = System.Drawing.Color.White
+        Me.lblTo.Font = New System.Drawing.Font("Calisto MT", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTo.Location = New System.Drawing.Point(504, 30)
+        Me.lblTo.Name = "lblTo"
+        Me.lblTo.Size = New System.Drawing.Size(24, 17)
+        Me.lblTo.TabIndex = 121
+        Me.lblTo.Text = "To"
+        '
+        'lblSupplier_Ledger
+        '
+        Me.lblSupplier_Ledger.AutoSize = True
+        Me.lblSupplier_Ledger.BackColor = System.Drawing.Color.Transparent
+        Me.lblSupplier_Ledger.Font = New System.Drawing.Font("Calisto MT", 13.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSupplier_Ledger.ForeColor = System.Drawing.Color.Black
+        Me.lblSupplier_Ledger.Location = New System.Drawing.Point(75, 26)
+        Me.lblSupplier_Ledger.Name = "lblSupplier_Ledger"
+        Me.lblSupplier_Ledger.Size = New System.Drawing.Size(275, 21)
+        Me.lblSupplier_Ledger.TabIndex = 1
+        Me.lblSupplier_Ledger.Text = "Datewise Party Payment Report"
+        '
+        'btnClose
+        '
+        Me.btnClose.BackColor = System.Drawing.Color.FromArgb(CType(CType(229, Byte), Integer), CType(CType(75, Byte), Integer), CType(CType(73, Byte), Integer))
+        Me.btnClose.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnClose.Font = New System.Drawing.Font("Calisto MT", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnClose.ForeColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.btnClose.Location = New System.Drawing.Point(609, 159)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(100, 30)
+        Me.btnClose.TabIndex = 124
+        Me.btnClose.Text = "CLOSE"
+        Me.btnClose.UseVisualStyleBackColor = False
+        '
+        'btnReset
+        '
+        Me.btnReset.BackColor = System.Drawing.Color.FromArgb(CType(CType(238, Byte), Integer), CType(CType(174, Byte), Integer), CType(CType(30, Byte), Integer))
+        Me.btnReset.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnReset.Font = New System.Drawing.Font("Calisto MT", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnReset.ForeColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.btnReset.Location = New System.Drawing.Point(505, 159)
+        Me.btnReset.Name = "btnReset"
+        Me.btnReset.Size = New System.Drawing.Size(100, 30)
+        Me.btnReset.TabIndex = 123
+        Me.btnReset.Text = "RESET"
+        Me.btnReset.UseVisualStyleBackColor = False
+        '
+        'btnView_report
+        '
+        Me.btnView_report.BackColor = System.Drawing.Color.FromArgb(CType(CType(238, Byte), Integer), CType(CType(174, Byte), Integer), CType(CType(30, Byte), Integer))
+        Me.btnView_report.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnView_report.Font = New System.Drawing.Font("Calisto MT", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnView_report.ForeColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.btnView_report.Location = New System.Drawing.Point(400, 159)
+        Me.btnView_report.Name = "btnView_report"
+        Me.btnView_report.Size = New System.Drawing.Size(100, 30)
+        Me.btnView_report.TabIndex = 122
+        Me.btnView_report.Text = "View Report"
+        Me.btnView_report.UseVisualStyleBackColor = False
+        '
+        'txtb_name
+        '
+        Me.txtb_name.BackColor = System.Drawing.Color.White
+        Me.txtb_name.Font = New System.Drawing.Font("Calisto MT", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtb_name.ForeColor = System.Drawing.Color.Black
+        Me.txtb_name.Location = New System.Drawing.Point(173, 53)
+        Me.txtb_name.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.txtb_name.Name = "txtb_name"
+        Me.txtb_name.Size = New System.Drawing.Size(168, 23)
+        Me.txtb_name.TabIndex = 124
+        '
+        'uc_party_payment
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Controls.Add(Me.lblSupplier_Ledger)
+        Me.Controls.Add(Me.btnClose)
+        Me.Controls.Add(Me.btnReset)
+        Me.Controls.Add(Me.btnView_report)
+        Me.Controls.Add(Me.Panel1)
+        Me.Name = "uc_party_payment"
+        Me.Size = New System.Drawing.Size(761, 210)
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents lblSupplier_Ledger As Label
+    Friend WithEvents dtpTo As DateTimePicker
+    Friend WithEvents dtpFrom As DateTimePicker
+    Friend WithEvents btnClose As Button
+    Friend WithEvents btnReset As Button
+    Friend WithEvents btnView_report As Button
+    Friend WithEvents lblTo As Label
+    Friend WithEvents lblFrom As Label
+    Friend WithEvents lblName As Label
+    Friend WithEvents lblSearch As Label
+    Friend WithEvents txtb_name As TextBox
+End Class
