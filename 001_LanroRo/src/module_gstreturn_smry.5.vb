@@ -1,11 +1,4 @@
 Partial Module module_gstreturn_smry
-    Public tax_tot, amt_tot, cnt_tot As Double
-    ''' <summary>
-    ''' The local fields collect invoices whose bill_to is exactly "Home"; any other bill_to value
-    ''' goes to the central fields.
-    ''' </summary>
-    Public tax_loc, amt_loc, cnt_loc As Double
-    Public tax_cen, amt_cen, cnt_cen As Double
     ''' <summary>
     ''' Takes no parameters and reads everything from frmMain's controls and table. If the combo has
     ''' no selection, or text other than the four tested values, no branch matches and the grid

@@ -5,41 +5,6 @@ Imports Microsoft.Reporting.WinForms
 
 Partial Module module_gstreturn_smry
     ''' <summary>
-    ''' Invoice count for the grid row being built; it is zeroed before each of the two passes.
-    ''' </summary>
-    Public cnt As Integer
-    ''' <summary>
-    ''' Per-row totals: sgst and cgst are halves of the home tax, and igst equals the away tax. They
-    ''' are cleared between the B2B and NIL passes.
-    ''' </summary>
-    Public ttl_cgst As Double
-    Public ttl_igst As Double
-    Public ttl_tax As Double
-    Public ttl_amt As Double
-    ''' <summary>
-    ''' Home and away tax for the current grid row only; the split into state and central shares is
-    ''' done after each pass.
-    ''' </summary>
-    Public atax As Double
-
-    ''' <summary>
-    ''' Grand totals, found by adding up the grid cells after both rows are built, not from the
-    ''' accumulators.
-    ''' </summary>
-    Public cgst_tot As Double
-    Public igst_tot As Double
-    ''' <summary>
-    ''' Local (bill_from "Home") accumulators. They are not cleared between the two passes, so the
-    ''' local labels cover B2B and NIL rows together.
-    ''' </summary>
-    Public sgst_loc As Double
-    Public cgst_loc As Double
-    ''' <summary>
-    ''' Central (bill_from "Away") accumulators, which also span both passes; all away tax counts as
-    ''' integrated tax.
-    ''' </summary>
-    Public igst_cen As Double
-    ''' <summary>
     ''' Puts the screen in its start state: two grid rows holding only a name, both pickers on
     ''' today, and the brief subcontrol hidden.
     ''' </summary>

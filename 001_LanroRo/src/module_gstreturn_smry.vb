@@ -12,12 +12,35 @@ Module module_gstreturn_smry
     Public totalTaxable, integratedTax, stateTax, centralTax As Double
     ''' <summary>
     ''' setzr resets cnt but never sl, so sl keeps its value across resets.
+    ''' Invoice count for the grid row being built; it is zeroed before each of the two passes.
     ''' </summary>
     Public sl As Integer = 0, cnt As Integer = 0
+    ''' <summary>
+    ''' Per-row totals: sgst and cgst are halves of the home tax, and igst equals the away tax. They
+    ''' are cleared between the B2B and NIL passes.
+    ''' </summary>
     Public ttl_sgst As Double = 0, ttl_cgst As Double = 0, ttl_igst As Double = 0, ttl_tax As Double = 0, ttl_amt As Double = 0
+    ''' <summary>
+    ''' Home and away tax for the current grid row only; the split into state and central shares is
+    ''' done after each pass.
+    ''' </summary>
     Public htax As Double = 0, atax As Double = 0
+    ''' <summary>
+    ''' Grand totals, found by adding up the grid cells after both rows are built, not from the
+    ''' accumulators.
+    ''' </summary>
     Public sgst_tot As Double = 0, cgst_tot As Double = 0, igst_tot As Double = 0, tax_tot As Double = 0, amt_tot As Double = 0, cnt_tot As Double = 0
+    ''' <summary>
+    ''' The local fields collect invoices whose bill_to is exactly "Home"; any other bill_to value
+    ''' goes to the central fields.
+    ''' Local (bill_from "Home") accumulators. They are not cleared between the two passes, so the
+    ''' local labels cover B2B and NIL rows together.
+    ''' </summary>
     Public htax_loc As Double = 0, sgst_loc As Double = 0, cgst_loc As Double = 0, tax_loc As Double = 0, amt_loc As Double = 0, cnt_loc As Double = 0
+    ''' <summary>
+    ''' Central (bill_from "Away") accumulators, which also span both passes; all away tax counts as
+    ''' integrated tax.
+    ''' </summary>
     Public atax_cen As Double = 0, igst_cen As Double = 0, tax_cen As Double = 0, amt_cen As Double = 0, cnt_cen As Double = 0
     ''' <summary>
     ''' Both strings start as Nothing, and setzr leaves them unchanged.

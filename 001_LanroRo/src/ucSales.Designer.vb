@@ -1,6 +1,21 @@
 Partial Class ucSales
     Inherits System.Windows.Forms.UserControl
 
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -1896,4 +1911,126 @@ Partial Class ucSales
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lblsgst As System.Windows.Forms.Label
+    Friend WithEvents txtcustname As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtship As System.Windows.Forms.TextBox
+    Friend WithEvents txtgstin As System.Windows.Forms.TextBox
+    Friend WithEvents txtbilladr As System.Windows.Forms.TextBox
+    Friend WithEvents txtstatcode As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents cmbdel As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents txtshipname As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents txtcustcode As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents txttot As System.Windows.Forms.Label
+    Friend WithEvents lblcredit As System.Windows.Forms.Label
+    Friend WithEvents lblpaid As System.Windows.Forms.Label
+    Friend WithEvents txtcredit As System.Windows.Forms.TextBox
+    Friend WithEvents txtpaid As System.Windows.Forms.TextBox
+    Friend WithEvents cmbpay As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtgrndtot As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents txtother As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents lbligst As System.Windows.Forms.Label
+    Friend WithEvents txtcgst As System.Windows.Forms.TextBox
+    Friend WithEvents lblcgst As System.Windows.Forms.Label
+    Friend WithEvents txtigst As System.Windows.Forms.TextBox
+    Friend WithEvents txttaxtot As System.Windows.Forms.TextBox
+    Friend WithEvents txtdisctot As System.Windows.Forms.TextBox
+    Friend WithEvents txtload As System.Windows.Forms.TextBox
+    Friend WithEvents txtsgst As System.Windows.Forms.TextBox
+    Friend WithEvents txtfrchr As System.Windows.Forms.TextBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents txtvehno As System.Windows.Forms.TextBox
+    Friend WithEvents txtsupply As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents txttrans As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents cmb_billno As System.Windows.Forms.ComboBox
+    Friend WithEvents cmb_billto As System.Windows.Forms.ComboBox
+    Friend WithEvents txtprice As System.Windows.Forms.Label
+    Friend WithEvents txtitemname As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents dgvbill As System.Windows.Forms.DataGridView
+    Friend WithEvents SNO As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Item_Code As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ITEM_NAME As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents cmb_serial As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_ser As System.Windows.Forms.Label
+    Friend WithEvents txtsize As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_rack As System.Windows.Forms.Label
+    Friend WithEvents txtitemcode As System.Windows.Forms.TextBox
+    Friend WithEvents txt_rack As System.Windows.Forms.TextBox
+    Friend WithEvents cmbsize As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbgst As System.Windows.Forms.ComboBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents cmb_unit As System.Windows.Forms.ComboBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents lblhsn As System.Windows.Forms.Label
+    Friend WithEvents txthsn As System.Windows.Forms.TextBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents txtdisc As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents txtprc As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents txtqty As System.Windows.Forms.TextBox
+    Friend WithEvents dtpbilldate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtbillno As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents cmbstate As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbgrp As System.Windows.Forms.ComboBox
+    Friend WithEvents chkship As System.Windows.Forms.CheckBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents btnsave As System.Windows.Forms.Button
+    Friend WithEvents btnmodify As System.Windows.Forms.Button
+    Friend WithEvents btnnew As System.Windows.Forms.Button
+    Friend WithEvents btnmod As System.Windows.Forms.Button
+    Friend WithEvents btndel As System.Windows.Forms.Button
+    Friend WithEvents btndelete As System.Windows.Forms.Button
+    Friend WithEvents ttp_sav As System.Windows.Forms.ToolTip
+    Friend WithEvents ttp_add As System.Windows.Forms.ToolTip
+    Friend WithEvents ttp_dd As System.Windows.Forms.ToolTip
+    Friend WithEvents ttp_rem As System.Windows.Forms.ToolTip
+    Friend WithEvents ttp_up As System.Windows.Forms.ToolTip
+    Friend WithEvents ttp_del As System.Windows.Forms.ToolTip
+    Friend WithEvents ttp_cmbpay As System.Windows.Forms.ToolTip
+    Friend WithEvents ttp_new As System.Windows.Forms.ToolTip
+    Friend WithEvents ErrorProvider2 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents ErrorProvider3 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents ErrorProvider4 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents ErrorProvider5 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents ErrorProvider6 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents ErrorProvider7 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents ErrorProvider8 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents ErrorProvider9 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents ErrorProvider10 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Uc_RTGS1 As LanroRo.uc_RTGS
+    Friend WithEvents AutoScaleDimensions As System.Drawing.SizeF
+    Friend WithEvents Font As System.Drawing.Font
+    Friend WithEvents Size As System.Drawing.Size
 End Class

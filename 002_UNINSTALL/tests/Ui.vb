@@ -1,0 +1,102 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs test code on one UI thread, as the program runs on its own, and answers the modal
+''' dialogs that this code opens as a user would: each queued answer takes the next dialog that
+''' shows, reads it and presses one of its buttons.
+''' </summary>
+Public Module Ui
+    Private ReadOnly work As New BlockingCollection(Of Action)
+    Private ReadOnly answers As New Queue(Of Action(Of Form))
+    Private ReadOnly seen As New List(Of Form)
+    ''' <summary>The text of every message box that an answer closed, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly unexpected As New List(Of String)
+
+    Sub New()
+        Dim t As New Thread(Sub()
+                                Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                AddHandler timer.Tick, AddressOf AnswerOpenDialog
+                                timer.Start()
+                                For Each a In work.GetConsumingEnumerable()
+                                    a()
+                                Next
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+    End Sub
+
+    ''' <summary>Runs the action on the UI thread and waits; every queued answer must be used.</summary>
+    Public Sub Run(action As Action)
+        Dim failure As Exception = Nothing
+        Dim done As New ManualResetEventSlim()
+        work.Add(Sub()
+                     Try
+                         action()
+                         Application.DoEvents()
+                     Catch ex As Exception
+                         failure = ex
+                     End Try
+                     done.Set()
+                 End Sub)
+        If Not done.Wait(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("the UI thread is still busy")
+        Dim unused As Integer = answers.Count
+        answers.Clear()
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
+        If unused > 0 Then Throw New Exception(unused & " expected dialog(s) did not show")
+        If unexpected.Count > 0 Then
+            Dim text = String.Join(" | ", unexpected)
+            unexpected.Clear()
+            Throw New Exception("unexpected dialog: " & text)
+        End If
+    End Sub
+
+    ''' <summary>The next message box or dialog: press the button with this text.</summary>
+    Public Sub Press(button As String)
+        answers.Enqueue(Sub(f) Click(f, button))
+    End Sub
+
+    ''' <summary>The next folder dialog: choose this folder, then OK.</summary>
+    Public Sub ChooseFolder(path As String)
+        answers.Enqueue(Sub(f)
+                            Dim dialog = CType(f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), FolderBrowserDialog)
+                            dialog.SelectedPath = path
+                            Click(f, "OK")
+                        End Sub)
+    End Sub
+
+    Private Sub Click(f As Form, text As String)
+        Dim msg = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If msg IsNot Nothing Then Messages.Add(CStr(msg.GetValue(f)))
+        Dim b = Find(f, text)
+        If b Is Nothing Then Throw New InvalidOperationException("no button " & text & " on " & f.Text)
+        b.PerformClick()
+    End Sub
+
+    Private Function Find(parent As Control, text As String) As Button
+        For Each c As Control In parent.Controls
+            If TypeOf c Is Button AndAlso c.Text.Replace("&", "") = text Then Return CType(c, Button)
+            Dim inner = Find(c, text)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+
+    Private Sub AnswerOpenDialog(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f) Then
+                seen.Add(f)
+                If answers.Count > 0 Then
+                    answers.Dequeue()(f)
+                Else
+                    Dim msg = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    unexpected.Add(If(msg Is Nothing, f.Text, CStr(msg.GetValue(f))))
+                    f.Close()
+                End If
+            End If
+        Next
+    End Sub
+End Module
