@@ -2030,7 +2030,4 @@ Partial Class ucSales
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents Uc_RTGS1 As LanroRo.uc_RTGS
-    Friend WithEvents AutoScaleDimensions As System.Drawing.SizeF
-    Friend WithEvents Font As System.Drawing.Font
-    Friend WithEvents Size As System.Drawing.Size
 End Class
