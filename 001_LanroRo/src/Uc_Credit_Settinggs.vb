@@ -1,0 +1,2 @@
+Public Class Uc_Credit_Settinggs
+End Class

@@ -1,0 +1,2 @@
+Public Class uc_creditordebrep
+End Class

@@ -1,0 +1,2 @@
+Public Class uc_dashboard
+End Class

@@ -1,0 +1,2 @@
+Public Class uc_gstr2_smrybrf
+End Class

@@ -1,0 +1,2 @@
+Public Class uc_marketwise_rep
+End Class
