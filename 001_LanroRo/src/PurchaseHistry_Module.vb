@@ -183,7 +183,7 @@ Module PurchaseHistry_Module
                 ' Count runs the join once, and the For Each below runs it again. The grid was
                 ' already cleared, so a failed search leaves it empty.
                 If result.Count > 0 Then
-                    For Each data In result
+                    For Each data As Object In result
                         ' itm_price holds the discount amount, not a price; it is only used to
                         ' compute itm_gst, which is what the grid shows in its GST column.
                         itm_price = CDbl(data.sales1("qty_unit") * data.sales1("disc") * data.sales1("price")) / 100
@@ -209,7 +209,7 @@ Module PurchaseHistry_Module
                              Select sales1, sales
                 frmMain.Uc_PurchaseHistory1.dgv_Purchase_histry.Rows.Clear()
                 If result.Count > 0 Then
-                    For Each data In result
+                    For Each data As Object In result
                         itm_price = CDbl(data.sales1("qty_unit") * data.sales1("disc") * data.sales1("price")) / 100
                         itm_gst = CDbl((data.sales1("qty_unit") * data.sales1("price")) - itm_price) * data.sales1("gst") / 100
                         Dim inv_date As DateTime
@@ -231,7 +231,7 @@ Module PurchaseHistry_Module
                              Select sales, sales1
                 frmMain.Uc_PurchaseHistory1.dgv_Purchase_histry.Rows.Clear()
                 If result.Count > 0 Then
-                    For Each data In result
+                    For Each data As Object In result
                         itm_price = CDbl(data.sales1("qty_unit") * data.sales1("disc") * data.sales1("price")) / 100
                         itm_gst = CDbl((data.sales1("qty_unit") * data.sales1("price")) - itm_price) * data.sales1("gst") / 100
                         Dim inv_date As DateTime
@@ -251,7 +251,7 @@ Module PurchaseHistry_Module
                          Select sales, sales1
             frmMain.Uc_PurchaseHistory1.dgv_Purchase_histry.Rows.Clear()
             If result.Count > 0 Then
-                For Each data In result
+                For Each data As Object In result
                     itm_price = CDbl(data.sales1("qty_unit") * data.sales1("disc") * data.sales1("price")) / 100
                     itm_gst = CDbl((data.sales1("qty_unit") * data.sales1("price")) - itm_price) * data.sales1("gst") / 100
                     Dim inv_date As DateTime

@@ -308,17 +308,17 @@ Partial Module Sales_module
                     ' zero credit. Any other index takes both paid and credit from their boxes.
                     If frmMain.UcSales1.cmbpay.SelectedIndex = 0 Then
                         paid = Format(CDbl(frmMain.UcSales1.txtpaid.Text), "0.00")
-                        credit = "0.0"
+                        easysell_class.credit = "0.0"
                     End If
 
                     If frmMain.UcSales1.cmbpay.SelectedItem = "Cash" Then
                         paid = Format(CDbl(frmMain.UcSales1.txtpaid.Text), "0.00")
-                        credit = "0.0"
+                        easysell_class.credit = "0.0"
 
 
                     ElseIf frmMain.UcSales1.cmbpay.SelectedIndex <> 0 Then
                         paid = Format(CDbl(frmMain.UcSales1.txtpaid.Text), "0.00")
-                        credit = Format(CDbl(frmMain.UcSales1.txtcredit.Text), "0.00")
+                        easysell_class.credit = Format(CDbl(frmMain.UcSales1.txtcredit.Text), "0.00")
                     End If
 
 

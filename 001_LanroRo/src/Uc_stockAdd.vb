@@ -94,18 +94,18 @@ Public Class uc_stockAdd
     ''' gains focus, and the items set in the designer can be affected by it.
     ''' </summary>
     Private Sub cmb_category_GotFocus(sender As Object, e As EventArgs) Handles cmb_category.GotFocus
-        fillCategory()
+        Stock_add_Module.fillCategory()
         cmb_category.DroppedDown = True
     End Sub
     ''' <summary>
     ''' Same order as the category box: fillGST runs first, then the list opens.
     ''' </summary>
     Private Sub cmbgst_GotFocus(sender As Object, e As EventArgs) Handles cmbgst.GotFocus
-        fillGST()
+        Stock_add_Module.fillGST()
         cmbgst.DroppedDown = True
     End Sub
     Private Sub cmbunit_GotFocus(sender As Object, e As EventArgs) Handles cmbunit.GotFocus
-        fillUnit()
+        Stock_add_Module.fillUnit()
         cmbunit.DroppedDown = True
     End Sub
     ''' <summary>

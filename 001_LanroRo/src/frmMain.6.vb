@@ -115,4 +115,14 @@ Partial Public Class frmMain
             CType(sender, ToolStripItem).ForeColor = White
         End If
     End Sub
+
+    ''' <summary>
+    ''' Saving a sales bill appends to the financial year's gstr1 CSV files and saving a purchase to
+    ''' the gstr2 ones, and neither makes their folders: they are made here when missing.
+    ''' </summary>
+    Sub B2CS()
+        Dim folder As String = My.Settings.csvfilestorage & "\BeltaRen EasySell GST Return CSV\"
+        IO.Directory.CreateDirectory(folder & fldrnme & "\gstr1")
+        IO.Directory.CreateDirectory(folder & "gstr2")
+    End Sub
 End Class

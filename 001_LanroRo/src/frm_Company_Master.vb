@@ -34,13 +34,13 @@ Public Class frm_Company_Master
             AddHandler Uc_Company_Master1.btn_save.Click, AddressOf CheckingPackage
             AddHandler Uc_Company_Master1.txtbPhone.TextChanged, AddressOf regexForPhone
             AddHandler Uc_Company_Master1.txtbMobile.TextChanged, AddressOf regexForMobile
-            AddHandler Uc_Company_Master1.txtbPan.TextChanged, AddressOf regexPAN
+            AddHandler Uc_Company_Master1.txtbPan.TextChanged, AddressOf Module_Company_master.regexPAN
             AddHandler Uc_Company_Master1.txtbGST.TextChanged, AddressOf GST_enabled_chk
-            AddHandler Uc_Company_Master1.txtbGST.Leave, AddressOf regexGSTIN
+            AddHandler Uc_Company_Master1.txtbGST.Leave, AddressOf Module_Company_master.regexGSTIN
             AddHandler Uc_Company_Master1.txtbCom_name.Leave, AddressOf CheckCompanyExist
             AddHandler Uc_Company_Master1.txtbPin.TextChanged, AddressOf regexForPIN
             AddHandler Uc_Company_Master1.txtbC_name.TextChanged, AddressOf regexForCurName
-            AddHandler Uc_Company_Master1.btnnew.Click, AddressOf ClearData
+            AddHandler Uc_Company_Master1.btnnew.Click, AddressOf Module_Company_master.ClearData
             ' Both radio buttons raise CheckedChanged on one switch, one turning off and one
             ' turning on, so chkBranch runs twice per change.
             AddHandler Uc_Company_Master1.rdbBranchYes.CheckedChanged, AddressOf chkBranch
@@ -137,17 +137,17 @@ Public Class frm_Company_Master
 
     'Regular Expersion for GSTIN Textbox
     Private Sub lblGST_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblGST.Leave
-        regexForGSTIN()
+        Module_Company_master.regexForGSTIN()
     End Sub
 
     'Regular Expersion for Mobile Textbox
     Private Sub lblMobile_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblMobile.TextChanged
-        regexMobile()
+        Module_Company_master.regexMobile()
     End Sub
 
     'Regular Expersion for Phone Textbox
     Private Sub lblPhone_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblPhone.TextChanged
-        regexPhone()
+        Module_Company_master.regexPhone()
     End Sub
 
     'Regular Expersion for Email Textbox

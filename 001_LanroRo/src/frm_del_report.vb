@@ -71,7 +71,7 @@ Public Class frm_del_report
         ' The remaining sale values are copied from shared values into the fields; none of them is
         ' checked here except those given defaults below.
         pd = paid
-        cr = credit
+        cr = easysell_class.credit
         grd = grndsal
         vn = vh_no
         plc = place

@@ -105,7 +105,7 @@ Public Class frm_sale_cust
 
         ' grd is the figure later spelled out in words. pd and cr are passed on unchanged.
         pd = CStr(paid)
-        cr = credit
+        cr = easysell_class.credit
         grd = CStr(grndsal)
 
         vn = vh_no

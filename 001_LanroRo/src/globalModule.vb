@@ -109,7 +109,7 @@ Module globalModule
             Call ucHide_inMain()
             frmMain.Uc_overall_report1.Show()
             easysell_class.dead_stock = True
-            FillSearchResult_CustName()
+            Sales_module.FillSearchResult_CustName()
             Sales_module.FillSearchResult_ItemName()
             Call Sales_module.ClearData()
             frmMain.menu_account.ForeColor = Color.Black
@@ -135,7 +135,7 @@ Module globalModule
                 Call Sales_module.ClearData()
             End If
             easysell_class.dead_stock = True
-            FillSearchResult_CustName()
+            Sales_module.FillSearchResult_CustName()
             Sales_module.FillSearchResult_ItemName()
             frmMain.menu_sale.ForeColor = Color.Black
         Else
@@ -275,9 +275,9 @@ Module globalModule
             Call ucHide_inMain()
             frmMain.Uc_stockAdd1.Show()
             Stock_add_Module.ClearData()
-            fillCategory()
+            Stock_add_Module.fillCategory()
             Stock_add_Module.fillUnit()
-            fillGST()
+            Stock_add_Module.fillGST()
             stock_detail_load()
             FillSearchResult_subunit()
             frmMain.menu_stock.ForeColor = Color.Black
@@ -364,7 +364,7 @@ Module globalModule
             Sales_module.ClearData()
         End If
         FillSearchResult_ItemCode()
-        FillSearchResult_CustName()
+        Sales_module.FillSearchResult_CustName()
         Sales_module.FillSearchResult_ItemName()
         Call Sales_module.fillUnit()
         frmMain.menu_sale.ForeColor = Color.Black

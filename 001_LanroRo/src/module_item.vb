@@ -86,7 +86,7 @@ Module module_item
             ' it empty.
             Dim items = From txt In frmMain.dtitem.Rows() Where txt.Item("cmpny_name") = My.Settings.company_selected And txt.Item("item_name") = frmMain.Uc_item_adding1.txtsearch.Text
             frmMain.Uc_item_adding1.dgv_view_item_id.Rows.Clear()
-            For Each row In items()
+            For Each row In items
                 Dim itemfound(6) As String
                 itemfound(0) = row.Item("item_code").ToString()
                 itemfound(1) = row.Item("item_name").ToString()
@@ -103,7 +103,7 @@ Module module_item
             ' Same filter on itemsize; array slots 0 to 6 follow the grid's column order.
             Dim items = From txt In frmMain.dtitem.Rows() Where txt.Item("cmpny_name") = My.Settings.company_selected And txt.Item("itemsize") = frmMain.Uc_item_adding1.txtsearch.Text
             frmMain.Uc_item_adding1.dgv_view_item_id.Rows.Clear()
-            For Each row In items()
+            For Each row In items
                 Dim itemfound(6) As String
                 itemfound(0) = row.Item("item_code").ToString()
                 itemfound(1) = row.Item("item_name").ToString()
@@ -119,7 +119,7 @@ Module module_item
             ' Same filter on unit.
             Dim items = From txt In frmMain.dtitem.Rows() Where txt.Item("cmpny_name") = My.Settings.company_selected And txt.Item("unit") = frmMain.Uc_item_adding1.txtsearch.Text
             frmMain.Uc_item_adding1.dgv_view_item_id.Rows.Clear()
-            For Each row In items()
+            For Each row In items
                 Dim itemfound(6) As String
                 itemfound(0) = row.Item("item_code").ToString()
                 itemfound(1) = row.Item("item_name").ToString()

@@ -150,7 +150,7 @@ Module salesHistory_module
                                 Exit Sub
                             End If
                             paid = record.sal_info.Item("paid")
-                            credit = record.sal_info.Item("credit")
+                            easysell_class.credit = record.sal_info.Item("credit")
                             invc = record.sal_info.Item("invoice_no")
                             ' A bill_to of "Home" splits the summed line tax evenly into cgst and
                             ' sgst, so 32.4 gives 16.20 each. Any other value puts the whole sum

@@ -18,7 +18,7 @@ Partial Public Class ucSales
         ' Equals is ordinal and case-sensitive, so "Silver" skips the refill and the list keeps
         ' its items.
         If version.Equals("silver") Then
-            fillUnit()
+            Sales_module.fillUnit()
         End If
     End Sub
 
@@ -30,7 +30,7 @@ Partial Public Class ucSales
         Dim ValueData4 = regKey.GetValue("Data4")
         Dim version As String = ValueData4.ToString()
         If version.Equals("silver") Then
-            fillgst()
+            Sales_module.fillgst()
         End If
     End Sub
 

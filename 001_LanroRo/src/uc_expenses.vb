@@ -47,7 +47,7 @@ Public Class uc_expenses
         ' Enter runs the grid search first; the same key is then still handed to NavKeys, so both
         ' happen on one press.
         If (e.KeyCode = Keys.Enter) Then
-            search_bar()
+            module_expenses.search_bar()
         End If
         frmMain.NavKeys(sender, e)
     End Sub

@@ -164,7 +164,7 @@ Partial Public Class uc_purchase
     ''' time the box is entered, and the list shows whatever fillgst has just put in it.
     ''' </summary>
     Private Sub cmbgst_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbgst.GotFocus
-        fillgst()
+        Purchase_module.fillgst()
         cmbgst.DroppedDown = True
 
     End Sub
@@ -173,7 +173,7 @@ Partial Public Class uc_purchase
     ''' list opens.
     ''' </summary>
     Private Sub cmb_category_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb_category.GotFocus
-        fillCategory()
+        Purchase_module.fillCategory()
         cmb_category.DroppedDown = True
     End Sub
     ''' <summary>

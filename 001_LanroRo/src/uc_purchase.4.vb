@@ -14,7 +14,7 @@ Partial Public Class uc_purchase
     ''' then dropped open so a unit can be picked at once.
     ''' </summary>
     Private Sub cmbunit_GotFocus(sender As System.Object, e As System.EventArgs) Handles cmbunit.GotFocus
-        fillUnit()
+        Purchase_module.fillUnit()
         cmbunit.DroppedDown = True
     End Sub
 

@@ -72,7 +72,7 @@ Public Class uc_supplier_adding
         ' NavKeys sees the key first, and search_bar runs only for Enter. Whatever NavKeys does
         ' with Enter, such as moving focus, has already happened by the time the search starts.
         If e.KeyCode = Keys.Enter Then
-            search_bar()
+            Module_supplier_add.search_bar()
         End If
     End Sub
 
