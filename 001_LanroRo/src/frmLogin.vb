@@ -22,7 +22,7 @@ Public Class frmLogin
             Dim bk As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\UTI5a1pXRmphR2s9\UTI5a1pXRmphR2tnUldGemVWTmxiR3c9", True)
             ' Data4 of the key opened under HKLM holds the licence tier that is compared with
             ' My.Settings.package on load.
-            Dim package_value = CType(bk.GetValue("Data4"), Object)
+            Dim package_value = If(bk Is Nothing, "", CType(bk.GetValue("Data4"), Object))
             Dim data_back_package = package_value.ToString()
             'User wanted to have the backup of data on close of application.
             If data_back_package.Equals("diamond") Or data_back_package.Equals("gold") Then
