@@ -68,6 +68,11 @@ Public Module Ui
                         End Sub)
     End Sub
 
+    ''' <summary>A click on a control that has no PerformClick, such as a label.</summary>
+    Public Sub ClickOn(control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
     Private Sub Click(f As Form, text As String)
         Dim msg = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         If msg IsNot Nothing Then Messages.Add(CStr(msg.GetValue(f)))

@@ -1,0 +1,105 @@
+Imports System.Reflection
+Imports LanroRo.My
+Imports Microsoft.Win32
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The installer's part and a fresh start of the program, for the tests alone: the installer's
+''' registry values go into a private MONO_REGISTRY_PATH, the matching edition into the settings
+''' (kept in a private folder), and each start lays a new data folder holding the data files the
+''' program ships, then shows frmLogin as the program's start does.
+''' </summary>
+Public Module Program
+    Public Const LicenceKey As String = "SOFTWARE\UTI5a1pXRmphR2s9\UTI5a1pXRmphR2tnUldGemVWTmxiR3c9"
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "lanroro-" & Guid.NewGuid().ToString("N"))
+    ''' <summary>The data folder of the current start.</summary>
+    Public DataFolder As String
+
+    Sub New()
+        Directory.CreateDirectory(Path.Combine(root, "registry"))
+        Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Path.Combine(root, "registry"))
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(root, "settings"))
+    End Sub
+
+    ''' <summary>Writes what the installer writes, and the matching edition in the settings.</summary>
+    Public Sub Install(edition As String, Optional expiry As String = Nothing)
+        Using key = Registry.LocalMachine.CreateSubKey(LicenceKey)
+            key.SetValue("Data1", "")
+            key.SetValue("Data2", "")
+            key.SetValue("Data4", edition)
+            key.SetValue("Data5", If(expiry, Date.Today.AddYears(1).ToString("dd-MMM-yy", Globalization.CultureInfo.InvariantCulture)))
+        End Using
+        MySettings.Default.package = edition
+    End Sub
+
+    Public Sub Uninstall()
+        Registry.LocalMachine.DeleteSubKeyTree(LicenceKey, False)
+    End Sub
+
+    ''' <summary>
+    ''' Closes what an earlier test left open and shows frmLogin on a new data folder holding the
+    ''' shipped data files. Call it inside Ui.Run.
+    ''' </summary>
+    Public Sub Start()
+        Quit()
+        DataFolder = Path.Combine(root, Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(DataFolder)
+        For Each name In {"Csv_purchase", "Receipt", "Customer_Ledger", "Sales_Detail", "Sales_Info", "Purchase_Detail",
+                          "Purchase_Info", "Item_information", "Customer_information", "Supplier_information", "Order_information",
+                          "Stock_details", "Supplier_Ledger", "Set_item_detail", "Unit_info", "Expenses", "Signup", "Company_Info"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name & ".xml"), Path.Combine(DataFolder, name & ".xml"))
+        Next
+        Restart()
+    End Sub
+
+    ''' <summary>Starts the program again on the same data folder, as a user would after closing it.</summary>
+    Public Sub Restart()
+        Quit()
+        With MySettings.Default
+            .db_path = DataFolder
+            .csvfilestorage = DataFolder
+            .backup_path = Path.Combine(DataFolder, "backup")
+        End With
+        easysell_class.flag = False
+        easysell_class.encryp = False
+        MyApplication.SetDateFormat()
+        MyProject.Forms.frmLogin.Show()
+    End Sub
+
+    ''' <summary>Disposes every form, so the next use of a default instance makes a new one.</summary>
+    Public Sub Quit()
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        For Each field In MyProject.Forms.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+            If GetType(Form).IsAssignableFrom(field.FieldType) Then field.SetValue(MyProject.Forms, Nothing)
+        Next
+    End Sub
+
+    ''' <summary>Signs up a user on the login window, answering its message.</summary>
+    Public Sub SignUp(name As String, password As String, userType As String)
+        Dim login = MyProject.Forms.frmLogin
+        Ui.ClickOn(login.Uc_login1.lbltosignup)
+        With login.Uc_Signup1
+            .txtbname.Text = name
+            .txtbpwd.Text = password
+            .txtbconfirmpass.Text = password
+            .cmb_usertype.SelectedItem = userType
+            .btnsign.Focus()
+            Ui.Press("OK")
+            .btnsign.PerformClick()
+        End With
+    End Sub
+
+    ''' <summary>Logs in on the login window.</summary>
+    Public Sub LogIn(name As String, password As String, userType As String)
+        With MyProject.Forms.frmLogin.Uc_login1
+            .txtbusername.Text = name
+            .txtbpwd.Text = password
+            .cmb_usertype.SelectedItem = userType
+            .btnlog.Focus()
+            .btnlog.PerformClick()
+        End With
+    End Sub
+End Module
