@@ -102,4 +102,22 @@ Public Module Program
             .btnlog.PerformClick()
         End With
     End Sub
+
+    ''' <summary>
+    ''' A fresh start up to the main window: the installer's values for the edition, an ADMIN
+    ''' "owner" signed up and logged in, working in the company "Sai Traders" (the setting a gold
+    ''' user keeps once a company is chosen). Returns the main window, its loading picture gone.
+    ''' </summary>
+    Public Function OpenMain(Optional edition As String = "gold") As LanroRo.frmMain
+        Install(edition)
+        MySettings.Default.cmp = "1"
+        MySettings.Default.company_selected = "Sai Traders"
+        Start()
+        SignUp("owner", "pw1", "ADMIN")
+        LogIn("owner", "pw1", "ADMIN")
+        Dim main = MyProject.Forms.frmMain
+        main.Timer2.Stop()
+        main.pb_loading.Hide()
+        Return main
+    End Function
 End Module
