@@ -1,12 +1,13 @@
 Module Add_deadstock_module
 
     ''' <summary>
-    ''' Supplier name taken by dgvstockshow from the regular-stock row it loads. Stckadd and
-    ''' deadstk_to_stk copy it into sup_name whenever they create a new row.
+    ''' Supplier name taken by dgvstockshow from the regular-stock row it loads. Stckadd copies it
+    ''' into sup_name whenever it creates a new dead-stock row.
     ''' </summary>
     Dim namstock As String
     ''' <summary>
     ''' Supplier name taken by showdead from the dead-stock row it loads into the form.
+    ''' deadstk_to_stk copies it into sup_name whenever it creates a new regular row.
     ''' </summary>
     Dim namdeadstock As String
     ''' <summary>
@@ -213,11 +214,11 @@ Module Add_deadstock_module
                                 Dim finditm() As DataRow = frmMain.dtstock.Select("item_code ='" & frmMain.Uc_add_deadstock1.txtb_itemid.Text & "' and deadstock='yes' and cmpny_name='" & My.Settings.company_selected & "'")
                                 For chat As Integer = 0 To finditm.Count - 1
                                     ' On a match, the typed quantity is added to the dead row: 5
-                                    ' units there plus 2 moved gives 7. That row's qty_subunit is
-                                    ' replaced by sbunit, and c = 1 stops a second dead row being
+                                    ' units there plus 2 moved gives 7, and sbunit is added to
+                                    ' that row's qty_subunit. c = 1 stops a second dead row being
                                     ' created. Exit For limits the change to the first match.
                                     If finditm.Count > 0 And chkdeadstock = finditm(0).Item("deadstock") Then
-                                        finditm(0).Item("qty_subunit") = sbunit
+                                        finditm(0).Item("qty_subunit") = Val(finditm(0).Item("qty_subunit")) + sbunit
                                         finditm(0).Item("qty_unit") = Val(finditm(0).Item("qty_unit")) + Val(frmMain.Uc_add_deadstock1.txtb_qty.Text)
                                         c = 1
                                         Exit For
@@ -599,7 +600,7 @@ Module Add_deadstock_module
                                         ' row's units: 4 plus 3 gives 7. c = 1 then stops a second
                                         ' regular row being created.
                                         finditm(chat).Item("qty_unit") += Val(frmMain.Uc_add_deadstock1.txtb_qty.Text)
-                                        finditm(chat).Item("qty_subunit") = sbunit + qty_sunit
+                                        finditm(chat).Item("qty_subunit") = sbunit + Val(finditm(chat).Item("qty_subunit"))
                                         c = 1
                                         Exit For
                                     End If
@@ -614,8 +615,8 @@ Module Add_deadstock_module
                                     End If
                                 Next
                                 ' When no regular row exists, a new one is created from the form
-                                ' and the dead row. sup_name is taken from namstock, the value set
-                                ' by the last dgvstockshow call.
+                                ' and the dead row. sup_name is taken from namdeadstock, the value
+                                ' set by the last showdead call.
                                 If c = 0 Then
                                     drnew("item_code") = frmMain.Uc_add_deadstock1.txtb_itemid.Text
                                     drnew("item_name") = frmMain.Uc_add_deadstock1.txtb_itemname.Text
@@ -630,7 +631,7 @@ Module Add_deadstock_module
                                     drnew("prcgrpc") = mystocks(0).Item("prcgrpc")
                                     drnew("gst") = frmMain.Uc_add_deadstock1.cmbgst.SelectedItem
                                     drnew("qty_unit") = frmMain.Uc_add_deadstock1.txtb_qty.Text
-                                    drnew("sup_name") = namstock
+                                    drnew("sup_name") = namdeadstock
                                     drnew("pur_price") = frmMain.Uc_add_deadstock1.txtb_Purchase_price.Text
                                     drnew("hsn_code") = frmMain.Uc_add_deadstock1.txthsn.Text
                                     drnew("manuf_cost") = frmMain.Uc_add_deadstock1.txt_man_cost.Text

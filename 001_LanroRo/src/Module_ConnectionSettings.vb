@@ -55,10 +55,12 @@ Module Module_ConnectionSettings
             frmMain.dtsaleinfo.WriteXml(My.Settings.db_path + "/Sales_Info.xml")
             frmMain.dtpurdet.WriteXml(My.Settings.db_path + "/Purchase_Detail.xml")
             frmMain.dtpurinfo.WriteXml(My.Settings.db_path + "/Purchase_Info.xml")
-            frmMain.dtsup.WriteXml(My.Settings.db_path + "/supplier_information.xml")
+            frmMain.dtsup.WriteXml(My.Settings.db_path + "/Supplier_information.xml")
             frmMain.dtorder.WriteXml(My.Settings.db_path + "/Order_information.xml")
             frmMain.dtitemdetail.WriteXml(My.Settings.db_path + "/Set_item_detail.xml")
             frmLogin.dtlogin.WriteXml(My.Settings.db_path + "/Signup.xml")
+            frmMain.puras.WriteXml(My.Settings.db_path + "/Csv_purchase.xml")
+            frmMain.dtexp.WriteXml(My.Settings.db_path + "/Expenses.xml")
             ' The return CSV folder is copied only when it exists next to the executable; the True
             ' argument overwrites files that are already in the target.
             If Directory.Exists(Application.StartupPath + "/" + "BeltaRen EasySell GST Return CSV") Then
@@ -80,7 +82,7 @@ Module Module_ConnectionSettings
             Dim somefile As Boolean = False
             ' If the startup folder has no XML files, UB is -1, the loop never runs, somefile
             ' stays False and the warning is shown.
-            Dim allfiles() As String = Directory.GetFiles(Application.StartupPath, "*.xml")
+            Dim allfiles() As String = Directory.GetFiles(Application.StartupPath & "\", "*.xml")
             Dim UB As Integer = UBound(allfiles)
             For c = 0 To UB
                 ' Keeping the text from the last backslash and trimming it leaves the bare name,
@@ -90,7 +92,7 @@ Module Module_ConnectionSettings
                 Dim newStringWithoutSlash As String
                 newStringWithoutSlash = newStringWithSlash.Trim("\")
                 'File path of new database.
-                Dim files() As String = Directory.GetFiles(frm_connectionSettings.txtpath.Text, "*.xml")
+                Dim files() As String = Directory.GetFiles(frm_connectionSettings.txtpath.Text & "\", "*.xml")
                 Dim found As Boolean = False
                 For Each file In files
                     Dim fileLastIndex = file.LastIndexOf("\")

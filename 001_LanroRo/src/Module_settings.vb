@@ -561,11 +561,11 @@ Module Module_settings
 
         Try
 
-            If Regex.IsMatch(frm_Company_Master.Uc_Company_Master1.txtbMobile.Text, "[^0-9]") Then
+            If Regex.IsMatch(frmMain.Uc_settings1.txtbContact.Text, "[^0-9]") Then
 
                 MessageBox.Show("Please enter only numbers in Mobile", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
-                frmMain.Uc_settings1.txtbContact.Text = frmMain.Uc_settings1.txtbContact.Text.Remove(frm_Company_Master.Uc_Company_Master1.txtbMobile.Text.Length - 1)
+                frmMain.Uc_settings1.txtbContact.Text = frmMain.Uc_settings1.txtbContact.Text.Remove(frmMain.Uc_settings1.txtbContact.Text.Length - 1)
 
                 frmMain.Uc_settings1.txtbContact.SelectionStart = frmMain.Uc_settings1.txtbContact.Text.Length
 
@@ -757,7 +757,7 @@ Module Module_settings
 
     ''' <summary>
     ''' Builds backup.zip in the backup folder in four steps. It empties the folder, copies in the
-    ''' xml files from the program folder, zips the whole folder into backup.zip, and then deletes
+    ''' xml files from the data folder, zips the whole folder into backup.zip, and then deletes
     ''' the loose xml copies. The chosen folder must be used only for backups, because every file at
     ''' its top level is deleted first.
     ''' </summary>
@@ -767,7 +767,7 @@ Module Module_settings
 
             'Save a copy to backup path
 
-            Dim defaultpath As String = Application.StartupPath
+            Dim defaultpath As String = My.Settings.db_path & "\"
             Dim backuppath As String = My.Settings.backup_path
 
             ' CreateDirectory also creates any missing parent folders, so a path whose parent
@@ -820,7 +820,7 @@ Module Module_settings
             End Using
 
             'Delete xml files from backup path
-            Dim fileNames1() As String = Directory.GetFiles(backuppath, "*.xml")
+            Dim fileNames1() As String = Directory.GetFiles(backuppath & "\", "*.xml")
             Dim i1, indx1 As Integer
             For i1 = 0 To UBound(fileNames1)
                 Dim STR1 As String

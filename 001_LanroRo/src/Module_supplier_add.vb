@@ -356,7 +356,7 @@ Module Module_supplier_add
             ' No matches leave the grid empty; an unrecognised cmb_search item falls through every
             ' branch and leaves the grid unchanged.
             For Each dr As DataRow In search
-                Dim dr2 As String() = {dr("sup_code"), dr("sup_name"), dr("mob"), dr("addr"), dr("state")}
+                Dim dr2 As String() = {dr("sup_code"), dr("sup_name"), dr("gstin"), dr("mob"), dr("addr"), dr("state")}
                 frmMain.Uc_supplier_adding1.dgv_supplier_name.Rows.Add(dr2)
             Next
             Exit Sub
@@ -365,7 +365,7 @@ Module Module_supplier_add
             Dim search = From txt As DataRow In frmMain.dtsup.Rows Where txt("cmpny_name") = My.Settings.company_selected And txt("addr") = frmMain.Uc_supplier_adding1.txtsearch.Text
             frmMain.Uc_supplier_adding1.dgv_supplier_name.Rows.Clear()
             For Each dr As DataRow In search
-                Dim dr2 As String() = {dr("sup_code"), dr("sup_name"), dr("mob"), dr("addr"), dr("state")}
+                Dim dr2 As String() = {dr("sup_code"), dr("sup_name"), dr("gstin"), dr("mob"), dr("addr"), dr("state")}
                 frmMain.Uc_supplier_adding1.dgv_supplier_name.Rows.Add(dr2)
             Next
             Exit Sub
@@ -374,7 +374,7 @@ Module Module_supplier_add
             Dim search = From txt As DataRow In frmMain.dtsup.Rows Where txt("cmpny_name") = My.Settings.company_selected And txt("mob") = frmMain.Uc_supplier_adding1.txtsearch.Text
             frmMain.Uc_supplier_adding1.dgv_supplier_name.Rows.Clear()
             For Each dr As DataRow In search
-                Dim dr2 As String() = {dr("sup_code"), dr("sup_name"), dr("mob"), dr("addr"), dr("state")}
+                Dim dr2 As String() = {dr("sup_code"), dr("sup_name"), dr("gstin"), dr("mob"), dr("addr"), dr("state")}
                 frmMain.Uc_supplier_adding1.dgv_supplier_name.Rows.Add(dr2)
             Next
             Exit Sub
@@ -383,7 +383,7 @@ Module Module_supplier_add
             Dim search = From txt As DataRow In frmMain.dtsup.Rows Where txt("cmpny_name") = My.Settings.company_selected And txt("gstin") = frmMain.Uc_supplier_adding1.txtsearch.Text
             frmMain.Uc_supplier_adding1.dgv_supplier_name.Rows.Clear()
             For Each dr As DataRow In search
-                Dim dr2 As String() = {dr("sup_code"), dr("sup_name"), dr("mob"), dr("addr"), dr("state")}
+                Dim dr2 As String() = {dr("sup_code"), dr("sup_name"), dr("gstin"), dr("mob"), dr("addr"), dr("state")}
                 frmMain.Uc_supplier_adding1.dgv_supplier_name.Rows.Add(dr2)
             Next
             Exit Sub
@@ -578,7 +578,7 @@ Module Module_supplier_add
             frmMain.Uc_supplier_adding1.txtb_statecode.Text = "32"
         ElseIf frmMain.Uc_supplier_adding1.cmb_state.SelectedItem = "Tamil Nadu" Then
             frmMain.Uc_supplier_adding1.txtb_statecode.Text = "33"
-        ElseIf frmMain.Uc_supplier_adding1.cmb_state.SelectedItem = "Pondicherry" Then
+        ElseIf frmMain.Uc_supplier_adding1.cmb_state.SelectedItem = "Puducherry" Then
             frmMain.Uc_supplier_adding1.txtb_statecode.Text = "34"
         ElseIf frmMain.Uc_supplier_adding1.cmb_state.SelectedItem = "Andaman and Nicobar Islands" Then
             frmMain.Uc_supplier_adding1.txtb_statecode.Text = "35"

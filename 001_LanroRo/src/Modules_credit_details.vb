@@ -416,12 +416,14 @@ Module Modules_credit_details
                         fDate.Items.Add(result(i).Item("inv_date"))
 
                     Next
-                    For Each itm In fDate.Items
+                    Dim sln As Integer = 0
+                    frmMain.Uc_credit_return1.dgvCredit_details.Rows.Clear()
+                    For i = 0 To fDate.Items.Count - 1
 
                         ' Each stored item is converted back to a Date by implicit conversion.
                         ' inv_date must therefore hold a value that converts to a date, or this
                         ' line throws.
-                        sample_dt = itm
+                        sample_dt = fDate.Items(i)
                         Dim str1 As String = frmMain.Uc_credit_return1.dtpDate.Text
                         ' ParseExact with "dd-MMM-yy" and invariant culture requires text such as
                         ' "05-Mar-24". The picker display and the system short date format must
@@ -432,13 +434,10 @@ Module Modules_credit_details
                         ' Inclusive range test: a date equal to the picked start date or to today
                         ' passes.
                         If dtUserDate >= cltStD And dtUserDate <= cltEnD Then
-                            Dim sln As Integer = 0
-                            frmMain.Uc_credit_return1.dgvCredit_details.Rows.Clear()
-                            For Each items As DataRow In result
-                                sln += 1
-                                Dim row As String() = New String() {sln, items("invoice_no").ToString(), items("cust_name").ToString(), dtUserDate.ToShortDateString(), items("grnd_tot").ToString(), CDbl(items("grnd_tot")) - CDbl(items("credit")), items("credit").ToString()}
-                                frmMain.Uc_credit_return1.dgvCredit_details.Rows.Add(row)
-                            Next
+                            Dim items As DataRow = result(i)
+                            sln += 1
+                            Dim row As String() = New String() {sln, items("invoice_no").ToString(), items("cust_name").ToString(), dtUserDate.ToShortDateString(), items("grnd_tot").ToString(), CDbl(items("grnd_tot")) - CDbl(items("credit")), items("credit").ToString()}
+                            frmMain.Uc_credit_return1.dgvCredit_details.Rows.Add(row)
                         End If
                     Next
                 End If
@@ -454,21 +453,20 @@ Module Modules_credit_details
                     fDate.Items.Add(result(i).Item("inv_date"))
 
                 Next
-                For Each itm In fDate.Items
+                Dim sln As Integer = 0
+                frmMain.Uc_credit_return1.dgvCredit_details.Rows.Clear()
+                For i = 0 To fDate.Items.Count - 1
 
-                    sample_dt = itm
+                    sample_dt = fDate.Items(i)
                     Dim str1 As String = frmMain.Uc_credit_return1.dtpDate.Text
                     Dim cltStD As Date = Date.ParseExact(str1, "dd-MMM-yy", Globalization.DateTimeFormatInfo.InvariantInfo)
                     Dim cltEnD As Date = Date.ParseExact(new_date.ToShortDateString(), "dd-MMM-yy", Globalization.DateTimeFormatInfo.InvariantInfo)
                     Dim dtUserDate As Date = Date.ParseExact(sample_dt.ToShortDateString(), "dd-MMM-yy", Globalization.DateTimeFormatInfo.InvariantInfo)
                     If dtUserDate >= cltStD And dtUserDate <= cltEnD Then
-                        Dim sln As Integer = 0
-                        frmMain.Uc_credit_return1.dgvCredit_details.Rows.Clear()
-                        For Each items As DataRow In result
-                            sln += 1
-                            Dim row As String() = New String() {sln, items("invoice_no").ToString(), items("sup_name").ToString(), dtUserDate.ToShortDateString(), items("grnd_tot").ToString(), CDbl(items("grnd_tot")) - CDbl(items("credit")), items("credit").ToString()}
-                            frmMain.Uc_credit_return1.dgvCredit_details.Rows.Add(row)
-                        Next
+                        Dim items As DataRow = result(i)
+                        sln += 1
+                        Dim row As String() = New String() {sln, items("invoice_no").ToString(), items("sup_name").ToString(), dtUserDate.ToShortDateString(), items("grnd_tot").ToString(), CDbl(items("grnd_tot")) - CDbl(items("credit")), items("credit").ToString()}
+                        frmMain.Uc_credit_return1.dgvCredit_details.Rows.Add(row)
                     End If
                 Next
             End If
@@ -543,6 +541,10 @@ Module Modules_credit_details
 
         ElseIf frmMain.Uc_credit_return1.Uc_Payment1.cmbpaymode.SelectedIndex = -1 Then
             MessageBox.Show("Select Payment type.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        ElseIf frmMain.Uc_credit_return1.Uc_Payment1.cmbpaymode.SelectedItem <> "Cash" And (frmMain.Uc_credit_return1.Uc_Payment1.Uc_payment_type1.txtbNo.Text = "" Or frmMain.Uc_credit_return1.Uc_Payment1.Uc_payment_type1.txtbbankno.Text = "") Then
+            ' The bank details are checked before paid and credit change, so pressing Pay again once
+            ' they are filled does not add the payment twice.
+            MessageBox.Show("Enter your bank details.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
 
             ' Val reads the leading numeric part of each text and returns 0 for blank text. For
@@ -578,14 +580,13 @@ Module Modules_credit_details
                 rw("receipt_date") = frmMain.Uc_credit_return1.Uc_Payment1.lblReciptdate.Text
                 rw("cust_name") = frmMain.Uc_credit_return1.Uc_Payment1.lblNameselect.Text
                 rw("sup_name") = "N.A."
-                rw("paymode") = frmMain.Uc_credit_return1.Uc_Payment1.cmbpaymode.SelectedText
+                rw("paymode") = frmMain.Uc_credit_return1.Uc_Payment1.cmbpaymode.SelectedItem
                 rw("tot_amt") = frmMain.Uc_credit_return1.Uc_Payment1.lblPayable.Text
                 rw("paid") = frmMain.Uc_credit_return1.Uc_Payment1.lblpaid.Text
                 rw("credit") = frmMain.Uc_credit_return1.Uc_Payment1.lblcredit.Text
                 rw("cmpny_name") = My.Settings.company_selected
-                ' Cheque and debit card payments require both the number box and the bank box to
-                ' be filled. If either is empty, the method leaves before the receipt row is added
-                ' and before the report is shown.
+                ' Cheque and RTGS payments require both the number box and the bank box to
+                ' be filled; the check at the top has already refused an empty one.
                 If frmMain.Uc_credit_return1.Uc_Payment1.cmbpaymode.SelectedItem = "On Cheque" Then
                     If frmMain.Uc_credit_return1.Uc_Payment1.Uc_payment_type1.txtbNo.Text = "" Or frmMain.Uc_credit_return1.Uc_Payment1.Uc_payment_type1.txtbbankno.Text = "" Then
                         MessageBox.Show("Enter your bank details.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -593,7 +594,7 @@ Module Modules_credit_details
                         Exit Sub
                     Else
 
-                        ' The cheque number goes to cheque_no, while the debit card branch below
+                        ' The cheque number goes to cheque_no, while the RTGS branch below
                         ' stores the same box in ref_no.
                         rw("cheque_no") = frmMain.Uc_credit_return1.Uc_Payment1.Uc_payment_type1.txtbNo.Text
                         rw("bank_name") = frmMain.Uc_credit_return1.Uc_Payment1.Uc_payment_type1.txtbbankno.Text
@@ -609,7 +610,7 @@ Module Modules_credit_details
                     End If
 
 
-                ElseIf frmMain.Uc_credit_return1.Uc_Payment1.cmbpaymode.SelectedItem = "Debit Card" Then
+                ElseIf frmMain.Uc_credit_return1.Uc_Payment1.cmbpaymode.SelectedItem = "RTGS" Then
                     If frmMain.Uc_credit_return1.Uc_Payment1.Uc_payment_type1.txtbNo.Text = "" Or frmMain.Uc_credit_return1.Uc_Payment1.Uc_payment_type1.txtbbankno.Text = "" Then
                         MessageBox.Show("Enter your bank details.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
@@ -654,7 +655,7 @@ Module Modules_credit_details
                 rw("receipt_no") = frmMain.Uc_credit_return1.Uc_Payment1.lblReceiptno.Text
                 rw("receipt_date") = frmMain.Uc_credit_return1.Uc_Payment1.lblReciptdate.Text
                 rw("sup_name") = frmMain.Uc_credit_return1.Uc_Payment1.lblNameselect.Text
-                rw("paymode") = frmMain.Uc_credit_return1.Uc_Payment1.cmbpaymode.SelectedText
+                rw("paymode") = frmMain.Uc_credit_return1.Uc_Payment1.cmbpaymode.SelectedItem
                 rw("tot_amt") = frmMain.Uc_credit_return1.Uc_Payment1.lblPayable.Text
                 rw("paid") = frmMain.Uc_credit_return1.Uc_Payment1.lblpaid.Text
                 rw("credit") = frmMain.Uc_credit_return1.Uc_Payment1.lblcredit.Text
@@ -675,7 +676,7 @@ Module Modules_credit_details
 
                     End If
 
-                ElseIf frmMain.Uc_credit_return1.Uc_Payment1.cmbpaymode.SelectedItem = "Debit Card" Then
+                ElseIf frmMain.Uc_credit_return1.Uc_Payment1.cmbpaymode.SelectedItem = "RTGS" Then
                     If frmMain.Uc_credit_return1.Uc_Payment1.Uc_payment_type1.txtbNo.Text = "" Or frmMain.Uc_credit_return1.Uc_Payment1.Uc_payment_type1.txtbbankno.Text = "" Then
                         MessageBox.Show("Enter your bank details.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 

@@ -608,8 +608,8 @@ Module PurchaseHistry_Module
     ''' the line from the grid.
     ''' </summary>
     Public Sub datagrid_row_select()
-        ' With one row or fewer nothing can be deleted here, even when that row holds data.
-        If frmMain.Uc_PurchaseHistory1.dgv_Purchase_histry.RowCount <= 1 Then
+        ' An empty grid has nothing to delete.
+        If frmMain.Uc_PurchaseHistory1.dgv_Purchase_histry.RowCount < 1 Then
             MessageBox.Show("No data has been found.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If

@@ -231,10 +231,9 @@ Partial Module Purchase_module
             ' A second pass over the grid updates stock. It runs after all invoice rows exist, so
             ' a failure here leaves the invoice recorded without matching stock.
             For g = 0 To frmMain.Uc_purchase1.dgvbill.RowCount - 1
-                ' Looks up the unit definition for this row's size and unit within the current
-                ' company.
+                ' Looks up the unit definition for this row's unit within the current company.
                 Dim dv = From txt As DataRow In frmMain.dtunit.Rows _
-                         Where (txt.Item("size") = frmMain.Uc_purchase1.dgvbill.Rows(g).Cells("itemsize").Value And txt.Item("unit") = frmMain.Uc_purchase1.dgvbill.Rows(g).Cells("unit").Value And txt.Item("cmpny_name") = My.Settings.company_selected)
+                         Where (txt.Item("unit") = frmMain.Uc_purchase1.dgvbill.Rows(g).Cells("unit").Value And txt.Item("cmpny_name") = My.Settings.company_selected)
 
                 Dim sbunit As String
                 ' If several unit rows match, the subunit of the last one wins. A match with an
@@ -310,7 +309,7 @@ Partial Module Purchase_module
                 chkl.ShowDialog()
                 dt9.Clear()
             Else
-                My.Computer.FileSystem.DeleteFile("pur_temp.xml")
+                My.Computer.FileSystem.DeleteFile(My.Settings.db_path + "/pur_temp.xml")
             End If
             ' The saved barcode id is one less than the current barcode_id counter, so a counter
             ' at 8 stores 7. Save persists it across restarts, and the counter then starts again

@@ -69,10 +69,10 @@ Partial Module Purchase_module
                 ' least as many rows as drbill, in the same item order. Grid rows beyond
                 ' drbill.Count get no detail row here.
                 For i = 0 To drbill.Count - 1
-                    ' sunt is the number of subunits per unit for this row's unit code. It stays 1
-                    ' when the code is not in dtunit, and if several rows match, the last one
+                    ' sunt is the number of subunits per unit for this row's unit. It stays 1
+                    ' when the unit is not in dtunit, and if several rows match, the last one
                     ' wins.
-                    Dim drunt As IEnumerable(Of DataRow) = From txt As DataRow In frmMain.dtunit.Rows Where txt.Field(Of String)("unit_code") = frmMain.Uc_purchase1.dgvbill.Rows(i).Cells("unit").Value
+                    Dim drunt As IEnumerable(Of DataRow) = From txt As DataRow In frmMain.dtunit.Rows Where txt.Field(Of String)("unit") = frmMain.Uc_purchase1.dgvbill.Rows(i).Cells("unit").Value
                     Dim sunt As Integer = 1
                     For Each drs As DataRow In drunt
                         ' A unit with an empty subunit name counts as one subunit per unit, so the
@@ -138,9 +138,9 @@ Partial Module Purchase_module
                 Next
             End If
             Dim drsup() As DataRow
-            ' Ledger rows tagged 'Sales' for this bill have their debit set to the grand total and
-            ' their credit set to zero. The lookup still uses the old description, so rows are
-            ' only rewritten, never added.
+            ' Ledger rows tagged 'Sales' for this bill have their credit set to the grand total and
+            ' their debit set to zero, as savee posts them. The lookup still uses the old
+            ' description, so rows are only rewritten, never added.
             drsup = frmMain.dtsupled.Select("invoice_no ='" & frmMain.Uc_purchase1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected & "' and description= 'Sales' ")
             If drsup.Count > 0 Then
                 For Each drrow As DataRow In drsup
@@ -149,8 +149,8 @@ Partial Module Purchase_module
                     drrow.Item("sup_name") = frmMain.Uc_purchase1.txtsupname.Text
                     drrow.Item("description") = "Sales"
                     drrow.Item("particular") = frmMain.Uc_purchase1.txtsupname.Text
-                    drrow.Item("credit") = "0"
-                    drrow.Item("debit") = frmMain.Uc_purchase1.txtgrndtot.Text
+                    drrow.Item("credit") = frmMain.Uc_purchase1.txtgrndtot.Text
+                    drrow.Item("debit") = "0"
                     drrow.Item("cmpny_name") = My.Settings.company_selected
                 Next
             End If

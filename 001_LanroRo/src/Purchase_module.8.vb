@@ -130,7 +130,7 @@ Partial Module Purchase_module
                 tempsub = 0
                 ' Matches the row's unit against dtunit. If several rows match, the last one wins;
                 ' if none match, tempsub stays 0.
-                Dim results As IEnumerable(Of DataRow) = From txt As DataRow In frmMain.dtunit.Rows Where txt("itemunit") = frmMain.Uc_purchase1.dgvbill.Item("unit", i).Value Select txt
+                Dim results As IEnumerable(Of DataRow) = From txt As DataRow In frmMain.dtunit.Rows Where txt("unit") = frmMain.Uc_purchase1.dgvbill.Item("unit", i).Value Select txt
                 For Each row As DataRow In results
                     sze = row.Item("subunit")
                     If sze = "" Then

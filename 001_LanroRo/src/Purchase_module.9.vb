@@ -205,14 +205,14 @@ Partial Module Purchase_module
         End If
     End Sub
     ''' <summary>
-    ''' Looks for the typed bill number among invoice_no values in dtsaleinfo for the current
+    ''' Looks for the typed bill number among invoice_no values in dtpurinfo for the current
     ''' company, and shows a warning when it is already used.
     ''' </summary>
     Public Sub checkBillExist()
         Dim selectedRows() As DataRow
         Try
 
-            selectedRows = frmMain.dtsaleinfo.Select("invoice_no = '" & frmMain.Uc_purchase1.txtbillno.Text.Replace("'", "''") & "' AND cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
+            selectedRows = frmMain.dtpurinfo.Select("invoice_no = '" & frmMain.Uc_purchase1.txtbillno.Text.Replace("'", "''") & "' AND cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
             If selectedRows.Count > 0 Then
                 MessageBox.Show("Bill no. already exist.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 ' DataTable.Select compares case-insensitively by default, so this writes back the

@@ -186,8 +186,8 @@ Partial Module Sales_module
                 frmMain.UcSales1.txtitemcode.Text = "ITEM" & 1
             Else
                 ' This uses the same numbering scheme as customer codes, with the ITEM prefix:
-                ' "ITEM7" leads to "ITEM8".
-                Dim a As Integer = dr(dr.Length - 1).Item("item_code").ToString().ToUpper().Replace("ITEM", "")
+                ' "ITEM7" leads to "ITEM8"; a code in another form, such as "ITE0000042", counts as 0.
+                Dim a As Integer = Val(dr(dr.Length - 1).Item("item_code").ToString().ToUpper().Replace("ITEM", ""))
                 a = a + 1
                 frmMain.UcSales1.txtitemcode.Text = "ITEM" & a
             End If

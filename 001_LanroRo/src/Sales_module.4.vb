@@ -147,7 +147,7 @@ Partial Module Sales_module
                 Dr1("paymode") = frmMain.UcSales1.cmbpay.SelectedItem
                 Dr1("cmpny_name") = My.Settings.company_selected
                 If frmMain.UcSales1.txtgstin.Text = "" Then
-                    Dr1("gstin") = "N.A"
+                    Dr1("gstin") = "N.A."
                 Else
                     Dr1("gstin") = frmMain.UcSales1.txtgstin.Text
                 End If

@@ -159,16 +159,12 @@ Partial Module Sales_module
                             ' down, so the old sale can be added back to stock.
                             sale_ent_rows = frmMain.dtsaledet.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "' and item_name = '" + frmMain.UcSales1.dgvbill.Rows(i).Cells("ITEM_NAME").Value & "' AND item_code='" + frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" & My.Settings.company_selected & "'")
                             If sale_ent_rows.Count > 0 Then
-                                ' The old quantity is used only when the stored text contains a
-                                ' dot. splitQty's element 0 is taken as whole units and element 1
-                                ' as subunits. Without a dot both stay 0, and nothing from the old
-                                ' sale is added back.
-                                If (sale_ent_rows(0).Item("qty").contains(".")) Then
-                                    split_qty = splitQty(Val(sale_ent_rows(0).Item("qty")))
+                                ' splitQty's element 0 is taken as whole units and element 1 as
+                                ' subunits, so a stored "5" gives 5 and 0.
+                                split_qty = splitQty(Val(sale_ent_rows(0).Item("qty")))
 
-                                    qty = split_qty(0)
-                                    subunit_qty = split_qty(1)
-                                End If
+                                qty = split_qty(0)
+                                subunit_qty = split_qty(1)
 
                             Else
                                 qty = 0

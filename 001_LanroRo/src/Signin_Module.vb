@@ -331,7 +331,7 @@ Module Signin_Module
             frmMain.dtsaleinfo.WriteXml(My.Settings.db_path + "/Sales_Info.xml")
             frmMain.dtpurdet.WriteXml(My.Settings.db_path + "/Purchase_Detail.xml")
             frmMain.dtpurinfo.WriteXml(My.Settings.db_path + "/Purchase_Info.xml")
-            frmMain.dtsup.WriteXml(My.Settings.db_path + "/supplier_information.xml")
+            frmMain.dtsup.WriteXml(My.Settings.db_path + "/Supplier_information.xml")
             frmMain.dtorder.WriteXml(My.Settings.db_path + "/Order_information.xml")
             frmMain.dtunit.WriteXml(My.Settings.db_path + "/Unit_info.xml")
             frmLogin.dtlogin.WriteXml(My.Settings.db_path + "/Signup.xml")
@@ -340,7 +340,7 @@ Module Signin_Module
             frm_Company_Master.dtcom_info.WriteXml(My.Settings.db_path + "/Company_Info.xml")
             frmMain.dtexp.WriteXml(My.Settings.db_path + "/Expenses.xml")
 
-            Application.Exit()
+            frmMain.Close()
             System.Windows.Forms.Application.Restart()
         Else
             Exit Sub

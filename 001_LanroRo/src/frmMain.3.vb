@@ -97,8 +97,9 @@ Partial Public Class frmMain
         AddHandler Uc_customer_adding1.btn_search.Click, AddressOf module_cust.search_bar
         AddHandler Uc_customer_adding1.btn_save.Click, AddressOf module_cust.add_cus
         AddHandler Uc_customer_adding1.txtb_code.Leave, AddressOf module_cust.regexCustCode
+        AddHandler Uc_customer_adding1.txtb_code.Leave, AddressOf module_cust.CheckCustExist
         AddHandler Uc_customer_adding1.cmb_state.SelectedIndexChanged, AddressOf module_cust.setStateCode
-        AddHandler Uc_customer_adding1.txtb_aadharnum.TextChanged, AddressOf module_cust.regexAadhar
+        AddHandler Uc_customer_adding1.txtb_aadharnum.Leave, AddressOf module_cust.regexAadhar
         ' CellValueChanged is raised for every committed change to any cell of the grid, so
         ' regexGridMobile is called whichever column changed.
         AddHandler Uc_customer_adding1.dgv_customer_name.CellValueChanged, AddressOf module_cust.regexGridMobile
@@ -136,7 +137,7 @@ Partial Public Class frmMain
 
         AddHandler Uc_supplier_adding1.btn_save.Click, AddressOf Module_supplier_add.addSupplier
         AddHandler Uc_supplier_adding1.cmb_state.SelectedIndexChanged, AddressOf Module_supplier_add.setStateCode
-        AddHandler Uc_supplier_adding1.txtb_aadharnum.TextChanged, AddressOf Module_supplier_add.regexAadhar
+        AddHandler Uc_supplier_adding1.txtb_aadharnum.Leave, AddressOf Module_supplier_add.regexAadhar
         AddHandler Uc_supplier_adding1.txtb_pannum.TextChanged, AddressOf Module_supplier_add.regexPAN
         AddHandler Uc_supplier_adding1.txtb_mobile.TextChanged, AddressOf Module_supplier_add.regexMobile
         AddHandler Uc_supplier_adding1.txtb_mobile.Leave, AddressOf Module_supplier_add.mobLengthCheck

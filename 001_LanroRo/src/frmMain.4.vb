@@ -255,7 +255,7 @@ Partial Public Class frmMain
             dtsaleinfo.WriteXml(My.Settings.db_path + "/Sales_Info.xml")
             dtpurdet.WriteXml(My.Settings.db_path + "/Purchase_Detail.xml")
             dtpurinfo.WriteXml(My.Settings.db_path + "/Purchase_Info.xml")
-            dtsup.WriteXml(My.Settings.db_path + "/supplier_information.xml")
+            dtsup.WriteXml(My.Settings.db_path + "/Supplier_information.xml")
             dtorder.WriteXml(My.Settings.db_path + "/Order_information.xml")
             dtunit.WriteXml(My.Settings.db_path + "/Unit_info.xml")
             frmLogin.dtlogin.WriteXml(My.Settings.db_path + "/Signup.xml")

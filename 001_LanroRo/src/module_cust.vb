@@ -353,7 +353,7 @@ Module module_cust
             For Each row As DataRow In cust_data
 
                 'Added data in dgv from dt dgv work as display as search result.
-                Dim wordList() As String = {row("cust_code"), row("cust_name"), row("addr"), row("state"), row("mob")}
+                Dim wordList() As String = {row("cust_code"), row("cust_name"), row("mob"), row("addr"), row("state")}
                 frmMain.Uc_customer_adding1.dgv_customer_name.Rows.Add(wordList)
 
             Next
@@ -367,7 +367,7 @@ Module module_cust
             For Each row As DataRow In cust_data
 
                 'Added data in dgv from dt dgv work as display as search result.
-                Dim wordList() As String = {row("cust_code"), row("cust_name"), row("addr"), row("state"), row("mob")}
+                Dim wordList() As String = {row("cust_code"), row("cust_name"), row("mob"), row("addr"), row("state")}
                 frmMain.Uc_customer_adding1.dgv_customer_name.Rows.Add(wordList)
 
             Next
@@ -381,7 +381,7 @@ Module module_cust
             For Each row As DataRow In cust_data
 
                 'Added data in dgv from dt dgv work as display as search result.
-                Dim wordList() As String = {row("cust_code"), row("cust_name"), row("addr"), row("state"), row("mob")}
+                Dim wordList() As String = {row("cust_code"), row("cust_name"), row("mob"), row("addr"), row("state")}
                 frmMain.Uc_customer_adding1.dgv_customer_name.Rows.Add(wordList)
 
             Next
@@ -395,7 +395,7 @@ Module module_cust
             For Each row As DataRow In cust_data
 
                 'Added data in dgv from dt dgv work as display as search result.
-                Dim wordList() As String = {row("cust_code"), row("cust_name"), row("addr"), row("state"), row("mob")}
+                Dim wordList() As String = {row("cust_code"), row("cust_name"), row("mob"), row("addr"), row("state")}
                 frmMain.Uc_customer_adding1.dgv_customer_name.Rows.Add(wordList)
 
             Next
@@ -541,7 +541,7 @@ Module module_cust
             frmMain.Uc_customer_adding1.txtb_stcode.Text = "32"
         ElseIf frmMain.Uc_customer_adding1.cmb_state.SelectedItem = "Tamil Nadu" Then
             frmMain.Uc_customer_adding1.txtb_stcode.Text = "33"
-        ElseIf frmMain.Uc_customer_adding1.cmb_state.SelectedItem = "Pondicherry" Then
+        ElseIf frmMain.Uc_customer_adding1.cmb_state.SelectedItem = "Puducherry" Then
             frmMain.Uc_customer_adding1.txtb_stcode.Text = "34"
         ElseIf frmMain.Uc_customer_adding1.cmb_state.SelectedItem = "Andaman and Nicobar Islands" Then
             frmMain.Uc_customer_adding1.txtb_stcode.Text = "35"
@@ -660,7 +660,7 @@ Module module_cust
     Public Sub regexAadhar()
 
         Try
-            If Regex.IsMatch(frmMain.Uc_customer_adding1.txtb_aadharnum.Text, "^\d{4}\s\d{4}\s\d{4}$") Then
+            If Not Regex.IsMatch(frmMain.Uc_customer_adding1.txtb_aadharnum.Text, "^\d{4}\s\d{4}\s\d{4}$") And frmMain.Uc_customer_adding1.txtb_aadharnum.Text <> "" Then
                 MessageBox.Show("Enter valid aadhar no.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' As in the other checks, the correction is to drop the last character.
                 frmMain.Uc_customer_adding1.txtb_aadharnum.Text = frmMain.Uc_customer_adding1.txtb_aadharnum.Text.Remove(frmMain.Uc_customer_adding1.txtb_aadharnum.Text.Length - 1)
@@ -731,8 +731,8 @@ Module module_cust
 
     ''' <summary>
     ''' Compares the typed code with every code of the selected company and, on a match, clears the
-    ''' box and returns focus to it. add_cus does not call this method, so a duplicate code is
-    ''' caught only if this runs first.
+    ''' box and returns focus to it. It runs when focus leaves the code box; add_cus does not call
+    ''' it, so a duplicate code is caught only if this runs first.
     ''' </summary>
     Public Sub CheckCustExist()
         Try

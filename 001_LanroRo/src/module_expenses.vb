@@ -713,22 +713,21 @@ Module module_expenses
 
     ''' <summary>
     ''' Keeps credit equal to amount minus paid. For example, amount 1000 and paid 400 give paid
-    ''' "400.00" and credit 600. Overpaying, such as paid 600 on 500, gives -100. The warning then
-    ''' resets credit to "0.0", while paid stays 600.
+    ''' "400.00" and credit 600. Overpaying, such as paid 600 on 500, gives the warning and credit
+    ''' "0.0", while paid stays 600; the negative credit is never written into the box, whose
+    ''' regexCredit would refuse its minus sign.
     ''' </summary>
     Sub addCreditAmt()
 
         If frmMain.Uc_expenses1.txtamount.Text <> "" And frmMain.Uc_expenses1.txtpaid.Text <> "" Then
             frmMain.Uc_expenses1.txtpaid.Text = Format(CDbl(frmMain.Uc_expenses1.txtpaid.Text), "0.00")
-            frmMain.Uc_expenses1.txtcredit.Text = CDbl(frmMain.Uc_expenses1.txtamount.Text) - CDbl(frmMain.Uc_expenses1.txtpaid.Text)
+            If CDbl(frmMain.Uc_expenses1.txtamount.Text) - CDbl(frmMain.Uc_expenses1.txtpaid.Text) < 0 Then
 
-        End If
-        ' Val reads the credit text even when either box above was empty and no new value was
-        ' computed.
-        If Val(frmMain.Uc_expenses1.txtcredit.Text) < 0 Then
-
-            MessageBox.Show("Your paid amount is more than the amount has to be paid.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            frmMain.Uc_expenses1.txtcredit.Text = "0.0"
+                MessageBox.Show("Your paid amount is more than the amount has to be paid.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                frmMain.Uc_expenses1.txtcredit.Text = "0.0"
+            Else
+                frmMain.Uc_expenses1.txtcredit.Text = CDbl(frmMain.Uc_expenses1.txtamount.Text) - CDbl(frmMain.Uc_expenses1.txtpaid.Text)
+            End If
         End If
 
     End Sub

@@ -84,9 +84,9 @@ Partial Module module_gstreturn_smry
                         adtdateconv = DateTime.ParseExact(adtinvdate1, "dd-MMM-yy",
                                                             System.Globalization.DateTimeFormatInfo.InvariantInfo)
                         If adtdateconv >= fromdate1 And adtdateconv <= toDate1 Then
-                            ' tot_gst_val is compared as text with "0", so a row holding "0" goes
+                            ' tot_gst_val is compared as a number with 0, so a row holding "0.00" goes
                             ' to (c) while any other value counts as taxed here.
-                            If txt("tot_gst_val") <> "0" Then
+                            If txt("tot_gst_val") <> 0 Then
                                 outwardTotAmt = outwardTotAmt + txt("tot_amt")
                                 ' bill_to picks the tax kind: "Home" tax is summed as local and
                                 ' later halved into central and state, "Away" tax stays whole as
@@ -127,7 +127,7 @@ Partial Module module_gstreturn_smry
                     setzr()
                     supplyDesc = "(c)Other Outward Supplies(Nil rated,Exempted)"
                     ' Second pass over the same sales, this time taking only invoices whose
-                    ' tot_gst_val is "0"; their tax additions are zero, so only the taxable value
+                    ' tot_gst_val is 0; their tax additions are zero, so only the taxable value
                     ' in outwardTotAmt moves.
                     For Each txt In result
 
@@ -137,7 +137,7 @@ Partial Module module_gstreturn_smry
                                                             System.Globalization.DateTimeFormatInfo.InvariantInfo)
                         If adtdateconv >= fromdate1 And adtdateconv <= toDate1 Then
 
-                            If txt("tot_gst_val") = "0" Then
+                            If txt("tot_gst_val") = 0 Then
 
                                 outwardTotAmt = outwardTotAmt + txt("tot_amt")
                                 If txt("bill_to") = "Home" Then
@@ -158,10 +158,9 @@ Partial Module module_gstreturn_smry
 
                 ' Row (d) sums expense purchases under reverse charge, using the same rules as the
                 ' ITC and tax payable sections further down.
+                setzr()
+                supplyDesc = "(d)Inward Supplies(Liable to reverse charges)"
                 If result1.Count > 0 Then
-
-                    setzr()
-                    supplyDesc = "(d)Inward Supplies(Liable to reverse charges)"
 
 
                     For Each txt In result1
@@ -220,8 +219,8 @@ Partial Module module_gstreturn_smry
                     outwardSgst = totalLocal / 2
                 End If
 
-                ' The row is added after the If, using supplyDesc and the outward fields as they
-                ' stand at this point.
+                ' The row is added after the If, so with no expense rows it shows the zeros setzr
+                ' left.
                 Dim result211d As String() = New String() {supplyDesc, outwardTotAmt, outwardIgst, outwardCgst, outwardSgst}
 
                 frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.Rows.Add(result211d)
@@ -282,10 +281,10 @@ Partial Module module_gstreturn_smry
                             ' Only "Away" invoices count here, since this section lists supplies
                             ' made to other states.
                             If atm("bill_to") = "Away" Then
-                                ' The buyer is found in frmMain.dtcust by cust_id and the first
+                                ' The buyer is found in frmMain.dtcust by cust_code and the first
                                 ' match is used; an invoice whose customer is not found is
                                 ' skipped.
-                                Dim result31 = From txt As DataRow In frmMain.dtcust.Rows Where txt("cust_id") = atm("cust_id")
+                                Dim result31 = From txt As DataRow In frmMain.dtcust.Rows Where txt("cust_code") = atm("cust_code")
                                 If result31.Count > 0 Then
                                     Dim b2cInd As String = result31(0)("taxableType")
                                     ' A gstin of "N.A" or "N.A." marks an unregistered buyer;
@@ -599,7 +598,7 @@ Partial Module module_gstreturn_smry
                                                             System.Globalization.DateTimeFormatInfo.InvariantInfo)
 
                         If adtdateconv >= fromdate1 And adtdateconv <= toDate1 Then
-                            If txt("tot_gst_val") <> "0" Then
+                            If txt("tot_gst_val") <> 0 Then
                                 outwardTotAmt = outwardTotAmt + txt("tot_amt")
                                 If txt("bill_to") = "Home" Then
                                     totalLocal = totalLocal + txt("tot_gst_val")

@@ -50,9 +50,8 @@ Partial Module module_gstreturn_smry
                         If (dat.ToShortDateString = todat) And (row("gstin") <> "N.A.") Then
                             sl += 1
                             ' The array is typed String, so sl and the row values are converted to
-                            ' text on assignment. This branch puts grnd_tot in the amount column,
-                            ' while the local and central sums below add tot_amt.
-                            Dim arowval() As String = {sl, row("cust_name"), row("gstin"), row("bill_to"), fdt, row("invoice_no"), row("grnd_tot"), row("tot_gst_val")}
+                            ' text on assignment.
+                            Dim arowval() As String = {sl, row("cust_name"), row("gstin"), row("bill_to"), fdt, row("invoice_no"), row("tot_amt"), row("tot_gst_val")}
                             frmMain.Uc_gst_return_summary1.Uc_gst_return_briefsmry1.dgv_gst_brfsummary.Rows.Add(arowval)
 
                             If row("bill_to") = "Home" Then
@@ -67,7 +66,7 @@ Partial Module module_gstreturn_smry
 
                         ElseIf (dttimm >= frmd_ins And dttimm <= tod_ins) And (row("gstin") <> "N.A.") Then
                             sl += 1
-                            Dim arowval() As String = {sl, row("cust_name"), row("gstin"), row("bill_to"), fdt, row("invoice_no"), row("grnd_tot"), row("tot_gst_val")}
+                            Dim arowval() As String = {sl, row("cust_name"), row("gstin"), row("bill_to"), fdt, row("invoice_no"), row("tot_amt"), row("tot_gst_val")}
                             frmMain.Uc_gst_return_summary1.Uc_gst_return_briefsmry1.dgv_gst_brfsummary.Rows.Add(arowval)
 
                             If row("bill_to") = "Home" Then

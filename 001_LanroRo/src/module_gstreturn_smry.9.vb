@@ -54,7 +54,7 @@ Partial Module module_gstreturn_smry
                 If res >= frdatee And res <= todatee Then
                     '***************************b2b************************'
                     'GST type sales
-                    If txt("tot_gst_val") <> "0" Then
+                    If txt("tot_gst_val") <> 0 Then
                         'GET ALL VALUE FOR FOR GSTR 3B IN 3.1 : : 3rd rule
                         outwardTotAmt += txt("tot_amt")
                         ' Home sales add their GST to totalLocal, which is later halved into
@@ -72,7 +72,7 @@ Partial Module module_gstreturn_smry
 
 
                     'GST type sales new
-                    If txt("tot_gst_val") = "0" Then
+                    If txt("tot_gst_val") = 0 Then
                         'GET ALL VALUE FOR FOR GSTR 3B IN 3.1 : : 3rd rule
                         outwardTotAmt += txt("tot_amt")
                         ' Zero-GST sales still add their amount to the 3.1 taxable total. The tax
@@ -202,7 +202,7 @@ Partial Module module_gstreturn_smry
                         ' The customer is found by name, and only the first match is used. A sale
                         ' whose customer name has no match is left out of 3.2 entirely.
                         Dim possale = From text As DataRow In frmMain.dtcust.Rows
-                                      Where text("name").ToString = txt("cust_name").ToString
+                                      Where text("cust_name").ToString = txt("cust_name").ToString
                         If possale.Count > 0 Then
                             Dim supp As String = possale(0)("taxableType")
                             ' Sales with no customer GSTIN ("N.A" or "N.A.") go to dgvs.
@@ -405,7 +405,7 @@ Partial Module module_gstreturn_smry
                 If res >= frdatee And res <= todatee Then
                     '***************************b2b************************'
                     'GST type sales
-                    If txt("tot_gst_val") <> "0" Then
+                    If txt("tot_gst_val") <> 0 Then
                         outwardTotAmt += txt("tot_amt")
                         If txt("bill_to") = "Home" Then
                             totalLocal += txt("tot_gst_val")

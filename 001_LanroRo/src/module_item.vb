@@ -418,14 +418,14 @@ Module module_item
     Sub defaultItemCode()
 
         ' Takes the selected company's last item in table order and adds one to its number:
-        ' "ITEM12" gives "ITEM13", and a company with no items gets "ITEM1". The last code must
-        ' reduce to digits once "ITEM" is removed.
+        ' "ITEM12" gives "ITEM13", and a company with no items gets "ITEM1". A last code in the
+        ' abbreviation and counter form that ClearData gives, such as "ITE0000042", counts as 0.
         Dim Found1 As DataRow() = frmMain.dtitem.Select("cmpny_name = '" & Replace(My.Settings.company_selected, "'", "''") & "'")
         If Val(Found1.Length) = Val(0) Then
             frmMain.Uc_item_adding1.txtb_itemcode.Text = "ITEM" & 1
         Else
             Dim x As Integer
-            x = Found1(Found1.Length - 1)("item_code").ToString.ToUpper.Replace("ITEM", "")
+            x = Val(Found1(Found1.Length - 1)("item_code").ToString.ToUpper.Replace("ITEM", ""))
             x = x + 1
             frmMain.Uc_item_adding1.txtb_itemcode.Text = "ITEM" & x
         End If

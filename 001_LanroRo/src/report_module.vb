@@ -394,6 +394,8 @@ Module report_module
         Dim amt As Double = 0
         todaydte = DateTime.Now
         dtdaybook.Clear()
+        easysell_class.cre = 0
+        easysell_class.debt = 0
 
         Dim day_book As DateTime
         todat = frmMain.Uc_gen_ledger1.dtpTo.Text
@@ -432,8 +434,7 @@ Module report_module
                         rw("credit") = results.ElementAtOrDefault(i)("credit")
                         rw("debit") = results.ElementAtOrDefault(i)("debit")
 
-                        ' easysell_class.cre and debt are only added to here, never set to zero,
-                        ' so their starting values come from whatever last assigned them. The
+                        ' easysell_class.cre and debt, set to zero above, total this run only. The
                         ' credit cell is added through late-bound conversion, with no empty check.
                         easysell_class.cre += results.ElementAtOrDefault(i)("credit")
 
@@ -896,9 +897,9 @@ Module report_module
                     Dim todat_inv_dat As DateTime = (DateTime.ParseExact(todat, "dd-MMM-yy", DateTimeFormatInfo.InvariantInfo))
                     Dim frmdat_inv_dat As DateTime = (DateTime.ParseExact(frmdat, "dd-MMM-yy", DateTimeFormatInfo.InvariantInfo))
                     If idate >= frmdat_inv_dat And idate <= todat_inv_dat Then
-                        ' Only sales whose payment cell is exactly "Credit" qualify; every other
+                        ' Only sales whose paymode cell is exactly "Credit" qualify; every other
                         ' value is skipped.
-                        If row("payment") = "Credit" Then
+                        If row("paymode") = "Credit" Then
                             ' The customer query is rebuilt for each qualifying sale and
                             ' enumerated fresh by the For Each.
                             Dim results1 = From txt1 In frmMain.dtcust.Rows.Cast(Of Object)()
@@ -1114,7 +1115,7 @@ Module report_module
                                 Dim rw As DataRow
                                 rw = dtsaletemp.NewRow()
                                 rw("invoice_no") = results.ElementAtOrDefault(i)("invoice_no")
-                                rw("inv_date") = results.ElementAtOrDefault(i)("invoice_no").ToString
+                                rw("inv_date") = results.ElementAtOrDefault(i)("inv_date").ToString
                                 rw("cust_name") = results.ElementAtOrDefault(i)("cust_name")
                                 rw("adr") = results.ElementAtOrDefault(i)("bill_addr")
                                 rw("item_name") = row2("item_name")
@@ -1234,7 +1235,7 @@ Module report_module
         If datapresent <> True Then
             MessageBox.Show("No result found.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
-            frmMain.dtTemp_supplier.WriteXml("Temp_supplier_stock_details.xml")
+            frmMain.dtTemp_supplier.WriteXml(My.Settings.db_path & "/Temp_supplier_stock_details.xml")
 
             frm_Sourace_by_singal_Supplier_Reprt.report_tableBindingSource.DataSource = (frmMain.dtTemp_supplier)
             ' The names fromP, toP and dateP must match the report's parameters. da and da1 are
@@ -1919,9 +1920,7 @@ Module report_module
                         datapresent = True
 
                     Next
-                    ' Written to a relative path, which resolves against the process's current
-                    ' directory.
-                    frmMain.dtMarketwise_sale.WriteXml("Temp_marketwise_sale.xml")
+                    frmMain.dtMarketwise_sale.WriteXml(My.Settings.db_path & "/Temp_marketwise_sale.xml")
                 End If
 
                 If datapresent <> True Then
@@ -2054,7 +2053,7 @@ Module report_module
                             End If
                             ' Rewritten for every in-range sale, whether or not a row was added
                             ' for it.
-                            ds.WriteXml("Temp_datewise_pay.xml")
+                            ds.WriteXml(My.Settings.db_path & "/Temp_datewise_pay.xml")
                         End If
                     Next
                 End If

@@ -71,9 +71,9 @@ Partial Public Class ucSales
                     writer.Close()
                 End Using
             Else
-                ' SelectedItem is compared as text. A "HOME" bill goes to B2CS whatever its total,
+                ' SelectedItem is compared as text. A "Home" bill goes to B2CS whatever its total,
                 ' so the 250000 test below only applies to other bill-to choices.
-                If cmb_billto.SelectedItem = "HOME" Then
+                If cmb_billto.SelectedItem = "Home" Then
                     Dim b2cs As String = Nothing
                     ' The B2CS line holds only the fixed "OE", the place of supply and the taxable
                     ' total. It has no bill number or date, so two bills with the same place and
@@ -109,8 +109,8 @@ Partial Public Class ucSales
                         End Using
 
                     ElseIf Val(txtgrndtot.Text) < 250000 Then
-                        ' This is the same line as the HOME branch writes, so a small non-HOME
-                        ' bill and a HOME bill look alike in B2CS.csv.
+                        ' This is the same line as the Home branch writes, so a small non-Home
+                        ' bill and a Home bill look alike in B2CS.csv.
                         Dim b2cs As String = Nothing
                         b2cs = "OE ," & supp & " , , " & txttot.Text & " ,  , "
 
@@ -137,7 +137,7 @@ Partial Public Class ucSales
                 puraDr.Item("trans_type") = "B2B"
                 puraDr.Item("gstin") = txtgstin.Text
             Else
-                If cmb_billto.SelectedItem = "HOME" Then
+                If cmb_billto.SelectedItem = "Home" Then
                     puraDr.Item("trans_type") = "OE"
                 Else
                     If Val(txtgrndtot.Text) >= 250000 Then
@@ -151,9 +151,9 @@ Partial Public Class ucSales
             End If
 
             puraDr.Item("invoice_no") = txtbillno.Text
-            ' The date is stored as the picker's Value rather than formatted text, unlike in the
-            ' CSV lines.
-            puraDr.Item("inv_date") = dtpbilldate.Value
+            ' The date is stored as dd/MM/yyyy text, as a purchase stores it: the GST return export
+            ' finds the rows of each day by that text.
+            puraDr.Item("inv_date") = dtpbilldate.Value.ToString("dd/MM/yyyy")
             puraDr.Item("inv_val") = txtgrndtot.Text
             puraDr.Item("plc_supply") = supp
             ' The columns from here to css_amnt that have no value on this screen are filled with

@@ -38,9 +38,11 @@ Public Class uc_gst_return
         ' arr is reused as the row buffer for every Rows.Add call below. Each assignment replaces
         ' it with a new array.
         Dim arr As String()
-        ' puras is cleared before ReadXml so that it holds only what the file holds after the
-        ' load. Both calls sit outside the Try, so a missing or unreadable XML file raises out of
-        ' this handler instead of reaching the catch message.
+        ' The rows saved in this session are written to the file first, then puras is cleared
+        ' before ReadXml so that it holds only what the file holds after the load. These calls
+        ' sit outside the Try, so an unreadable XML file raises out of this handler instead of
+        ' reaching the catch message.
+        frmMain.puras.WriteXml(My.Settings.db_path & "/Csv_purchase.xml")
         frmMain.puras.Clear()
         frmMain.puras.ReadXml(My.Settings.db_path & "/Csv_purchase.xml")
 
@@ -257,21 +259,18 @@ xg:
                 For k = 0 To frmMain.puras.Rows.Count - 1
 
                     If frmdte.ToString("dd/MM/yyyy") = frmMain.puras.Rows(k).Item("inv_date").ToString Then
-                        ' Every matching puras row counts toward i, even when its gst_type or type
+                        ' Every matching puras row counts toward i, even when its gst_type or trans_type
                         ' matches none of the branches below.
                         i += 1
-                        ' gst_type picks the return folder. The row layout then comes from type
-                        ' for gstr1 and from trans_type for gstr2. The gstr2 rows read differently
-                        ' named columns, such as gstin and invoice_no in place of gst_in and
-                        ' inv_no.
+                        ' gst_type picks the return folder, and trans_type the row layout.
                         If frmMain.puras.Rows(k).Item("gst_type").ToString = "gstr1" Then
-                            If frmMain.puras.Rows(k).Item("type").ToString = "OE" Then
+                            If frmMain.puras.Rows(k).Item("trans_type").ToString = "OE" Then
                                 Dim txt As String = Nothing
                                 ' OE rows fill Type, Place Of Supply and Taxable Value. Rate, Cess
                                 ' and E-Commerce GSTIN are left blank, and the spaces around the
                                 ' commas stay inside the field values.
                                 txt = "OE" & " ," &
-                              frmMain.puras.Rows(k).Item("place").ToString & " , , " &
+                              frmMain.puras.Rows(k).Item("plc_supply").ToString & " , , " &
                               frmMain.puras.Rows(k).Item("taxable_value").ToString & " ,  , "
 
                                 ' File.Open with Append creates the file if it is missing and
@@ -282,17 +281,17 @@ xg:
                                     writer.Close()
                                 End Using
 
-                            ElseIf frmMain.puras.Rows(k).Item("type").ToString = "B2B" Then
+                            ElseIf frmMain.puras.Rows(k).Item("trans_type").ToString = "B2B" Then
                                 Dim txt As String = Nothing
                                 ' B2B row. Reverse Charge is written as N and Invoice Type as
                                 ' Regular for every row, while E-Commerce GSTIN, Rate and Cess
                                 ' stay empty. Values are joined without quoting, so a comma inside
                                 ' any field would shift the columns after it.
-                                txt = frmMain.puras.Rows(k).Item("gst_in").ToString & " , " &
-                                    frmMain.puras.Rows(k).Item("inv_no").ToString & " ,  " &
+                                txt = frmMain.puras.Rows(k).Item("gstin").ToString & " , " &
+                                    frmMain.puras.Rows(k).Item("invoice_no").ToString & " ,  " &
                                     frmMain.puras.Rows(k).Item("inv_date").ToString & " ,  " &
-                                    frmMain.puras.Rows(k).Item("inv_value").ToString & " , " &
-                                    frmMain.puras.Rows(k).Item("place").ToString & " ,  N  , " &
+                                    frmMain.puras.Rows(k).Item("inv_val").ToString & " , " &
+                                    frmMain.puras.Rows(k).Item("plc_supply").ToString & " ,  N  , " &
                                     " Regular ,   ,  , " &
                                     frmMain.puras.Rows(k).Item("taxable_value").ToString & " ,  , "
                                 Using writer As StreamWriter = New StreamWriter(System.IO.File.Open(My.Settings.csvfilestorage & "\GST_Return\gstr1\B2B.csv", FileMode.Append))
@@ -300,15 +299,15 @@ xg:
                                     writer.Close()
                                 End Using
 
-                            ElseIf frmMain.puras.Rows(k).Item("type").ToString = "B2CL" Then
+                            ElseIf frmMain.puras.Rows(k).Item("trans_type").ToString = "B2CL" Then
                                 Dim txt As String = Nothing
 
                                 ' The B2CL row ends at Taxable Value with Rate left blank. The
                                 ' trailing Cess and E-Commerce GSTIN columns are simply absent.
-                                txt = frmMain.puras.Rows(k).Item("inv_no").ToString & " ,  " &
+                                txt = frmMain.puras.Rows(k).Item("invoice_no").ToString & " ,  " &
                                    frmMain.puras.Rows(k).Item("inv_date").ToString & " ,  " &
-                                   frmMain.puras.Rows(k).Item("inv_value").ToString & " , " &
-                                    frmMain.puras.Rows(k).Item("place").ToString & " , , " &
+                                   frmMain.puras.Rows(k).Item("inv_val").ToString & " , " &
+                                    frmMain.puras.Rows(k).Item("plc_supply").ToString & " , , " &
                                     frmMain.puras.Rows(k).Item("taxable_value").ToString
 
                                 Using writer As StreamWriter = New StreamWriter(System.IO.File.Open(My.Settings.csvfilestorage & "\GST_Return\gstr1\B2CL.csv", FileMode.Append))
@@ -322,7 +321,7 @@ xg:
                             If frmMain.puras.Rows(k).Item("trans_type").ToString = "OE" Then
                                 Dim txt2 As String = Nothing
                                 txt2 = "OE" & " ," &
-                              frmMain.puras.Rows(k).Item("place").ToString & " , , " &
+                              frmMain.puras.Rows(k).Item("plc_supply").ToString & " , , " &
                               frmMain.puras.Rows(k).Item("taxable_value").ToString & " ,  , "
 
                                 ' gstr2 OE rows go to gstr2\B2CS.csv, which the Append open
@@ -348,12 +347,10 @@ xg:
                                 End Using
                             ElseIf frmMain.puras.Rows(k).Item("trans_type").ToString = "B2CL" Then
                                 Dim txt2 As String = Nothing
-
-                                ' pic_supply fills the place column in this layout.
                                 txt2 = frmMain.puras.Rows(k).Item("invoice_no").ToString & " ,  " &
                                    frmMain.puras.Rows(k).Item("inv_date").ToString & " ,  " &
-                                   frmMain.puras.Rows(k).Item("inv_value").ToString & " , " &
-                                    frmMain.puras.Rows(k).Item("pic_supply").ToString & " , , " &
+                                   frmMain.puras.Rows(k).Item("inv_val").ToString & " , " &
+                                    frmMain.puras.Rows(k).Item("plc_supply").ToString & " , , " &
                                    frmMain.puras.Rows(k).Item("taxable_value").ToString
 
                                 Using writer As StreamWriter = New StreamWriter(System.IO.File.Open(My.Settings.csvfilestorage & "\GST_Return\gstr2\B2CL.csv", FileMode.Append))
@@ -690,7 +687,7 @@ xf:
                         If dat22 >= dtodate And dat22 <= dfrmdate Then
                             ' The test against 0 splits sales between (a) and (c): sales with
                             ' non-zero tax are counted here and sales with zero tax in (c).
-                            If item.Item("tot_gst_val") <> "0" Then
+                            If item.Item("tot_gst_val") <> 0 Then
                                 outwardTotAmt += item.Item("tot_amt")
                                 ' Home sales add to totalLocal, which is halved into central and
                                 ' state tax. Away sales add to totalCen, which becomes integrated
@@ -755,7 +752,7 @@ xf:
                         dat22 = DateTime.ParseExact(dat11, "dd-MMM-yy", DateTimeFormatInfo.InvariantInfo)
 
                         If dat22 >= dtodate And dat22 <= dfrmdate Then
-                            If item.Item("tot_gst_val") = "0" Then
+                            If item.Item("tot_gst_val") = 0 Then
                                 outwardTotAmt += item.Item("tot_amt")
                                 If item.Item("bill_to") = "Home" Then
                                     totalLocal += item.Item("tot_gst_val")
@@ -785,11 +782,11 @@ xf:
                 End If
 
                 'GST values into the gstr2 value column-----Purchase bill
+                setzr()
+                ' Inward supplies under reverse charge in (d) come from expenses, not
+                ' purchases.
+                msg = "(d)Inward Supplies(Liable to reverse charges)"
                 If expo.Count > 0 Then
-                    setzr()
-                    ' Inward supplies under reverse charge in (d) come from expenses, not
-                    ' purchases.
-                    msg = "(d)Inward Supplies(Liable to reverse charges)"
 
                     For Each item In expo
                         sDate = item.Item("inv_date")
@@ -852,8 +849,7 @@ xf:
                     outwardSgst = totalLocal / 2
 
                 End If
-                ' This row is written even when expo is empty. msg then still holds the text of
-                ' the last section set above, and the fields hold what that section left.
+                ' This row is written even when expo is empty, with the zeros setzr left.
                 obj2 = msg & "," _
                                        & outwardTotAmt & "," _
                                        & outwardIgst _
@@ -1168,7 +1164,7 @@ xf:
                         dat22 = DateTime.ParseExact(dat11, "dd-MMM-yy", DateTimeFormatInfo.InvariantInfo)
 
                         If dat22 >= dtodate And dat22 <= dfrmdate Then
-                            If item.Item("tot_gst_val") <> "0" Then
+                            If item.Item("tot_gst_val") <> 0 Then
                                 outwardTotAmt += item.Item("tot_amt")
                                 If item.Item("bill_to") = "Home" Then
                                     totalLocal += item.Item("tot_gst_val")

@@ -50,17 +50,24 @@ Public Module Program
                           "Stock_details", "Supplier_Ledger", "Set_item_detail", "Unit_info", "Expenses", "Signup", "Company_Info"}
             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name & ".xml"), Path.Combine(DataFolder, name & ".xml"))
         Next
-        Restart()
-    End Sub
-
-    ''' <summary>Starts the program again on the same data folder, as a user would after closing it.</summary>
-    Public Sub Restart()
-        Quit()
+        ' A new install's settings (the shipped files are encrypted, as they say nothing yet), but
+        ' for the edition and company choice the test gave.
         With MySettings.Default
+            Dim edition = .package, cmp = .cmp, company = .company_selected
+            .Reset()
+            .package = edition
+            .cmp = cmp
+            .company_selected = company
             .db_path = DataFolder
             .csvfilestorage = DataFolder
             .backup_path = Path.Combine(DataFolder, "backup")
         End With
+        Restart()
+    End Sub
+
+    ''' <summary>Starts the program again with the same settings, as a user would after closing it.</summary>
+    Public Sub Restart()
+        Quit()
         easysell_class.flag = False
         easysell_class.encryp = False
         MyApplication.SetDateFormat()

@@ -42,7 +42,9 @@ Public Module Ui
                      End Try
                      done.Set()
                  End Sub)
-        If Not done.Wait(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("the UI thread is still busy")
+        If Not done.Wait(TimeSpan.FromSeconds(120)) Then
+            Throw New TimeoutException("the UI thread is still busy; open: " & String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType().Name & If(f.Modal, " (modal)", ""))))
+        End If
         Dim unused As Integer = answers.Count
         answers.Clear()
         If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
@@ -57,6 +59,11 @@ Public Module Ui
     ''' <summary>The next message box or dialog: press the button with this text.</summary>
     Public Sub Press(button As String)
         answers.Enqueue(Sub(f) Click(f, button))
+    End Sub
+
+    ''' <summary>The next dialog: this handler fills it and presses its buttons, as a user would.</summary>
+    Public Sub Answer(handler As Action(Of Form))
+        answers.Enqueue(Sub(f) f.BeginInvoke(handler, f))
     End Sub
 
     ''' <summary>The next folder dialog: choose this folder, then OK.</summary>
@@ -77,7 +84,7 @@ Public Module Ui
         Dim msg = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         If msg IsNot Nothing Then Messages.Add(CStr(msg.GetValue(f)))
         Dim b = Find(f, text)
-        If b Is Nothing Then Throw New InvalidOperationException("no button " & text & " on " & f.Text)
+        If b Is Nothing Then Throw New InvalidOperationException("no button " & text & " on " & f.Text & ": " & If(Messages.Count > 0, Messages.Last(), ""))
         b.PerformClick()
     End Sub
 
@@ -94,6 +101,8 @@ Public Module Ui
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f) Then
                 seen.Add(f)
+                ' A dialog that hides may be shown again (a default instance): it is new then.
+                AddHandler f.VisibleChanged, Sub() If Not f.Visible Then seen.Remove(f)
                 If answers.Count > 0 Then
                     answers.Dequeue()(f)
                 Else

@@ -50,7 +50,14 @@ Public Class Barcode
     End Sub
 
     Public Sub SaveImageAs(ByVal fileName As String, ByVal format As ImageFormat)
-        bars.Save(fileName, format)
+        ' Written through a managed stream, so the file lands where the program's own file calls
+        ' look for it. Mono's GDI+ takes a backslash path literally (MONO_IOMAP maps only managed
+        ' calls), so there the image is also written under that literal name, which the program's
+        ' Image.FromFile reads.
+        Using file As New IO.FileStream(fileName, IO.FileMode.Create)
+            bars.Save(file, format)
+        End Using
+        If IO.Path.DirectorySeparatorChar = "/"c AndAlso fileName.Contains("\") Then bars.Save(fileName, format)
     End Sub
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
