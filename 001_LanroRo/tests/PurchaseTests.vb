@@ -21,8 +21,8 @@ Public Class PurchaseTests
     ''' GSTIN in Kerala, and the suppliers Fresh Farms (Kerala) and Hill Spices (Karnataka).
     ''' </summary>
     Private Shared Function PurOpen(Optional subunits As Boolean = False) As LanroRo.frmMain
-        MySettings.Default.gst_no = "32AAAAA0000A1Z5"
         Dim main = Program.OpenMain()
+        MySettings.Default.gst_no = "32AAAAA0000A1Z5"
         main.dtunit.Rows.Add(Nothing, "BOX", If(subunits, "PCS", ""), If(subunits, "10", "0"), "Sai Traders")
         main.dtitemdetail.Rows.Add(Nothing, "Grocery", "5", "Sai Traders")
         main.dtsup.Rows.Add(Nothing, "SUP1", "Fresh Farms", "Market Road", "", "", "32ABCDE1234F1Z5", "Kerala", "32", "", "", "", "Sai Traders", "")
