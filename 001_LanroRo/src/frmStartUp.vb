@@ -21,6 +21,7 @@ Public Class frmStartUp
     End Sub
 
     Private Sub frmStartUp_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        Application.Exit()
+        ' Application.Exit closes this form again, so it is called only for the user's own close.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 End Class

@@ -40,4 +40,24 @@ Public Class StartTests
         Assert.Equal("owner", users(0).user_name)
         Assert.Equal("approved", users(0).admin_appr)
     End Sub
+
+    <Fact>
+    Public Sub AnExpiredTrialStopsAtTheBuyNotice()
+        Program.Install("silver", Date.Today.AddDays(-1).ToString("dd-MMM-yy", Globalization.CultureInfo.InvariantCulture))
+        Dim notice As String = "", mainShown As Boolean = True
+        Ui.Run(Sub()
+                   Program.Start()
+                   Program.SignUp("owner", "pw1", "ADMIN")
+                   Ui.Press("OK")
+                   Ui.Answer(Sub(f)
+                                 notice = f.GetType().Name
+                                 f.Dispose()
+                             End Sub)
+                   Program.LogIn("owner", "pw1", "ADMIN")
+                   mainShown = MyProject.Forms.frmMain.Visible
+               End Sub)
+        Assert.StartsWith("Your trial period has been expired.", Ui.Messages.Last())
+        Assert.Equal("frm_buy_prod", notice)
+        Assert.False(mainShown)
+    End Sub
 End Class
