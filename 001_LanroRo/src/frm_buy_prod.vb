@@ -28,7 +28,7 @@ Public Class frm_buy_prod
 
     Private Sub frm_buy_prod_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' Closing the notice by any means, including the title-bar close, ends the application
-        ' just as Cancel does.
-        Application.Exit()
+        ' just as Cancel does; the closing that Application.Exit itself causes does not call it again.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 End Class

@@ -51,7 +51,7 @@ Public Class StartTests
                    Ui.Press("OK")
                    Ui.Answer(Sub(f)
                                  notice = f.GetType().Name
-                                 f.Dispose()
+                                 f.Close()
                              End Sub)
                    Program.LogIn("owner", "pw1", "ADMIN")
                    mainShown = MyProject.Forms.frmMain.Visible
