@@ -383,6 +383,7 @@ Module globalModule
             End If
             Call ucHide_inMain()
             frmMain.colorPur = True
+            easysell_class.dead_stock = False
 
             Purchase_module.FillSearchResult_SupName()
             fillOrderID()

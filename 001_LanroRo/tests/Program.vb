@@ -68,8 +68,13 @@ Public Module Program
     ''' <summary>Starts the program again with the same settings, as a user would after closing it.</summary>
     Public Sub Restart()
         Quit()
-        easysell_class.flag = False
-        easysell_class.encryp = False
+        ' A new process: every shared field of the program as its type first sets it.
+        For Each t In GetType(easysell_class).Assembly.GetTypes().Where(Function(x) x.Namespace <> "LanroRo.My" AndAlso Not x.ContainsGenericParameters)
+            For Each field In t.GetFields(BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly)
+                If Not field.IsLiteral AndAlso Not field.IsInitOnly Then field.SetValue(Nothing, If(field.FieldType.IsValueType, Activator.CreateInstance(field.FieldType), Nothing))
+            Next
+            If t.TypeInitializer IsNot Nothing Then t.TypeInitializer.Invoke(Nothing, Nothing)
+        Next
         MyApplication.SetDateFormat()
         MyProject.Forms.frmLogin.Show()
     End Sub

@@ -250,6 +250,21 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub NewItemIsBoughtAfterTheDeadStockSaleScreen()
+        Dim seen As New List(Of String)
+        Ui.Run(Sub()
+                   Dim main = PurOpen()
+                   main.menu_Dsale.PerformClick()
+                   main.menu_purchase.PerformClick()
+                   Dim p = main.Uc_purchase1
+                   p.txtsupname.Text = "Fresh Farms  (Market Road)"
+                   PurLine(p, "Sugar 1kg", "4", "40", "45")
+                   seen.Add(p.dgvbill.RowCount & "|" & CStr(p.dgvbill.Rows(0).Cells("ITEM_NAME").Value))
+               End Sub)
+        Assert.Equal("1|Sugar 1kg", seen(0))
+    End Sub
+
+    <Fact>
     Public Sub RulesOtherStateGroupPricesSubunitsAndRefusals()
         Dim seen As New List(Of String)
         Dim main As LanroRo.frmMain = Nothing

@@ -14,6 +14,8 @@ Public Module Ui
     ''' <summary>The text of every message box that an answer closed, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly unexpected As New List(Of String)
+    ' Set when a test hangs in a dialog: every open dialog is closed, so the next test still runs.
+    Private stuck As Boolean
 
     Sub New()
         Dim t As New Thread(Sub()
@@ -43,7 +45,13 @@ Public Module Ui
                      done.Set()
                  End Sub)
         If Not done.Wait(TimeSpan.FromSeconds(120)) Then
-            Throw New TimeoutException("the UI thread is still busy; open: " & String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType().Name & If(f.Modal, " (modal)", ""))))
+            Dim open = String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType().Name & If(f.Modal, " (modal)", "")))
+            stuck = True
+            done.Wait(TimeSpan.FromSeconds(30))
+            stuck = False
+            answers.Clear()
+            unexpected.Clear()
+            Throw New TimeoutException("the UI thread is still busy; open: " & open)
         End If
         Dim unused As Integer = answers.Count
         answers.Clear()
@@ -63,7 +71,14 @@ Public Module Ui
 
     ''' <summary>The next dialog: this handler fills it and presses its buttons, as a user would.</summary>
     Public Sub Answer(handler As Action(Of Form))
-        answers.Enqueue(Sub(f) f.BeginInvoke(handler, f))
+        answers.Enqueue(Sub(f) f.BeginInvoke(New Action(Sub()
+                                                            Try
+                                                                handler(f)
+                                                            Catch ex As Exception
+                                                                unexpected.Add(ex.Message)
+                                                                f.Close()
+                                                            End Try
+                                                        End Sub)))
     End Sub
 
     ''' <summary>The next folder dialog: choose this folder, then OK.</summary>
@@ -99,12 +114,20 @@ Public Module Ui
 
     Private Sub AnswerOpenDialog(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f) Then
+            If stuck AndAlso f.Modal Then
+                f.Close()
+            ElseIf f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f) Then
                 seen.Add(f)
                 ' A dialog that hides may be shown again (a default instance): it is new then.
                 AddHandler f.VisibleChanged, Sub() If Not f.Visible Then seen.Remove(f)
                 If answers.Count > 0 Then
-                    answers.Dequeue()(f)
+                    Try
+                        answers.Dequeue()(f)
+                    Catch ex As Exception
+                        ' A dialog other than the one expected: it is closed, and the test fails.
+                        unexpected.Add(ex.Message)
+                        f.Close()
+                    End Try
                 Else
                     Dim msg = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                     unexpected.Add(If(msg Is Nothing, f.Text, CStr(msg.GetValue(f))))
