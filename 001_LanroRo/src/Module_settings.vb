@@ -83,11 +83,11 @@ Module Module_settings
 
             Else
 
-                ' The row is found by the company selected in lstbCompany_details, not by
-                ' txtbName. This lets a rename work: the old name locates the row, then cmpny_name
+                ' The row is found by the working company, My.Settings.company_selected, as in
+                ' show_Company_info, not by txtbName: the old name locates the row, then cmpny_name
                 ' is overwritten with the new text. Single quotes are doubled for the DataTable
                 ' filter syntax, so a name such as A'B becomes 'A''B' inside the expression.
-                Dim st_Selectionbar() As DataRow = frm_Company_Master.dtcom_info.Select("cmpny_name= '" & Replace(CStr(frm_Company_Master.lstbCompany_details.SelectedItem), "'", "''") & "'")
+                Dim st_Selectionbar() As DataRow = frm_Company_Master.dtcom_info.Select("cmpny_name= '" & Replace(My.Settings.company_selected, "'", "''") & "'")
                 ' When no row matches, neither the table nor My.Settings changes. The message and
                 ' the show_Company_info reload after the If still run in that case.
                 If st_Selectionbar.Count > 0 Then
@@ -129,9 +129,8 @@ Module Module_settings
 
                 End If
                 MessageBox.Show("Your Company details has been set.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                ' show_Company_info looks the row up by My.Settings.company_selected. If that
-                ' company differs from the one selected in the list box, the page is refilled with
-                ' the other company's data.
+                ' show_Company_info looks the same row up by My.Settings.company_selected and
+                ' refills the page from it.
                 show_Company_info()
 
             End If

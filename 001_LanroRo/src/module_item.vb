@@ -435,8 +435,8 @@ Module module_item
     Sub fillItemUnit()
 
         Try
-            ' The unit list is cleared first and refilled only when the registry value Data4 reads
-            ' "silver"; otherwise, or if the key or value is missing, it stays empty.
+            ' The unit list is cleared first and refilled when the registry value Data4 reads
+            ' "silver", "gold" or "diamond"; otherwise, or if the key or value is missing, it stays empty.
             frmMain.Uc_item_adding1.cmb_unit.Items.Clear()
             Dim reg As RegistryKey
             Dim obj As Object
@@ -444,7 +444,7 @@ Module module_item
             reg = Registry.LocalMachine.OpenSubKey("SOFTWARE\UTI5a1pXRmphR2s9\UTI5a1pXRmphR2tnUldGemVWTmxiR3c9", True)
             obj = reg.GetValue("Data4")
             myarray = obj.ToString()
-            If myarray.Equals("silver") Then
+            If myarray.Equals("silver") Or myarray.Equals("gold") Or myarray.Equals("diamond") Then
                 frmMain.Uc_item_adding1.cmb_unit.Items.Clear()
                 frmMain.Uc_item_adding1.cmb_unit.Items.Add("    --select--")
                 frmMain.Uc_item_adding1.cmb_unit.Items.Add("Add Unit")

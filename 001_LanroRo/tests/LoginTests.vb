@@ -7,7 +7,7 @@ Imports LanroRo.My
 Public Class LoginTests
 
     ''' <summary>A new install of the edition: no company yet, nothing remembered. Call it inside Ui.Run.</summary>
-    Private Shared Sub FreshStart(edition As String)
+    Friend Shared Sub FreshStart(edition As String)
         Program.Install(edition)
         With MySettings.Default
             .cmp = "" : .company_selected = "" : .company_created = "" : .username = "" : .pwd = "" : .user_type = ""
@@ -57,7 +57,7 @@ Public Class LoginTests
     End Sub
 
     ''' <summary>Fills the new-company page of frm_Company_Master and presses SAVE.</summary>
-    Private Shared Sub AddCompany(name As String, state As String, Optional gstin As String = "")
+    Friend Shared Sub AddCompany(name As String, state As String, Optional gstin As String = "")
         With MyProject.Forms.frm_Company_Master.Uc_Company_Master1
             .txtbCom_name.Text = name
             .txtbShortname.Text = "ST"

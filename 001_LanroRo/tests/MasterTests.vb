@@ -400,6 +400,26 @@ Public Class MasterTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub GoldItemIsListedWithItsUnitAndKept()
+        Dim items As New List(Of String)
+        Ui.Run(Sub()
+                   Dim main = Program.OpenMain("gold")
+                   AddUnitsAndRates(main)
+                   Dim uc = main.Uc_item_adding1
+                   AddItem("Blue Pen", "", "PCS", "12", "9608", "10")
+                   Assert.Equal("Item Added Successfully", Ui.Messages.Last())
+                   Assert.Equal(1, uc.dgv_view_item_id.Rows.Count)
+                   Assert.Equal("Blue Pen|PCS", Cell(uc.dgv_view_item_id, 0, "item_name") & "|" & Cell(uc.dgv_view_item_id, 0, "unit"))
+                   Assert.Equal("", uc.txtb_itemname.Text)
+                   main = RestartMain()
+                   For Each row As DataRow In main.dtitem.Rows
+                       items.Add(row("item_name") & "|" & row("unit") & "|" & row("price"))
+                   Next
+               End Sub)
+        Assert.Equal({"Blue Pen|PCS|10.00"}, items)
+    End Sub
+
     Private Shared Sub AddSupplier(name As String, mobile As String, state As String, gstin As String)
         With MyProject.Forms.frmMain.Uc_supplier_adding1
             Type(.txtb_suppliername, name)

@@ -31,6 +31,39 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub GoldShopDetailsAndCurrencyAreKeptAfterARestart()
+        Dim shown As String = ""
+        Ui.Run(Sub()
+                   LoginTests.FreshStart("gold")
+                   Program.SignUp("owner", "pw1", "ADMIN")
+                   Program.LogIn("owner", "pw1", "ADMIN")
+                   ' Mono leaves the only page hidden once the list page is taken out; Windows shows it.
+                   MyProject.Forms.frm_Company_Master.TabPage2.Show()
+                   Ui.Press("OK")
+                   LoginTests.AddCompany("Sai Traders", "Kerala")
+                   MyProject.Forms.frm_Company_Master.Uc_Company_Master1.btnnext.PerformClick()
+                   Dim main = MyProject.Forms.frmMain
+                   main.menu_settings.PerformClick()
+                   With main.Uc_settings1
+                       .cmbCountry.SelectedItem = "Japan"
+                       .txtbAddress.Text = "Market Road, Kochi"
+                       .txtbContact.Text = "9123456780"
+                       Ui.Press("OK")
+                       .btnsave.PerformClick()
+                   End With
+                   main.Close()
+                   Program.Restart()
+                   Program.LogIn("owner", "pw1", "ADMIN")
+                   MyProject.Forms.frmMain.menu_settings.PerformClick()
+                   With MyProject.Forms.frmMain.Uc_settings1
+                       shown = .txtbAddress.Text & "|" & .txtbContact.Text & "|" & .lblcurnm.Text
+                   End With
+               End Sub)
+        Assert.Equal("Your Company details has been set.", Ui.Messages.Last())
+        Assert.Equal("Market Road, Kochi|9123456780|Yen", shown)
+    End Sub
+
+    <Fact>
     Public Sub ShopDetailChecksRefuseBadValues()
         Dim emailLabel As String = "", gstError As String = "", contact As String = "", landline As String = ""
         Ui.Run(Sub()
