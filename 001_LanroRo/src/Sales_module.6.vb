@@ -200,9 +200,10 @@ Partial Module Sales_module
                             Dim arrySplitQty() As String = splitQty(saleRowdet("qty"))
                             strtotalQty = arrySplitQty(0)
                             strItemfreeqty = arrySplitQty(1)
-                            ' Uses the whole stored qty value, not its sold part. Qty 10.2, gst 18
-                            ' and price 50 give 10.2 × 18 × 50 / 100 = 91.8.
-                            Dim totGrossVal As Double = CDbl(saleRowdet("qty") * saleRowdet("gst") * saleRowdet("price")) / 100
+                            ' Uses the whole stored qty value, not its sold part, and as addToGrid
+                            ' the amount less its discount. Qty 10.2, price 50, disc 10 and gst 18
+                            ' give 10.2 × 50 × 90 × 18 / 10000 = 82.62.
+                            Dim totGrossVal As Double = CDbl(saleRowdet("qty") * saleRowdet("price") * (100 - saleRowdet("disc")) * saleRowdet("gst")) / 10000
                             Dim totDiscval As Double = CDbl(saleRowdet("qty") * saleRowdet("disc") * saleRowdet("price")) / 100
                             ' Sixteen cells, indices 0 to 15, filled in the grid's column order.
                             ' The grid needs at least that many columns for Rows.Add to place
@@ -235,10 +236,14 @@ Partial Module Sales_module
 
             End Try
         End If
-        ' Totals are recomputed only when at least one item row was loaded. Otherwise the header
-        ' values loaded above stay on screen.
+        ' Totals are recomputed only when at least one item row was loaded, and the bill's
+        ' charges added back as their boxes' helpers do. Otherwise the header values loaded above
+        ' stay on screen.
         If frmMain.UcSales1.dgvbill.RowCount > 0 Then
             calculationForTotal()
+            addFreightCharge()
+            addLoadCharge()
+            addOtherCharge()
         End If
     End Sub
     ''' <summary>

@@ -1324,11 +1324,14 @@ Module report_module
 
                             End If
                             rw("paymode") = row("paymode")
+                            ' A bill's paid and credit count once in the totals, on its first
+                            ' item line; its further lines follow that one in dtsaletemp.
+                            Dim firstLine As Boolean = dtsaletemp.Rows.Count = 0 OrElse dtsaletemp.Rows(dtsaletemp.Rows.Count - 1)("invoice_no") <> rw("invoice_no")
                             ' CDbl on the credit cell throws if it is empty or non-numeric, and
                             ' nothing catches it in this method.
-                            cash_cr_amt = cash_cr_amt + CDbl(rw("credit"))
+                            If firstLine Then cash_cr_amt = cash_cr_amt + CDbl(rw("credit"))
                             ' Blank debits, as set for Cash rows, are left out of the debit total.
-                            If rw("debit") <> "" Then
+                            If firstLine And rw("debit") <> "" Then
                                 cash_dr_amt = cash_dr_amt + CDbl(rw("debit"))
                             End If
                             datapresent = True
@@ -1841,7 +1844,7 @@ Module report_module
     End Sub
     ''' <summary>
     ''' Market-wise sales for the selected bill address. It stages one hidden-grid row per in-range
-    ''' sale at that address, fills item and quantity from the invoice's sale-detail rows, copies
+    ''' sale at that address and item line of its invoice, with item and quantity, copies
     ''' the rows to frmMain.dtMarketwise_sale and binds that table to frm_Marketwise_report with
     ''' range and print-date parameters.
     ''' </summary>
@@ -1896,11 +1899,14 @@ Module report_module
                     End If
                 Next
 
-                ' Count - 2 skips the staging grid's last row, like the other hidden grids.
-                For i As Integer = 0 To dtgrep.Rows.Count - 2
+                ' Count - 2 skips the staging grid's last row, like the other hidden grids. Rows are
+                ' taken from the last up, so a row inserted below moves only rows already filled.
+                For i As Integer = dtgrep.Rows.Count - 2 To 0 Step -1
                     Dim strowdet() As DataRow = frmMain.dtsaledet.Select("invoice_no ='" & dtgrep.Rows(i).Cells("bill_id").Value & "'  and cmpny_name='" & My.Settings.company_selected & "'")
-                    For Each srowdet As DataRow In strowdet
-                        ' Each detail row of the invoice writes into the same grid row.
+                    For Each srowdet As DataRow In strowdet.Reverse()
+                        ' Each detail row of the invoice gets a grid row of its own, in order: the
+                        ' last fills the invoice's row, each one before it a copy inserted above.
+                        If srowdet IsNot strowdet(strowdet.Length - 1) Then dtgrep.Rows.Insert(i, dtgrep.Rows(i).Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value).ToArray())
                         dtgrep.Rows(i).Cells("item_name").Value = srowdet("item_name").ToString()
                         dtgrep.Rows(i).Cells("qty").Value = srowdet("qty").ToString()
                     Next

@@ -92,6 +92,8 @@ Public Class uc_gst_return
                 ' dialog as long as gstr1\B2CS.csv is present.
                 My.Settings.csvfilestorage = Me.FolderBrowserDialog1.SelectedPath
                 My.Settings.Save()
+                ' The folders that saving a bill appends to are made under the new folder too.
+                frmMain.B2CS()
 
                 ' Directory.CreateDirectory also creates any missing parent such as GST_Return, so
                 ' one call builds both levels.

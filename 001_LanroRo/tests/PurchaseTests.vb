@@ -211,6 +211,31 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub PurchaseAfterTheGstExportSavesWithoutANewStart()
+        Dim folder$ = ""
+        Dim main As LanroRo.frmMain = Nothing
+        Ui.Run(Sub()
+                   main = PurOpen()
+                   folder = Path.Combine(Program.DataFolder, "returns")
+                   Directory.CreateDirectory(folder)
+                   Ui.ClickOn(main.btn_gstreturn)
+                   Ui.ChooseFolder(folder)
+                   Ui.Press("OK")
+                   main.Uc_gst_return1.btn_Export.PerformClick()
+                   main.menu_purchase.PerformClick()
+                   Dim p = main.Uc_purchase1
+                   p.txtsupname.Text = "Fresh Farms  (Market Road)"
+                   PurLine(p, "Rice 5kg", "12", "240", "260")
+                   p.cmbpay.SelectedItem = "Cash"
+                   Ui.Press("No")
+                   p.btnsave.PerformClick()
+               End Sub)
+        ' The export keeps the chosen folder; the bill's return line goes under it.
+        Assert.Single(main.dtpurinfo.Select("invoice_no = 'SL1'"))
+        Assert.StartsWith("32ABCDE1234F1Z5 , SL1 ,", File.ReadAllLines(Path.Combine(folder, "BeltaRen EasySell GST Return CSV", "gstr2", "B2B.csv")).Single())
+    End Sub
+
+    <Fact>
     Public Sub ModifyAndDeleteASavedPurchase()
         Dim seen As New List(Of String)
         Dim main As LanroRo.frmMain = Nothing

@@ -98,6 +98,41 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub PurchaseDayBookCountsATwoItemBillOnce()
+        Dim text$ = ""
+        Ui.Run(Sub()
+                   Dim main = ReportsOpenMain()
+                   ReportsAdd(main.dtpurdet, "invoice_no", "P2", "item_name", "Salt", "item_code", "Salt", "qty_unit", "5", "gst", "18", "item_tot_amt", "100", "itemsize", "")
+                   main.menu_account.PerformClick()
+                   main.Uc_account1.btn_pur_daybook.PerformClick()
+                   main.Uc_pur_daybook1.dtp_From.Value = MonthStart
+                   text = ReportsView(main.Uc_pur_daybook1.btn_view)
+               End Sub)
+        ' Both lines of P2 are listed; its paid 250 and credit 750 count once, with P1's 590 cash.
+        Assert.Contains("Salt", text)
+        For Each total In {"cp = 840", "dp = 750", "cbp = 90"}
+            Assert.Contains(total, text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub MarketWiseListsEachItemOfATwoItemBill()
+        Dim rows As String() = Nothing
+        Ui.Run(Sub()
+                   Dim main = ReportsOpenMain()
+                   ReportsAdd(main.dtsaledet, "invoice_no", "1", "item_name", "Salt", "item_code", "Salt", "qty", "3", "price", "20", "gst", "5", "disc", "0",
+                              "item_tot_amt", "63", "hsn_code", "2501", "itemsize", "")
+                   main.menu_account.PerformClick()
+                   main.Uc_account1.btn_market.PerformClick()
+                   main.Uc_marketwise_rep1.dtpFrom.Value = MonthStart
+                   main.Uc_marketwise_rep1.cmbAddress.SelectedItem = "MG Road"
+                   ReportsView(main.Uc_marketwise_rep1.btnView_report)
+                   rows = main.dtMarketwise_sale.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("item_name") & " " & r("qty"))).ToArray()
+               End Sub)
+        Assert.Equal({"Rice 2", "Salt 3"}, rows)
+    End Sub
+
+    <Fact>
     Public Sub LowerEditionsSeeTheUpgradeNotice()
         Dim shown As Boolean
         Ui.Run(Sub()

@@ -208,6 +208,37 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub DiscountedBillWithChargesReopenedAndSavedUnchangedKeepsItsGstAndTotal()
+        Dim saved$ = "", reopened$ = "", resaved$ = ""
+        Ui.Run(Sub()
+                   Dim main = SalesOpen()
+                   Dim s = main.UcSales1
+                   SalesCustomerPick(main, "Anil Kumar  (MG Road)")
+                   SalesLine(main, "Rice 5kg  (ITEM1)", "3", "10")
+                   SalesLine(main, "Soap  (ITEM2)", "2")
+                   s.txtfrchr.Text = "20" : SalesLeave(s.txtfrchr)
+                   s.txtload.Text = "10" : SalesLeave(s.txtload)
+                   s.txtother.Text = "5" : SalesLeave(s.txtother)
+                   Ui.Press("No")
+                   s.btnsave.PerformClick()
+                   Dim bill = main.dtsaleinfo.Rows(0)
+                   saved = bill("tot_gst_val") & " " & bill("grnd_tot")
+                   Ui.Press("Yes")
+                   s.btnmodify.PerformClick()
+                   s.cmb_billno.SelectedItem = bill("invoice_no")
+                   reopened = s.dgvbill.Rows(0).Cells("GST_VALUE").Value & " " & s.txttaxtot.Text & " " & s.txtgrndtot.Text
+                   Ui.Press("No")
+                   s.btnmod.PerformClick()
+                   resaved = bill("tot_gst_val") & " " & bill("grnd_tot")
+               End Sub)
+        ' 3 × 250 less 10 % is 675 with 5 % GST 33.75; 2 × 30 with 18 % is 10.80: GST 44.55, and
+        ' 675 + 60 + 44.55 = 779.55 → 780, with the charges 20 + 10 + 5 makes 815.
+        Assert.Equal("44.55 815", saved)
+        Assert.Equal("33.75 44.55 815", reopened)
+        Assert.Equal(saved, resaved)
+    End Sub
+
+    <Fact>
     Public Sub HistoryFindsPrintsReturnsAndDeletesSoldLines()
         Dim found As New List(Of String), pos As Func(Of String) = Nothing
         Dim soapDetail$ = "", soapStock$ = "", returned$ = "", bills As Integer = -1, analysis$ = ""
