@@ -20,11 +20,11 @@ Module Module_ConnectionSettings
         End If
     End Sub
     ''' <summary>
-    ''' Hides the settings form instead of closing it, so the form and its txtpath value stay
-    ''' available the next time it is shown.
+    ''' Ends the settings dialog with Cancel without disposing it, so the form and its txtpath value
+    ''' stay available the next time it is shown.
     ''' </summary>
     Public Sub testcan()
-        frm_connectionSettings.Hide()
+        frm_connectionSettings.DialogResult = DialogResult.Cancel
     End Sub
     Public Sub testchnge()
         ' In VB an empty text box compares equal to Nothing, so this catches a blank path and

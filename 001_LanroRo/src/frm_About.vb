@@ -17,12 +17,13 @@ Public Class frm_About
     End Sub
 
     Private Sub linkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkLabel4.LinkClicked
+        Me.DialogResult = DialogResult.Cancel
         Me.Hide()
         frmDemoProduct.ShowDialog()
     End Sub
 
     Private Sub btnActivate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActivate.Click
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub linkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkLabel3.LinkClicked

@@ -2,14 +2,15 @@ Imports System.Windows.Forms
 Imports System.Net
 ''' <summary>
 ''' Shows an upgrade notice over the main window: loading it resets every main-menu item to white
-''' text, and both buttons only hide the dialog, so the same instance stays alive and can be shown
-''' again, with the upgrade button also opening the product page in the default browser.
+''' text, and both buttons end the dialog with Cancel without disposing it, so the same instance
+''' stays alive and can be shown again, with the upgrade button also opening the product page in the
+''' default browser.
 ''' </summary>
 Public Class frm_update
     Dim rquest As WebRequest
 
     Private Sub btn_ask_Click(sender As Object, e As EventArgs) Handles btn_ask.Click
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub frm_update_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -28,6 +29,7 @@ Public Class frm_update
     End Sub
 
     Private Sub btn_update_Click(sender As Object, e As EventArgs) Handles btn_update.Click
+        Me.DialogResult = DialogResult.Cancel
         Me.Hide()
         System.Diagnostics.Process.Start("https://www.vendor.example/products/easy-sell.html")
     End Sub

@@ -211,4 +211,69 @@ Public Class SettingsTests
             Assert.Equal("|silver", key.GetValue("Data2") & "|" & key.GetValue("Data4"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AskMeLaterGivesTheMainWindowBack()
+        Dim enabled As New List(Of Boolean), same As Boolean
+        Ui.Run(Sub()
+                   Dim main = Program.OpenMain("silver")
+                   Ui.Answer(Sub(f) CType(f, LanroRo.frm_update).btn_ask.PerformClick())
+                   main.menu_account.PerformClick()
+                   enabled.Add(main.Enabled)
+                   Ui.Answer(Sub(f)
+                                 same = f Is MyProject.Forms.frm_update
+                                 CType(f, LanroRo.frm_update).btn_ask.PerformClick()
+                             End Sub)
+                   main.menu_account.PerformClick()
+                   enabled.Add(main.Enabled)
+                   main.Close()
+               End Sub)
+        Assert.Equal({True, True}, enabled)
+        Assert.True(same)
+        Assert.DoesNotContain("<", File.ReadAllText(Path.Combine(Program.DataFolder, "Customer_information.xml")))
+    End Sub
+
+    <Fact>
+    Public Sub AboutOkGivesTheMainWindowBack()
+        Dim enabled As New List(Of Boolean), notice As String = ""
+        Ui.Run(Sub()
+                   Dim main = Program.OpenMain("silver")
+                   For i = 1 To 2
+                       Ui.Answer(Sub(f) CType(f, LanroRo.frm_About).btnActivate.PerformClick())
+                       main.menu_about.PerformClick()
+                       enabled.Add(main.Enabled)
+                   Next
+                   Ui.Answer(Sub(f)
+                                 notice = f.GetType().Name
+                                 CType(f, LanroRo.frm_update).btn_ask.PerformClick()
+                             End Sub)
+                   main.menu_account.PerformClick()
+                   main.Close()
+               End Sub)
+        Assert.Equal({True, True}, enabled)
+        Assert.Equal("frm_update", notice)
+        Assert.DoesNotContain("<", File.ReadAllText(Path.Combine(Program.DataFolder, "Customer_information.xml")))
+    End Sub
+
+    <Fact>
+    Public Sub DataFolderCancelGivesTheMainWindowBack()
+        Dim enabled As New List(Of Boolean), same As Boolean
+        Ui.Run(Sub()
+                   Dim main = Program.OpenMain("gold")
+                   main.menu_settings.PerformClick()
+                   Ui.Answer(Sub(f) CType(f, LanroRo.frm_connectionSettings).btnCancel.PerformClick())
+                   main.Uc_settings1.Button4.PerformClick()
+                   enabled.Add(main.Enabled)
+                   Ui.Answer(Sub(f)
+                                 same = f Is MyProject.Forms.frm_connectionSettings
+                                 CType(f, LanroRo.frm_connectionSettings).btnCancel.PerformClick()
+                             End Sub)
+                   main.Uc_settings1.Button4.PerformClick()
+                   enabled.Add(main.Enabled)
+                   main.Close()
+               End Sub)
+        Assert.Equal({True, True}, enabled)
+        Assert.True(same)
+        Assert.DoesNotContain("<", File.ReadAllText(Path.Combine(Program.DataFolder, "Customer_information.xml")))
+    End Sub
 End Class
