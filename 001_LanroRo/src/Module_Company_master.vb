@@ -379,8 +379,8 @@ Module Module_Company_master
                 End If
 
             ElseIf str.Equals("gold") Then
-                frm_Company_Master.TabControl1.TabPages.Remove(frm_Company_Master.TabPage1)
                 frm_Company_Master.TabControl1.SelectedTab = frm_Company_Master.TabPage2
+                frm_Company_Master.TabControl1.TabPages.Remove(frm_Company_Master.TabPage1)
                 frm_Company_Master.Uc_Company_Master1.Show()
             End If
         Catch ex As Exception

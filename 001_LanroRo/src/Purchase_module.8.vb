@@ -122,9 +122,9 @@ Partial Module Purchase_module
         For i = 0 To frmMain.Uc_purchase1.dgvbill.Rows.Count - 1
             ' Only one repair is made per row per pass. A row whose qty or price was reset is not
             ' recalculated until the next call.
-            If Not IsNumeric(frmMain.Uc_purchase1.dgvbill.Item("qty", i).Value) Then
-                frmMain.Uc_purchase1.dgvbill.Item("qty", i).Value = "1"
-            ElseIf Not IsNumeric(frmMain.Uc_purchase1.dgvbill.Item("price", i).Value) Then
+            If Not IsNumeric(frmMain.Uc_purchase1.dgvbill.Item("QTY", i).Value) Then
+                frmMain.Uc_purchase1.dgvbill.Item("QTY", i).Value = "1"
+            ElseIf Not IsNumeric(frmMain.Uc_purchase1.dgvbill.Item("PRICE", i).Value) Then
                 frmMain.Uc_purchase1.dgvbill.Item(5, i).Value = "0"
             Else
                 tempsub = 0

@@ -142,9 +142,9 @@ Partial Module Sales_module
         For i As Integer = 0 To total_rows
             ' A non-numeric qty writes "1" into column 3, and a non-numeric price writes "0" into
             ' column 4. The line is not recalculated in this pass.
-            If Not IsNumeric(frmMain.UcSales1.dgvbill.Item("qty", i).Value) Then
+            If Not IsNumeric(frmMain.UcSales1.dgvbill.Item("QTY", i).Value) Then
                 frmMain.UcSales1.dgvbill.Item(3, i).Value = "1"
-            ElseIf Not IsNumeric(frmMain.UcSales1.dgvbill.Item("price", i).Value) Then
+            ElseIf Not IsNumeric(frmMain.UcSales1.dgvbill.Item("PRICE", i).Value) Then
                 frmMain.UcSales1.dgvbill.Item(4, i).Value = "0"
             Else
                 Dim qty, qty_in_subunit, subunit As Double

@@ -65,6 +65,9 @@ Module Stock_add_Module
     Public Sub regexGridname()
         For Each idx As DataGridViewRow In frmMain.Uc_stockAdd1.dgv_StockAdd.SelectedRows
             Dim row As String = frmMain.Uc_stockAdd1.dgv_StockAdd.Rows(idx.Index).Cells("item_name").Value
+            ' Mono raises CellValueChanged while Rows.Add is still filling a new row, before its
+            ' name is set; .NET fills the row first and raises nothing.
+            If row Is Nothing Then Continue For
             ' The class covers colon, dollar, hash, percent, at, exclamation, caret, tilde,
             ' backtick, question mark, double quote (written "" inside the VB literal), angle
             ' brackets and pipe.

@@ -612,7 +612,6 @@ Partial Class frmMain
         Me.Uc_expenses1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Uc_expenses1.Location = New System.Drawing.Point(0, 71)
         Me.Uc_expenses1.Name = "Uc_expenses1"
-        Me.Uc_expenses1.Size = New System.Drawing.Size(1312, 612)
         Me.Uc_expenses1.TabIndex = 168
         '
         'Uc_item_exp1
@@ -636,7 +635,6 @@ Partial Class frmMain
         Me.Uc_stockAdd1.ForeColor = System.Drawing.Color.Black
         Me.Uc_stockAdd1.Location = New System.Drawing.Point(0, 72)
         Me.Uc_stockAdd1.Name = "Uc_stockAdd1"
-        Me.Uc_stockAdd1.Size = New System.Drawing.Size(1310, 612)
         Me.Uc_stockAdd1.TabIndex = 160
         '
         'Uc_credit_return1

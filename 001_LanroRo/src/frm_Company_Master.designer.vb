@@ -591,7 +591,6 @@ Partial Class frm_Company_Master
         Me.Uc_Company_Master1.BackgroundImage = CType(resources.GetObject("Uc_Company_Master1.BackgroundImage"), System.Drawing.Image)
         Me.Uc_Company_Master1.Location = New System.Drawing.Point(0, -3)
         Me.Uc_Company_Master1.Name = "Uc_Company_Master1"
-        Me.Uc_Company_Master1.Size = New System.Drawing.Size(1162, 621)
         Me.Uc_Company_Master1.TabIndex = 0
         '
         'ErrorProvider1

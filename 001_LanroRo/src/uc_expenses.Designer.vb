@@ -329,7 +329,7 @@ Partial Class uc_expenses
         'dtp_date
         '
         Me.dtp_date.Font = New System.Drawing.Font("Calisto MT", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.dtp_date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtp_date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.dtp_date.Location = New System.Drawing.Point(152, 172)
         Me.dtp_date.Name = "dtp_date"
         Me.dtp_date.Size = New System.Drawing.Size(179, 23)

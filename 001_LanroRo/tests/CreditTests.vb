@@ -189,11 +189,12 @@ Public Class CreditTests
 
     <Fact>
     Public Sub ExpenseIsAddedModifiedDeletedAndStaysAfterRestart()
-        Dim added As String = "", modified As String = "", left As Integer = -1
+        Dim added As String = "", modified As String = "", left As Integer = -1, dated As String = "", boxes As Boolean() = Nothing
         Ui.Run(Sub()
                    Dim main = Program.OpenMain("gold")
                    main.menu_addexp.PerformClick()
                    With main.Uc_expenses1
+                       boxes = New Control() {.txtparticular, .txtamount, .txtgst, .txtvat}.Select(AddressOf Ui.Shown).ToArray()
                        .txt_invoice.Focus()
                        .txt_invoice.Text = "E1"
                        .txtparticular.Focus()
@@ -208,6 +209,8 @@ Public Class CreditTests
                        Ui.Press("OK")
                        .btnsave.PerformClick()
                        added = String.Join("|", main.dtexp(0).invoice_no, main.dtexp(0).particulars, main.dtexp(0).tot_amt, main.dtexp(0).paid, main.dtexp(0).credit, main.dtexp(0).paymode, .dgvExpenses.Rows.Count)
+                       dated = main.dtexp(0).inv_date & "|" & CStr(.dgvExpenses.Rows(0).Cells("inv_date").Value) & "|" &
+                               File.ReadAllLines(Path.Combine(Program.DataFolder, "BeltaRen EasySell GST Return CSV", "gstr2", "B2B.csv")).Last()
                        .dgvExpenses.Rows(0).Selected = True
                        .dgvExpenses.Rows(0).Cells("amount").Value = "1000.00"
                        Ui.Press("OK")
@@ -232,7 +235,10 @@ Public Class CreditTests
                    Program.LogIn("owner", "pw1", "ADMIN")
                    left = MyProject.Forms.frmMain.dtexp.Count
                End Sub)
+        Assert.Equal({True, True, True, True}, boxes)
         Assert.Equal("E1|Electricity|1200.00|1000.00|200|Credit|1", added)
+        Dim today = Date.Today.ToString("dd-MMM-yy", Globalization.CultureInfo.InvariantCulture)
+        Assert.StartsWith(today & "|" & today & "|Not registered , E1 ,  " & today & " ,  ", dated)
         Assert.Equal("1000.00|200", modified)
         Assert.Equal(0, left)
         Assert.Contains("Expenses added successfully.", Ui.Messages)

@@ -314,15 +314,16 @@ Public Class LoginTests
 
     <Fact>
     Public Sub GoldKeepsOneCompanyAndThenOpensTheMainWindow()
-        Dim mainFirst As Boolean
+        Dim mainFirst As Boolean, page As Boolean() = Nothing
         Ui.Run(Sub()
                    FreshStart("gold")
                    Program.SignUp("owner", "pw1", "ADMIN")
                    Program.LogIn("owner", "pw1", "ADMIN")
                    Dim master = MyProject.Forms.frm_Company_Master
                    Assert.True(master.Visible)
-                   ' Mono leaves the only page hidden once the list page is taken out; Windows shows it.
-                   master.TabPage2.Show()
+                   With master.Uc_Company_Master1
+                       page = New Control() {.txtbCom_name, .btn_save, .btnnext}.Select(AddressOf Ui.Shown).ToArray()
+                   End With
                    Ui.Press("OK")
                    AddCompany("Sai Traders", "Kerala")
                    Ui.Press("OK")
@@ -335,6 +336,7 @@ Public Class LoginTests
                    Program.LogIn("owner", "pw1", "ADMIN")
                    mainFirst = MyProject.Forms.frmMain.Visible AndAlso Not MyProject.Forms.frm_Company_Master.Visible
                End Sub)
+        Assert.Equal({True, True, True}, page)
         Assert.True(mainFirst)
     End Sub
 End Class

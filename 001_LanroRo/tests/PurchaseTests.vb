@@ -290,6 +290,37 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub ChangedLineOfASavedPurchaseIsWorkedOutAgain()
+        Dim seen$ = ""
+        Dim main As LanroRo.frmMain = Nothing
+        Ui.Run(Sub()
+                   main = PurOpen()
+                   main.menu_purchase.PerformClick()
+                   Dim p = main.Uc_purchase1
+                   p.txtsupname.Text = "Fresh Farms  (Market Road)"
+                   PurLine(p, "Rice 5kg", "10", "240", "260")
+                   p.cmbpay.SelectedItem = "Cash"
+                   Ui.Press("No")
+                   p.btnsave.PerformClick()
+                   Ui.Press("Yes")
+                   p.btnmodify.PerformClick()
+                   p.cmb_billno.SelectedItem = "SL1"
+                   ' The user types 20 over the line's quantity 10 and leaves the cell.
+                   p.dgvbill.Rows(0).Cells("QTY").Value = "20"
+                   PurRaise(p.dgvbill, "OnCellEndEdit", New DataGridViewCellEventArgs(p.dgvbill.Columns("QTY").Index, 0))
+                   seen = String.Join("|", p.dgvbill.Rows(0).Cells("AMOUNT").Value, p.dgvbill.Rows(0).Cells("GST_VALUE").Value, p.txtgrndtot.Text)
+                   Ui.Press("OK")
+                   p.btnmod.PerformClick()
+               End Sub)
+        ' 20 × 240 = 4800 and 5 % GST 240: 5040, paid in cash; the stock takes the 10 more.
+        Assert.Equal("4800|240|5040", seen)
+        Dim line = main.dtpurdet.Select("invoice_no = 'SL1'").Single()
+        Dim bill = main.dtpurinfo.Select("invoice_no = 'SL1'").Single()
+        Assert.Equal({"20", "4800", "5040", "5040", "20"}, {line("qty_unit"), line("item_tot_amt"), bill("grnd_tot"), bill("paid"), main.dtstock.Rows(0)("qty_unit")})
+        Assert.Equal("Updated Sucessfully.", Ui.Messages.Last())
+    End Sub
+
+    <Fact>
     Public Sub RulesOtherStateGroupPricesSubunitsAndRefusals()
         Dim seen As New List(Of String)
         Dim main As LanroRo.frmMain = Nothing

@@ -239,6 +239,35 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub ChangedLineOfASavedBillIsWorkedOutAgain()
+        Dim seen$ = ""
+        Dim main As LanroRo.frmMain = Nothing
+        Ui.Run(Sub()
+                   main = SalesOpen()
+                   Dim s = main.UcSales1
+                   SalesCustomerPick(main, "Anil Kumar  (MG Road)")
+                   SalesLine(main, "Soap  (ITEM2)", "5")
+                   s.cmbpay.SelectedItem = "Cash"
+                   Ui.Press("No")
+                   s.btnsave.PerformClick()
+                   Ui.Press("Yes")
+                   s.btnmodify.PerformClick()
+                   s.cmb_billno.SelectedItem = main.dtsaleinfo.Rows(0)("invoice_no")
+                   ' The user types 6 over the line's quantity 5 and leaves the cell.
+                   s.dgvbill.CurrentCell = s.dgvbill.Rows(0).Cells("viewqty")
+                   s.dgvbill.Rows(0).Cells("viewqty").Value = "6"
+                   GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.dgvbill, {New DataGridViewCellEventArgs(s.dgvbill.CurrentCell.ColumnIndex, 0)})
+                   seen = String.Join("|", s.dgvbill.Rows(0).Cells("AMOUNT").Value, s.dgvbill.Rows(0).Cells("GST_VALUE").Value, s.txtgrndtot.Text)
+                   Ui.Press("No")
+                   s.btnmod.PerformClick()
+               End Sub)
+        ' 6 × 30 = 180 and 18 % GST 32.4: 212.4, rounded off to 212; the stock gives up one more.
+        Assert.Equal("180|32.4|212", seen)
+        Dim line = main.dtsaledet.Rows(0)
+        Assert.Equal({"6", "212", "94"}, {line("qty"), main.dtsaleinfo.Rows(0)("grnd_tot"), main.dtstock.Select("item_code = 'ITEM2'").Single()("qty_unit")})
+    End Sub
+
+    <Fact>
     Public Sub HistoryFindsPrintsReturnsAndDeletesSoldLines()
         Dim found As New List(Of String), pos As Func(Of String) = Nothing
         Dim soapDetail$ = "", soapStock$ = "", returned$ = "", bills As Integer = -1, analysis$ = ""

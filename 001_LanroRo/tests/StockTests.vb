@@ -10,12 +10,6 @@ Public Class StockTests
     ''' </summary>
     Private Shared Function StockOpen() As LanroRo.frmMain
         Dim main = Program.OpenMain()
-        ' Mono's Rows.Add puts the row in the grid before filling its cells, so CellValueChanged fires
-        ' on a row whose name cell is still empty and the handler (there for a user's edits) throws;
-        ' .NET fills the row first and raises nothing.
-        Dim key = GetType(DataGridView).GetField("CellValueChangedEvent", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Dim events = CType(GetType(ComponentModel.Component).GetProperty("Events", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(main.Uc_stockAdd1.dgv_StockAdd), ComponentModel.EventHandlerList)
-        events.RemoveHandler(key, events(key))
         main.dtunit.Rows.Add(Nothing, "BOX", "PCS", "10", "Sai Traders")
         main.dtunit.Rows.Add(Nothing, "PCS", "", "0", "Sai Traders")
         main.dtitemdetail.Rows.Add(Nothing, "Grocery", "5", "Sai Traders")
@@ -100,13 +94,15 @@ Public Class StockTests
     <Fact>
     Public Sub AddStockWithCustomerGroupPrices()
         Dim rice As DataRow = Nothing, soap As DataRow = Nothing
-        Dim profit As String = "", subunit As String = "", gridRows As Integer, nextCode As String = "", panelAfterAssign As Boolean
+        Dim profit As String = "", subunit As String = "", grid As String = "", nextCode As String = "", panelAfterAssign As Boolean
+        Dim boxes As Boolean() = Nothing
         Dim before As Integer
         Ui.Run(Sub()
                    Dim main = StockOpen()
                    before = Ui.Messages.Count
                    main.menu_stocks.PerformClick()
                    With main.Uc_stockAdd1
+                       boxes = New Control() {.cmbgst, .txtb_qty, .txthsn, .dtpitem_exp, .txtb_suppliername}.Select(AddressOf Ui.Shown).ToArray()
                        StockType(main, "Rice 5kg", "20", "BOX", "250", "300", "5", "Grocery")
                        profit = .txt_profit.Text
                        subunit = .txtsubunit.Text
@@ -123,7 +119,7 @@ Public Class StockTests
                        StockType(main, "Soap", "100", "PCS", "20", "25", "12", "Toiletries")
                        Ui.Press("OK")
                        .btn_save.PerformClick()
-                       gridRows = .dgv_StockAdd.Rows.Count
+                       grid = String.Join("|", .dgv_StockAdd.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("item_name").Value & " " & r.Cells("qty").Value))
                        nextCode = .txtb_itemid.Text
                    End With
                    rice = StockRow(main, "Rice 5kg", "no")
@@ -137,7 +133,8 @@ Public Class StockTests
         ' Profit takes the manufacturing cost off too; group prices follow the sale price.
         Assert.Equal({"PCS", "100", "0", "2", "3", "3401", "12", "25", "25"},
                      {"unit", "qty_unit", "qty_subunit", "manuf_cost", "profit", "hsn_code", "gst", "prcgrpb", "prcgrpc"}.Select(Function(c) soap(c)))
-        Assert.Equal(2, gridRows)
+        Assert.Equal({True, True, True, True, True}, boxes)
+        Assert.Equal("Rice 5kg 20|Soap 100", grid)
         Assert.NotEqual(soap("item_code"), nextCode)
     End Sub
 

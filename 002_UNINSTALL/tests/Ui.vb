@@ -95,6 +95,26 @@ Public Module Ui
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>
+    ''' Whether a user sees the whole control: it shows, has a size, lies inside the client area of
+    ''' each container up to its form, and no control in front of it in a container covers it.
+    ''' </summary>
+    Public Function Shown(control As Control) As Boolean
+        Dim r = control.Parent.RectangleToScreen(control.Bounds)
+        If Not control.Visible OrElse r.Width = 0 OrElse r.Height = 0 Then Return False
+        Dim c = control
+        While c.Parent IsNot Nothing
+            Dim p = c.Parent
+            If Not p.RectangleToScreen(p.ClientRectangle).Contains(r) Then Return False
+            For Each front As Control In p.Controls
+                If front Is c Then Exit For
+                If front.Visible AndAlso p.RectangleToScreen(front.Bounds).IntersectsWith(r) Then Return False
+            Next
+            c = p
+        End While
+        Return True
+    End Function
+
     Private Sub Click(f As Form, text As String)
         Dim msg = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         If msg IsNot Nothing Then Messages.Add(CStr(msg.GetValue(f)))
