@@ -522,7 +522,6 @@ Partial Class Uc_salesHistory
         Me.Uc_salesReturn1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Uc_salesReturn1.Location = New System.Drawing.Point(8, 8)
         Me.Uc_salesReturn1.Name = "Uc_salesReturn1"
-        Me.Uc_salesReturn1.Size = New System.Drawing.Size(1310, 612)
         Me.Uc_salesReturn1.TabIndex = 3002
         '
         'Uc_salesHistory

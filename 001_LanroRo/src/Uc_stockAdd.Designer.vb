@@ -1126,7 +1126,6 @@ Partial Class uc_stockAdd
         Me.Uc_customerGroupAdd1.BackColor = System.Drawing.Color.FloralWhite
         Me.Uc_customerGroupAdd1.Location = New System.Drawing.Point(673, 65)
         Me.Uc_customerGroupAdd1.Name = "Uc_customerGroupAdd1"
-        Me.Uc_customerGroupAdd1.Size = New System.Drawing.Size(387, 231)
         Me.Uc_customerGroupAdd1.TabIndex = 6008
         '
         'txtsearch

@@ -85,7 +85,6 @@ Partial Class Uc_unitSettings
         Me.Uc_addUnit1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_addUnit1.Location = New System.Drawing.Point(7, 3)
         Me.Uc_addUnit1.Name = "Uc_addUnit1"
-        Me.Uc_addUnit1.Size = New System.Drawing.Size(425, 218)
         Me.Uc_addUnit1.TabIndex = 203
         '
         'ErrorProvider1

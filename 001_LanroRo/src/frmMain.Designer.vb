@@ -600,7 +600,6 @@ Partial Class frmMain
         Me.Uc_item_additional1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_item_additional1.Location = New System.Drawing.Point(433, 113)
         Me.Uc_item_additional1.Name = "Uc_item_additional1"
-        Me.Uc_item_additional1.Size = New System.Drawing.Size(443, 479)
         Me.Uc_item_additional1.TabIndex = 66
         '
         'Uc_expenses1
@@ -642,7 +641,6 @@ Partial Class frmMain
         Me.Uc_credit_return1.BackColor = System.Drawing.Color.White
         Me.Uc_credit_return1.Location = New System.Drawing.Point(275, 144)
         Me.Uc_credit_return1.Name = "Uc_credit_return1"
-        Me.Uc_credit_return1.Size = New System.Drawing.Size(759, 417)
         Me.Uc_credit_return1.TabIndex = 167
         '
         'Uc_Report_History1
@@ -650,7 +648,6 @@ Partial Class frmMain
         Me.Uc_Report_History1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_Report_History1.Location = New System.Drawing.Point(395, 276)
         Me.Uc_Report_History1.Name = "Uc_Report_History1"
-        Me.Uc_Report_History1.Size = New System.Drawing.Size(729, 193)
         Me.Uc_Report_History1.TabIndex = 166
         '
         'Uc_pur_daybook1
@@ -659,7 +656,6 @@ Partial Class frmMain
         Me.Uc_pur_daybook1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_pur_daybook1.Location = New System.Drawing.Point(387, 268)
         Me.Uc_pur_daybook1.Name = "Uc_pur_daybook1"
-        Me.Uc_pur_daybook1.Size = New System.Drawing.Size(644, 178)
         Me.Uc_pur_daybook1.TabIndex = 165
         '
         'Uc_overall_report1
@@ -667,7 +663,6 @@ Partial Class frmMain
         Me.Uc_overall_report1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_overall_report1.Location = New System.Drawing.Point(343, 251)
         Me.Uc_overall_report1.Name = "Uc_overall_report1"
-        Me.Uc_overall_report1.Size = New System.Drawing.Size(647, 185)
         Me.Uc_overall_report1.TabIndex = 164
         '
         'Uc_sales_rep_in_short1
@@ -675,7 +670,6 @@ Partial Class frmMain
         Me.Uc_sales_rep_in_short1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_sales_rep_in_short1.Location = New System.Drawing.Point(294, 243)
         Me.Uc_sales_rep_in_short1.Name = "Uc_sales_rep_in_short1"
-        Me.Uc_sales_rep_in_short1.Size = New System.Drawing.Size(724, 183)
         Me.Uc_sales_rep_in_short1.TabIndex = 163
         '
         'Uc_settings1
@@ -686,7 +680,6 @@ Partial Class frmMain
         Me.Uc_settings1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Uc_settings1.Location = New System.Drawing.Point(0, 70)
         Me.Uc_settings1.Name = "Uc_settings1"
-        Me.Uc_settings1.Size = New System.Drawing.Size(1308, 612)
         Me.Uc_settings1.TabIndex = 162
         '
         'UcSales1
@@ -713,7 +706,6 @@ Partial Class frmMain
         Me.Uc_purchase1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Uc_purchase1.Location = New System.Drawing.Point(2, 71)
         Me.Uc_purchase1.Name = "Uc_purchase1"
-        Me.Uc_purchase1.Size = New System.Drawing.Size(1304, 612)
         Me.Uc_purchase1.TabIndex = 54
         '
         'Uc_add_deadstock1
@@ -725,7 +717,6 @@ Partial Class frmMain
         Me.Uc_add_deadstock1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Uc_add_deadstock1.Location = New System.Drawing.Point(0, 72)
         Me.Uc_add_deadstock1.Name = "Uc_add_deadstock1"
-        Me.Uc_add_deadstock1.Size = New System.Drawing.Size(1310, 612)
         Me.Uc_add_deadstock1.TabIndex = 152
         '
         'Uc_search_show_Stocks1
@@ -749,7 +740,6 @@ Partial Class frmMain
         Me.Uc_customer_adding1.Location = New System.Drawing.Point(0, 69)
         Me.Uc_customer_adding1.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
         Me.Uc_customer_adding1.Name = "Uc_customer_adding1"
-        Me.Uc_customer_adding1.Size = New System.Drawing.Size(1310, 612)
         Me.Uc_customer_adding1.TabIndex = 153
         '
         'Uc_salesAnalysisvb1
@@ -772,7 +762,6 @@ Partial Class frmMain
         Me.Uc_PurchaseHistory1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Uc_PurchaseHistory1.Location = New System.Drawing.Point(0, 71)
         Me.Uc_PurchaseHistory1.Name = "Uc_PurchaseHistory1"
-        Me.Uc_PurchaseHistory1.Size = New System.Drawing.Size(1310, 612)
         Me.Uc_PurchaseHistory1.TabIndex = 155
         '
         'Uc_account1
@@ -805,7 +794,6 @@ Partial Class frmMain
         Me.Uc_salesHistory1.BackgroundImage = CType(resources.GetObject("Uc_salesHistory1.BackgroundImage"), System.Drawing.Image)
         Me.Uc_salesHistory1.Location = New System.Drawing.Point(1, 71)
         Me.Uc_salesHistory1.Name = "Uc_salesHistory1"
-        Me.Uc_salesHistory1.Size = New System.Drawing.Size(1308, 608)
         Me.Uc_salesHistory1.TabIndex = 58
         '
         'Uc_sales_rep_in_detail1
@@ -813,7 +801,6 @@ Partial Class frmMain
         Me.Uc_sales_rep_in_detail1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_sales_rep_in_detail1.Location = New System.Drawing.Point(438, 272)
         Me.Uc_sales_rep_in_detail1.Name = "Uc_sales_rep_in_detail1"
-        Me.Uc_sales_rep_in_detail1.Size = New System.Drawing.Size(671, 185)
         Me.Uc_sales_rep_in_detail1.TabIndex = 148
         '
         'Uc_gen_ledger1
@@ -822,7 +809,6 @@ Partial Class frmMain
         Me.Uc_gen_ledger1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_gen_ledger1.Location = New System.Drawing.Point(443, 277)
         Me.Uc_gen_ledger1.Name = "Uc_gen_ledger1"
-        Me.Uc_gen_ledger1.Size = New System.Drawing.Size(630, 165)
         Me.Uc_gen_ledger1.TabIndex = 147
         '
         'Uc_trial_balance1
@@ -830,7 +816,6 @@ Partial Class frmMain
         Me.Uc_trial_balance1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_trial_balance1.Location = New System.Drawing.Point(435, 269)
         Me.Uc_trial_balance1.Name = "Uc_trial_balance1"
-        Me.Uc_trial_balance1.Size = New System.Drawing.Size(630, 165)
         Me.Uc_trial_balance1.TabIndex = 146
         '
         'Uc_creditordebrep1
@@ -838,7 +823,6 @@ Partial Class frmMain
         Me.Uc_creditordebrep1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_creditordebrep1.Location = New System.Drawing.Point(427, 261)
         Me.Uc_creditordebrep1.Name = "Uc_creditordebrep1"
-        Me.Uc_creditordebrep1.Size = New System.Drawing.Size(606, 178)
         Me.Uc_creditordebrep1.TabIndex = 145
         '
         'Uc_supplier_adding1
@@ -858,7 +842,6 @@ Partial Class frmMain
         Me.Uc_supplier_ledger1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_supplier_ledger1.Location = New System.Drawing.Point(328, 248)
         Me.Uc_supplier_ledger1.Name = "Uc_supplier_ledger1"
-        Me.Uc_supplier_ledger1.Size = New System.Drawing.Size(739, 191)
         Me.Uc_supplier_ledger1.TabIndex = 143
         '
         'Uc_credit_note1
@@ -875,7 +858,6 @@ Partial Class frmMain
         Me.Uc_stock_rep_supplier1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_stock_rep_supplier1.Location = New System.Drawing.Point(312, 233)
         Me.Uc_stock_rep_supplier1.Name = "Uc_stock_rep_supplier1"
-        Me.Uc_stock_rep_supplier1.Size = New System.Drawing.Size(759, 208)
         Me.Uc_stock_rep_supplier1.TabIndex = 139
         '
         'Uc_daybook1
@@ -883,7 +865,6 @@ Partial Class frmMain
         Me.Uc_daybook1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_daybook1.Location = New System.Drawing.Point(371, 248)
         Me.Uc_daybook1.Name = "Uc_daybook1"
-        Me.Uc_daybook1.Size = New System.Drawing.Size(647, 191)
         Me.Uc_daybook1.TabIndex = 132
         '
         'Uc_datewise_sales_report1
@@ -901,7 +882,6 @@ Partial Class frmMain
         Me.Uc_datewise_profit_rpt1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_datewise_profit_rpt1.Location = New System.Drawing.Point(355, 237)
         Me.Uc_datewise_profit_rpt1.Name = "Uc_datewise_profit_rpt1"
-        Me.Uc_datewise_profit_rpt1.Size = New System.Drawing.Size(761, 210)
         Me.Uc_datewise_profit_rpt1.TabIndex = 130
         '
         'Uc_customer_ledger1
@@ -910,7 +890,6 @@ Partial Class frmMain
         Me.Uc_customer_ledger1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_customer_ledger1.Location = New System.Drawing.Point(347, 238)
         Me.Uc_customer_ledger1.Name = "Uc_customer_ledger1"
-        Me.Uc_customer_ledger1.Size = New System.Drawing.Size(761, 210)
         Me.Uc_customer_ledger1.TabIndex = 129
         '
         'Uc_marketwise_rep1
@@ -918,7 +897,6 @@ Partial Class frmMain
         Me.Uc_marketwise_rep1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_marketwise_rep1.Location = New System.Drawing.Point(301, 230)
         Me.Uc_marketwise_rep1.Name = "Uc_marketwise_rep1"
-        Me.Uc_marketwise_rep1.Size = New System.Drawing.Size(759, 208)
         Me.Uc_marketwise_rep1.TabIndex = 124
         '
         'Uc_party_payment1
@@ -926,7 +904,6 @@ Partial Class frmMain
         Me.Uc_party_payment1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_party_payment1.Location = New System.Drawing.Point(299, 227)
         Me.Uc_party_payment1.Name = "Uc_party_payment1"
-        Me.Uc_party_payment1.Size = New System.Drawing.Size(761, 210)
         Me.Uc_party_payment1.TabIndex = 123
         '
         'Uc_Rpt_Select1
@@ -935,7 +912,6 @@ Partial Class frmMain
         Me.Uc_Rpt_Select1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_Rpt_Select1.Location = New System.Drawing.Point(158, 89)
         Me.Uc_Rpt_Select1.Name = "Uc_Rpt_Select1"
-        Me.Uc_Rpt_Select1.Size = New System.Drawing.Size(992, 526)
         Me.Uc_Rpt_Select1.TabIndex = 122
         '
         'Uc_purchase_order1
@@ -948,7 +924,6 @@ Partial Class frmMain
         Me.Uc_purchase_order1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Uc_purchase_order1.Location = New System.Drawing.Point(2, 84)
         Me.Uc_purchase_order1.Name = "Uc_purchase_order1"
-        Me.Uc_purchase_order1.Size = New System.Drawing.Size(1310, 578)
         Me.Uc_purchase_order1.TabIndex = 60
         '
         'Uc_gstr2_smry1
@@ -972,7 +947,6 @@ Partial Class frmMain
         Me.Uc_gst_return_summary1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Uc_gst_return_summary1.Location = New System.Drawing.Point(0, 73)
         Me.Uc_gst_return_summary1.Name = "Uc_gst_return_summary1"
-        Me.Uc_gst_return_summary1.Size = New System.Drawing.Size(1310, 578)
         Me.Uc_gst_return_summary1.TabIndex = 51
         '
         'Uc_viewfeedback1
@@ -993,7 +967,6 @@ Partial Class frmMain
         Me.Uc_item_adding1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Uc_item_adding1.Location = New System.Drawing.Point(0, 69)
         Me.Uc_item_adding1.Name = "Uc_item_adding1"
-        Me.Uc_item_adding1.Size = New System.Drawing.Size(1305, 576)
         Me.Uc_item_adding1.TabIndex = 13
         '
         'Uc_dashboard1
@@ -1004,7 +977,6 @@ Partial Class frmMain
         Me.Uc_dashboard1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Uc_dashboard1.Location = New System.Drawing.Point(0, 70)
         Me.Uc_dashboard1.Name = "Uc_dashboard1"
-        Me.Uc_dashboard1.Size = New System.Drawing.Size(1310, 612)
         Me.Uc_dashboard1.TabIndex = 154
         '
         'Uc_gst_return1

@@ -393,7 +393,6 @@ Partial Class uc_PurchaseHistory
         Me.Uc_PurchaseReturn1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Uc_PurchaseReturn1.Location = New System.Drawing.Point(8, 8)
         Me.Uc_PurchaseReturn1.Name = "Uc_PurchaseReturn1"
-        Me.Uc_PurchaseReturn1.Size = New System.Drawing.Size(1310, 612)
         Me.Uc_PurchaseReturn1.TabIndex = 3002
         '
         'uc_PurchaseHistory

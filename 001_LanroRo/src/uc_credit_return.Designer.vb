@@ -296,7 +296,6 @@ Partial Class uc_credit_return
         Me.Uc_Payment1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_Payment1.Location = New System.Drawing.Point(0, 0)
         Me.Uc_Payment1.Name = "Uc_Payment1"
-        Me.Uc_Payment1.Size = New System.Drawing.Size(759, 417)
         Me.Uc_Payment1.TabIndex = 78
         Me.Uc_Payment1.Visible = False
         '

@@ -542,7 +542,6 @@ Partial Class uc_gst_return_summary
         Me.Uc_gst_return_briefsmry1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Uc_gst_return_briefsmry1.Location = New System.Drawing.Point(0, 0)
         Me.Uc_gst_return_briefsmry1.Name = "Uc_gst_return_briefsmry1"
-        Me.Uc_gst_return_briefsmry1.Size = New System.Drawing.Size(1310, 578)
         Me.Uc_gst_return_briefsmry1.TabIndex = 216
         '
         'uc_gst_return_summary

@@ -440,7 +440,6 @@ Partial Class uc_item_additional
         Me.Uc_unitSettings1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Uc_unitSettings1.Location = New System.Drawing.Point(-1, 259)
         Me.Uc_unitSettings1.Name = "Uc_unitSettings1"
-        Me.Uc_unitSettings1.Size = New System.Drawing.Size(445, 221)
         Me.Uc_unitSettings1.TabIndex = 189
         '
         'uc_item_additional
