@@ -16,6 +16,10 @@ Public Class frmLogin
         ' FormClosing fires again.
         If easysell_class.flag = False Then
             easysell_class.flag = True
+            ' Application.Exit closes this form before the main window, which writes its tables
+            ' back first.
+            Dim main = Application.OpenForms.OfType(Of frmMain).FirstOrDefault()
+            If e.CloseReason = CloseReason.ApplicationExitCall And main IsNot Nothing Then main.frmMain_FormClosing(sender, e)
             If dtlogin.Count <> 0 Then
                 dtlogin.WriteXml(My.Settings.db_path & "/Signup.xml")
             End If

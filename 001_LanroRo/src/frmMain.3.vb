@@ -70,6 +70,9 @@ Partial Public Class frmMain
         dtitemdetail.ReadXml(My.Settings.db_path & "/Set_item_detail.xml")
         dtunit.ReadXml(My.Settings.db_path & "/Unit_info.xml")
         dtexp.ReadXml(My.Settings.db_path & "/Expenses.xml")
+        ' The company table too, unless frm_Company_Master has read it (a gold start with its
+        ' company comes straight here).
+        If frm_Company_Master.dtcom_info.Count = 0 Then frm_Company_Master.dtcom_info.ReadXml(My.Settings.db_path & "/Company_Info.xml")
         ' Builds the name of the Indian financial year, which runs from April to March. Months are
         ' compared as two-digit strings, and the zero padding keeps string order the same as month
         ' order, so "10" >= "04" holds. From April onwards the name is this year plus next year's
@@ -774,8 +777,12 @@ Partial Public Class frmMain
                             frm_buy_prod.ShowDialog()
                             btn_reg.Show()
                         End If
-                        ' Exit Sub skips the settings update and BackgroundWorker1, so an expired
-                        ' trial never starts the worker from this method.
+                        ' However the notice closes, the application ends, from here in its own
+                        ' message loop: under Mono, Application.Exit inside the notice's dialog loop
+                        ' ends only that loop. Exit Sub skips the settings update and
+                        ' BackgroundWorker1, so an expired trial never starts the worker from this
+                        ' method.
+                        Application.Exit()
                         Exit Sub
                     End If
                 End If

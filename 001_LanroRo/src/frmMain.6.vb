@@ -14,9 +14,12 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Every table is written back to its XML file, then frmLogin, the main form, closes and ends
-    ''' the program; its own closing backs the files up and encrypts them again.
+    ''' the program; its own closing backs the files up and encrypts them again. Application.Exit
+    ''' closes frmLogin first, and its closing calls this before it encrypts: once the files are
+    ''' encrypted, nothing is written.
     ''' </summary>
-    Private Sub frmMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Friend Sub frmMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If easysell_class.encryp Then Exit Sub
         puras.WriteXml(My.Settings.db_path + "/Csv_purchase.xml")
         dtstock.WriteXml(My.Settings.db_path + "/Stock_details.xml")
         dtsupled.WriteXml(My.Settings.db_path + "/Supplier_Ledger.xml")
@@ -66,7 +69,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btn_reg_Click(sender As Object, e As EventArgs) Handles btn_reg.Click
-        frm_buy_prod.ShowDialog()
+        frmRegisterProduct.ShowDialog()
     End Sub
 
     Private Sub menu_ord_Click(sender As Object, e As EventArgs) Handles menu_ord.Click

@@ -22,13 +22,11 @@ Public Class frm_buy_prod
 
     End Sub
 
+    ''' <summary>
+    ''' Cancel closes the notice, as its title-bar close does; frmMain_Load, which showed it, then
+    ''' ends the application.
+    ''' </summary>
     Private Sub Btn_Cancel_Click(sender As Object, e As EventArgs) Handles Btn_Cancel.Click
-        Application.Exit()
-    End Sub
-
-    Private Sub frm_buy_prod_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Closing the notice by any means, including the title-bar close, ends the application
-        ' just as Cancel does; the closing that Application.Exit itself causes does not call it again.
-        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
+        Me.Close()
     End Sub
 End Class

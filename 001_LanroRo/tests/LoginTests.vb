@@ -339,4 +339,28 @@ Public Class LoginTests
         Assert.Equal({True, True, True}, page)
         Assert.True(mainFirst)
     End Sub
+
+    <Fact>
+    Public Sub GoldKeepsItsCompanyOverLaterStarts()
+        Dim companies As String = "", billNo As String = ""
+        Ui.Run(Sub()
+                   FreshStart("gold")
+                   Program.SignUp("owner", "pw1", "ADMIN")
+                   Program.LogIn("owner", "pw1", "ADMIN")
+                   MyProject.Forms.frm_Company_Master.TabPage2.Show()
+                   Ui.Press("OK")
+                   AddCompany("Sai Traders", "Kerala")
+                   MyProject.Forms.frm_Company_Master.Uc_Company_Master1.btnnext.PerformClick()
+                   ' The second and the third start go straight to the main window.
+                   For n = 2 To 3
+                       MyProject.Forms.frmMain.Close()
+                       Program.Restart()
+                       Program.LogIn("owner", "pw1", "ADMIN")
+                   Next
+                   companies = String.Join("|", MyProject.Forms.frm_Company_Master.dtcom_info.Select(Function(c) c.cmpny_name & " " & c.fin_yr_from))
+                   billNo = MyProject.Forms.frmMain.UcSales1.txtbillno.Text
+               End Sub)
+        Assert.Equal("Sai Traders " & Date.Today.Year, companies)
+        Assert.Equal("ST" & Date.Today.ToString("yy") & "1", billNo)
+    End Sub
 End Class

@@ -42,23 +42,60 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub AnExpiredTrialStopsAtTheBuyNotice()
+    Public Sub AnExpiredTrialStopsAtTheBuyNoticeWhoseCancelEndsTheProgram()
         Program.Install("silver", Date.Today.AddDays(-1).ToString("dd-MMM-yy", Globalization.CultureInfo.InvariantCulture))
-        Dim notice As String = "", mainShown As Boolean = True
+        Dim notice As String = "", mainShown As Boolean = True, ended As Boolean
         Ui.Run(Sub()
                    Program.Start()
                    Program.SignUp("owner", "pw1", "ADMIN")
                    Ui.Press("OK")
                    Ui.Answer(Sub(f)
                                  notice = f.GetType().Name
-                                 f.Close()
+                                 mainShown = MyProject.Forms.frmMain.Visible
+                                 CType(f, LanroRo.frm_buy_prod).Btn_Cancel.PerformClick()
                              End Sub)
-                   Program.LogIn("owner", "pw1", "ADMIN")
-                   mainShown = MyProject.Forms.frmMain.Visible
+                   ' The log-in runs in the program's message loop, which must end with the program;
+                   ' else the guard ends it (under Mono, once the loop's main form is gone, only a
+                   ' context without one can).
+                   Dim context As New ApplicationContext(MyProject.Forms.frmLogin)
+                   Dim guard As New Timer With {.Interval = 20000, .Enabled = True}
+                   AddHandler guard.Tick, Sub()
+                                              guard.Stop()
+                                              context.MainForm = Nothing
+                                              context.ExitThread()
+                                          End Sub
+                   context.MainForm.BeginInvoke(Sub() Program.LogIn("owner", "pw1", "ADMIN"))
+                   Windows.Forms.Application.Run(context)
+                   ended = guard.Enabled
+                   guard.Dispose()
                End Sub)
         Assert.StartsWith("Your trial period has been expired.", Ui.Messages.Last())
         Assert.Equal("frm_buy_prod", notice)
         Assert.False(mainShown)
+        Assert.True(ended)
+        Dim users As New LanroRo.dt_easysell.registerDataTable
+        users.ReadXml(New StringReader(LanroRo.encrypt_decrypt_file.decrypt_form_load(Path.Combine(Program.DataFolder, "Signup.xml"), "ENCRYPTION_KEY_PLACEHOLDER")))
+        Assert.Equal("owner", users(0).user_name)
+    End Sub
+
+    <Fact>
+    Public Sub RegisterLinkCancelKeepsTheProgramOpenAndClosingSavesEncrypted()
+        Dim dialog As String = "", stillOpen As Boolean
+        Ui.Run(Sub()
+                   Dim main = Program.OpenMain("silver")
+                   Ui.Answer(Sub(f)
+                                 dialog = f.GetType().Name
+                                 CType(f.Controls.Find("Btn_Cancel", True).Single(), Button).PerformClick()
+                             End Sub)
+                   Ui.ClickOn(main.btn_reg)
+                   stillOpen = main.Visible
+                   main.Close()
+               End Sub)
+        Assert.Equal("frmRegisterProduct", dialog)
+        Assert.True(stillOpen)
+        Dim users As New LanroRo.dt_easysell.registerDataTable
+        users.ReadXml(New StringReader(LanroRo.encrypt_decrypt_file.decrypt_form_load(Path.Combine(Program.DataFolder, "Signup.xml"), "ENCRYPTION_KEY_PLACEHOLDER")))
+        Assert.Equal("owner", users(0).user_name)
     End Sub
 
     ''' <summary>
