@@ -347,7 +347,6 @@ Public Class LoginTests
                    FreshStart("gold")
                    Program.SignUp("owner", "pw1", "ADMIN")
                    Program.LogIn("owner", "pw1", "ADMIN")
-                   MyProject.Forms.frm_Company_Master.TabPage2.Show()
                    Ui.Press("OK")
                    AddCompany("Sai Traders", "Kerala")
                    MyProject.Forms.frm_Company_Master.Uc_Company_Master1.btnnext.PerformClick()

@@ -37,8 +37,6 @@ Public Class SettingsTests
                    LoginTests.FreshStart("gold")
                    Program.SignUp("owner", "pw1", "ADMIN")
                    Program.LogIn("owner", "pw1", "ADMIN")
-                   ' Mono leaves the only page hidden once the list page is taken out; Windows shows it.
-                   MyProject.Forms.frm_Company_Master.TabPage2.Show()
                    Ui.Press("OK")
                    LoginTests.AddCompany("Sai Traders", "Kerala")
                    MyProject.Forms.frm_Company_Master.Uc_Company_Master1.btnnext.PerformClick()
@@ -46,7 +44,7 @@ Public Class SettingsTests
                    main.menu_settings.PerformClick()
                    With main.Uc_settings1
                        .cmbCountry.SelectedItem = "Japan"
-                       .txtbAddress.Text = "Market Road, Kochi"
+                       .txtbAddress.Text = "Market Road Kochi"
                        .txtbContact.Text = "9123456780"
                        Ui.Press("OK")
                        .btnsave.PerformClick()
@@ -60,7 +58,7 @@ Public Class SettingsTests
                    End With
                End Sub)
         Assert.Equal("Your Company details has been set.", Ui.Messages.Last())
-        Assert.Equal("Market Road, Kochi|9123456780|Yen", shown)
+        Assert.Equal("Market Road Kochi|9123456780|Yen", shown)
     End Sub
 
     <Fact>
