@@ -55,6 +55,18 @@ Public Class PurchaseTests
         PurRaise(p.txtpaid, "OnLeave")
     End Sub
 
+    ''' <summary>Saves a cash bill SL1 of Rice 5kg from Fresh Farms and opens it again to modify.</summary>
+    Private Shared Sub PurSaveAndReopen(p As LanroRo.uc_purchase, qty$)
+        p.txtsupname.Text = "Fresh Farms  (Market Road)"
+        PurLine(p, "Rice 5kg", qty, "240", "260")
+        p.cmbpay.SelectedItem = "Cash"
+        Ui.Press("No")
+        p.btnsave.PerformClick()
+        Ui.Press("Yes")
+        p.btnmodify.PerformClick()
+        p.cmb_billno.SelectedItem = "SL1"
+    End Sub
+
     Private Shared Function PurRestart() As LanroRo.frmMain
         MyProject.Forms.frmMain.Close()
         Program.Restart()
@@ -243,14 +255,7 @@ Public Class PurchaseTests
                    main = PurOpen()
                    main.menu_purchase.PerformClick()
                    Dim p = main.Uc_purchase1
-                   p.txtsupname.Text = "Fresh Farms  (Market Road)"
-                   PurLine(p, "Rice 5kg", "12", "240", "260")
-                   p.cmbpay.SelectedItem = "Cash"
-                   Ui.Press("No")
-                   p.btnsave.PerformClick()
-                   Ui.Press("Yes")
-                   p.btnmodify.PerformClick()
-                   p.cmb_billno.SelectedItem = "SL1"
+                   PurSaveAndReopen(p, "12")
                    seen.Add(p.txtsupname.Text & "|" & p.dgvbill.RowCount & "|" & p.txtgrndtot.Text)
                    PurCredit(p, "1000")
                    Ui.Press("OK")
@@ -297,14 +302,7 @@ Public Class PurchaseTests
                    main = PurOpen()
                    main.menu_purchase.PerformClick()
                    Dim p = main.Uc_purchase1
-                   p.txtsupname.Text = "Fresh Farms  (Market Road)"
-                   PurLine(p, "Rice 5kg", "10", "240", "260")
-                   p.cmbpay.SelectedItem = "Cash"
-                   Ui.Press("No")
-                   p.btnsave.PerformClick()
-                   Ui.Press("Yes")
-                   p.btnmodify.PerformClick()
-                   p.cmb_billno.SelectedItem = "SL1"
+                   PurSaveAndReopen(p, "10")
                    ' The user types 20 over the line's quantity 10 and leaves the cell.
                    p.dgvbill.Rows(0).Cells("QTY").Value = "20"
                    PurRaise(p.dgvbill, "OnCellEndEdit", New DataGridViewCellEventArgs(p.dgvbill.Columns("QTY").Index, 0))
