@@ -158,13 +158,15 @@ Public Class CreditTests
 
     <Fact>
     Public Sub CreditBillsAreListedByTypeNameInvoiceAndDate()
-        Dim seen As New List(Of String)
+        Dim seen As New List(Of String), unreadable As String = Nothing
         Ui.Run(Sub()
                    Dim main = CreditOpenMain()
                    CreditBill(main.dtsaleinfo, "S1", "Anil Kumar", 1000, 400)
                    CreditBill(main.dtsaleinfo, "S2", "Binu Das", 800, 0, 10)
                    main.menu_crereturn.PerformClick()
                    With main.Uc_credit_return1
+                       ' the title and the boxes' labels stand on the screen's white (under Mono, ActiveCaptionText is white too)
+                       unreadable = String.Join(",", { .Label4, .Label11, .Label3, .Label1, .Label2}.Where(Function(l) l.ForeColor.ToArgb() = .BackColor.ToArgb()).Select(Function(l) l.Text))
                        Dim grid = Function() String.Join(",", .dgvCredit_details.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
                        .btnviewall.PerformClick()
                        seen.Add(grid())
@@ -183,6 +185,7 @@ Public Class CreditTests
                        seen.Add(grid())
                    End With
                End Sub)
+        Assert.Equal("", unreadable)
         Assert.Equal({"S1,S2", "", "S1,S2", "S2", "S1/Anil Kumar", "S1"}, seen)
         Assert.Equal({"Please select transaction type.", "No data found."}, Ui.Messages.Skip(Ui.Messages.Count - 2))
     End Sub

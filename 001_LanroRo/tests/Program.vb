@@ -87,6 +87,10 @@ Public Module Program
         For Each field In MyProject.Forms.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
             If GetType(Form).IsAssignableFrom(field.FieldType) Then field.SetValue(MyProject.Forms, Nothing)
         Next
+        ' The old forms' fonts are freed now, while this thread waits: under Mono, libgdiplus is not
+        ' safe for the finalizer thread freeing fonts while this thread makes the next start's.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     ''' <summary>Signs up a user on the login window, answering its message.</summary>
