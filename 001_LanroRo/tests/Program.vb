@@ -84,6 +84,12 @@ Public Module Program
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
+        ' Under Mono the tool tips, calendars and menus that the forms opened keep their own windows,
+        ' and through their handlers the forms: those go too.
+        Dim windows = CType(GetType(NativeWindow).GetField("window_collection", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), Hashtable)
+        For Each c In windows.Values.Cast(Of NativeWindow).Select(Function(w) Control.FromHandle(w.Handle)).Where(Function(x) x IsNot Nothing).ToList()
+            c.Dispose()
+        Next
         For Each field In MyProject.Forms.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
             If GetType(Form).IsAssignableFrom(field.FieldType) Then field.SetValue(MyProject.Forms, Nothing)
         Next
