@@ -21,8 +21,8 @@ Public Class General_Ledger
     Private Sub General_Ledger_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim cd As New dt_easysell.report_tableDataTable
-            ' If the file is missing or malformed, ReadXml throws and the empty catch leaves the
-            ' viewer unrendered.
+            ' If the file is missing or malformed, ReadXml throws and the catch shows the error
+            ' message instead of rendering.
             cd.ReadXml(My.Settings.db_path + "/Customer_temp_Ledger.xml")
             report_tableBindingSource.DataSource = cd
             Dim s, start As Date
@@ -59,7 +59,7 @@ Public Class General_Ledger
             ' Deleted only after rendering, because the rows already sit in memory in cd.
             My.Computer.FileSystem.DeleteFile(My.Settings.db_path + "/Customer_temp_Ledger.xml")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "General Ledger", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 End Class
