@@ -270,16 +270,15 @@ Module Module_Company_master
     End Sub
 
     ''' <summary>
-    ''' Any character other than a digit makes this drop only the last character, treating it as the
-    ''' one just typed; "98a" becomes "98". The caret then goes to the end. Empty text never
-    ''' matches, so Remove is never called with length 0. MaxLength only limits typing, not text set
-    ''' by code.
+    ''' Any character other than a digit is removed wherever it stands; "9a8" becomes "98". The
+    ''' caret then goes to the end. Empty text never matches. MaxLength only limits typing, not text
+    ''' set by code.
     ''' </summary>
     Public Sub regexForMobile()
         Try
             If System.Text.RegularExpressions.Regex.IsMatch(frm_Company_Master.Uc_Company_Master1.txtbMobile.Text, "[^0-9]") Then
                 MessageBox.Show("Please enter only numbers in Mobile", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                frm_Company_Master.Uc_Company_Master1.txtbMobile.Text = frm_Company_Master.Uc_Company_Master1.txtbMobile.Text.Remove(frm_Company_Master.Uc_Company_Master1.txtbMobile.Text.Length - 1)
+                frm_Company_Master.Uc_Company_Master1.txtbMobile.Text = System.Text.RegularExpressions.Regex.Replace(frm_Company_Master.Uc_Company_Master1.txtbMobile.Text, "[^0-9]", "")
                 frm_Company_Master.Uc_Company_Master1.txtbMobile.SelectionStart = frm_Company_Master.Uc_Company_Master1.txtbMobile.Text.Length
             End If
             frm_Company_Master.Uc_Company_Master1.txtbMobile.SelectionLength = 0
@@ -289,13 +288,14 @@ Module Module_Company_master
         End Try
     End Sub
     ''' <summary>
-    ''' Same rule as regexForMobile, applied to the phone box with an 11-character typing limit.
+    ''' Digits only, like regexForMobile. Applied to the
+    ''' phone box with an 11-character typing limit.
     ''' </summary>
     Public Sub regexForPhone()
         Try
             If System.Text.RegularExpressions.Regex.IsMatch(frm_Company_Master.Uc_Company_Master1.txtbPhone.Text, "[^0-9]") Then
                 MessageBox.Show("Please enter only numbers in phone", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                frm_Company_Master.Uc_Company_Master1.txtbPhone.Text = frm_Company_Master.Uc_Company_Master1.txtbPhone.Text.Remove(frm_Company_Master.Uc_Company_Master1.txtbPhone.Text.Length - 1)
+                frm_Company_Master.Uc_Company_Master1.txtbPhone.Text = System.Text.RegularExpressions.Regex.Replace(frm_Company_Master.Uc_Company_Master1.txtbPhone.Text, "[^0-9]", "")
                 frm_Company_Master.Uc_Company_Master1.txtbPhone.SelectionStart = frm_Company_Master.Uc_Company_Master1.txtbPhone.Text.Length
             End If
             frm_Company_Master.Uc_Company_Master1.txtbPhone.SelectionLength = 0
@@ -305,13 +305,13 @@ Module Module_Company_master
         End Try
     End Sub
     ''' <summary>
-    ''' The negated class allows digits, letters, commas and '^'. Any other character drops the last
+    ''' The negated class allows digits and letters. Any other character drops the last
     ''' character, for example "AB-" becomes "AB". The caret is not repositioned here, and typing is
     ''' capped at 10 characters.
     ''' </summary>
     Public Sub regexPAN()
         Try
-            If System.Text.RegularExpressions.Regex.IsMatch(frm_Company_Master.Uc_Company_Master1.txtbPan.Text, "[^0-9,^A-Z,^a-z]") Then
+            If System.Text.RegularExpressions.Regex.IsMatch(frm_Company_Master.Uc_Company_Master1.txtbPan.Text, "[^0-9A-Za-z]") Then
                 MessageBox.Show("Please enter only numbers in Pan Number", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 frm_Company_Master.Uc_Company_Master1.txtbPan.Text = frm_Company_Master.Uc_Company_Master1.txtbPan.Text.Remove(frm_Company_Master.Uc_Company_Master1.txtbPan.Text.Length - 1)
             End If
@@ -323,13 +323,13 @@ Module Module_Company_master
 
     ''' <summary>
     ''' The pattern is 2 digits, 5 capitals, 4 digits, 1 capital, 1 digit, a literal Z and one
-    ''' capital or digit, 15 characters in all. For example, 27ABCDE1234F1Z5 passes. IsMatch is not
-    ''' anchored, so the pattern may appear anywhere in longer text. Empty text counts as valid, and
+    ''' capital or digit, 15 characters in all. For example, 27ABCDE1234F1Z5 passes. The pattern is
+    ''' anchored, so the whole text must match. Empty text counts as valid, and
     ''' chkb_GST is not consulted.
     ''' </summary>
     Public Sub regexGSTIN()
         Try
-            Dim pattern As String = "\d{2}[A-Z]{5}\d{4}[A-Z]{1}\d[Z]{1}[A-Z\d]{1}"
+            Dim pattern As String = "^\d{2}[A-Z]{5}\d{4}[A-Z]{1}\d[Z]{1}[A-Z\d]{1}$"
             If System.Text.RegularExpressions.Regex.IsMatch(frm_Company_Master.Uc_Company_Master1.txtbGST.Text, pattern) Then
                 frm_Company_Master.Uc_Company_Master1.ErrorProvider1.Clear()
                 flaggst = True
@@ -350,7 +350,7 @@ Module Module_Company_master
         Try
             If System.Text.RegularExpressions.Regex.IsMatch(frm_Company_Master.Uc_Company_Master1.txtbPin.Text, "[^0-9]") Then
                 MessageBox.Show("Please enter only numbers in Pin number", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                frm_Company_Master.Uc_Company_Master1.txtbPin.Text = frm_Company_Master.Uc_Company_Master1.txtbPin.Text.Remove(frm_Company_Master.Uc_Company_Master1.txtbPin.Text.Length - 1)
+                frm_Company_Master.Uc_Company_Master1.txtbPin.Text = System.Text.RegularExpressions.Regex.Replace(frm_Company_Master.Uc_Company_Master1.txtbPin.Text, "[^0-9]", "")
                 frm_Company_Master.Uc_Company_Master1.txtbPin.SelectionStart = frm_Company_Master.Uc_Company_Master1.txtbPin.Text.Length
             End If
             ' The pin box allows digits only and is capped at 7 typed characters.
@@ -388,12 +388,12 @@ Module Module_Company_master
         End Try
     End Sub
     ''' <summary>
-    ''' The currency name allows letters, digits, whitespace, commas and '^'. Anything else drops
+    ''' The currency name allows letters, digits and whitespace. Anything else drops
     ''' the last character and moves the caret to the end.
     ''' </summary>
     Public Sub regexForCurName()
         Try
-            If System.Text.RegularExpressions.Regex.IsMatch(frm_Company_Master.Uc_Company_Master1.txtbC_name.Text, "[^A-Z,^a-z,^\s,^0-9]") Then
+            If System.Text.RegularExpressions.Regex.IsMatch(frm_Company_Master.Uc_Company_Master1.txtbC_name.Text, "[^A-Za-z\s0-9]") Then
                 MessageBox.Show("Please enter only alphabet in Currency name", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 frm_Company_Master.Uc_Company_Master1.txtbC_name.Text = frm_Company_Master.Uc_Company_Master1.txtbC_name.Text.Remove(frm_Company_Master.Uc_Company_Master1.txtbC_name.Text.Length - 1)
                 frm_Company_Master.Uc_Company_Master1.txtbC_name.SelectionStart = frm_Company_Master.Uc_Company_Master1.txtbC_name.Text.Length
@@ -652,7 +652,7 @@ Module Module_Company_master
                 frm_Company_Master.lblEmail.Text = dr1List(0)("email")
                 frm_Company_Master.cmbF_yr_from.Text = dr1List(0)("fin_yr_from")
                 frm_Company_Master.cmbF_yr_to.Text = dr1List(0)("fin_yr_to")
-                frm_Company_Master.cmbBooks_begin_from.Text = dr1List(0)("begin_date")
+                frm_Company_Master.cmbBooks_begin_from.Text = dr1List(0)("begin_date").ToString()
                 frm_Company_Master.lblGST.Text = dr1List(0)("gstin")
                 frm_Company_Master.lblPAN.Text = dr1List(0)("pan")
 
@@ -733,12 +733,12 @@ Module Module_Company_master
         Next
     End Sub
     ''' <summary>
-    ''' This is the edit-view copy of regexPAN. The same allowed characters apply, and the last
-    ''' character is dropped on a mismatch.
+    ''' This is the edit-view counterpart of regexPAN. Its class allows digits and letters, and
+    ''' the last character is dropped on a mismatch.
     ''' </summary>
     Public Sub regexForPAN()
         Try
-            If System.Text.RegularExpressions.Regex.IsMatch(frm_Company_Master.lblPAN.Text, "[^0-9,^A-Z,^a-z]") Then
+            If System.Text.RegularExpressions.Regex.IsMatch(frm_Company_Master.lblPAN.Text, "[^0-9A-Za-z]") Then
                 MessageBox.Show("Please enter only numbers in Pan Number", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 frm_Company_Master.lblPAN.Text = frm_Company_Master.lblPAN.Text.Remove(frm_Company_Master.lblPAN.Text.Length - 1)
             End If
@@ -748,18 +748,18 @@ Module Module_Company_master
         End Try
     End Sub
     ''' <summary>
-    ''' Same 15-character unanchored pattern as regexGSTIN, but for the edit view. Empty text and
-    ''' the exact text "GST NOT ENABLED" are also accepted. The result goes to checkGST for
+    ''' The 15-character anchored pattern of regexGSTIN, for the edit view. Empty text
+    ''' and the text "GST NOT ENABLED" in any letter case are also accepted. The result goes to checkGST for
     ''' cmpny_update, not to flaggst.
     ''' </summary>
     Public Sub regexForGSTIN()
         Try
-            Dim pattern As String = "\d{2}[A-Z]{5}\d{4}[A-Z]{1}\d[Z]{1}[A-Z\d]{1}"
+            Dim pattern As String = "^\d{2}[A-Z]{5}\d{4}[A-Z]{1}\d[Z]{1}[A-Z\d]{1}$"
             If System.Text.RegularExpressions.Regex.IsMatch(frm_Company_Master.lblGST.Text, pattern) Then
                 frm_Company_Master.ErrorProvider1.Clear()
                 checkGST = True
             Else
-                If frm_Company_Master.lblGST.Text = "" Or frm_Company_Master.lblGST.Text = "GST NOT ENABLED" Then
+                If frm_Company_Master.lblGST.Text = "" Or frm_Company_Master.lblGST.Text.ToUpper() = "GST NOT ENABLED" Then
                     frm_Company_Master.ErrorProvider1.Clear()
                     checkGST = True
                 Else
@@ -772,14 +772,14 @@ Module Module_Company_master
         End Try
     End Sub
     ''' <summary>
-    ''' This is the edit-view copy of regexForMobile, with digits only and a 10-character typing
+    ''' This is the edit-view check for the mobile box, with digits only and a 10-character typing
     ''' cap.
     ''' </summary>
     Public Sub regexMobile()
         Try
             If System.Text.RegularExpressions.Regex.IsMatch(frm_Company_Master.lblMobile.Text, "[^0-9]") Then
                 MessageBox.Show("Please enter only numbers in Mobile", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                frm_Company_Master.lblMobile.Text = frm_Company_Master.lblMobile.Text.Remove(frm_Company_Master.lblMobile.Text.Length - 1)
+                frm_Company_Master.lblMobile.Text = System.Text.RegularExpressions.Regex.Replace(frm_Company_Master.lblMobile.Text, "[^0-9]", "")
                 frm_Company_Master.lblMobile.SelectionStart = frm_Company_Master.lblMobile.Text.Length
             End If
             frm_Company_Master.lblMobile.SelectionLength = 0
@@ -796,7 +796,7 @@ Module Module_Company_master
         Try
             If System.Text.RegularExpressions.Regex.IsMatch(frm_Company_Master.lblPhone.Text, "[^0-9]") Then
                 MessageBox.Show("Please enter only numbers in phone", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                frm_Company_Master.lblPhone.Text = frm_Company_Master.lblPhone.Text.Remove(frm_Company_Master.lblPhone.Text.Length - 1)
+                frm_Company_Master.lblPhone.Text = System.Text.RegularExpressions.Regex.Replace(frm_Company_Master.lblPhone.Text, "[^0-9]", "")
                 frm_Company_Master.lblPhone.SelectionStart = frm_Company_Master.lblPhone.Text.Length
             End If
             frm_Company_Master.lblPhone.SelectionLength = 0

@@ -248,10 +248,9 @@ Module Module_Unitsettings
     'Avoid users from entering other than Characters in Unitname
     Sub regexUnitName()
         Try
-            ' The negated class lets through letters and whitespace, and also commas and carets,
-            ' because those characters sit inside the brackets. Any other character makes IsMatch
-            ' true; for example, "Kg1" matches and the name is rejected.
-            If Regex.IsMatch(frmMain.Uc_item_additional1.Uc_unitSettings1.Uc_addUnit1.txtbuname.Text, "[^A-Z,^a-z,^\s]") = True Then
+            ' The negated class lets through only letters and whitespace. Any other character
+            ' makes IsMatch true; for example, "Kg1" matches and the name is rejected.
+            If Regex.IsMatch(frmMain.Uc_item_additional1.Uc_unitSettings1.Uc_addUnit1.txtbuname.Text, "[^A-Za-z\s]") = True Then
                 MessageBox.Show("Enter only Character in Unit name", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' The last character is removed first, but the next line empties the box, so any
                 ' rejected name ends up blank and must be typed again.
@@ -268,7 +267,7 @@ Module Module_Unitsettings
         Try
             ' The same character rule applies as for the unit name; only a name that passes is
             ' copied to the sub-unit label of the conversion display.
-            If Regex.IsMatch(frmMain.Uc_item_additional1.Uc_unitSettings1.Uc_addUnit1.txtbsubuname.Text, "[^A-Z,^a-z,^\s]") = True Then
+            If Regex.IsMatch(frmMain.Uc_item_additional1.Uc_unitSettings1.Uc_addUnit1.txtbsubuname.Text, "[^A-Za-z\s]") = True Then
                 MessageBox.Show("Enter only Character in Subunit name", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' As with the unit name, the box ends up empty after a rejected character, and the
                 ' label keeps its previous text.
@@ -372,10 +371,9 @@ Module Module_Unitsettings
 
     'Avoid users from entering Special characters in category.
     Sub regexForItmcategory()
-        ' Letters and digits pass, and so do commas and carets because they lie inside the negated
-        ' class; a space or hyphen, for example, triggers the warning and drops the last
-        ' character.
-        If Regex.IsMatch(frmMain.Uc_item_additional1.txt_category.Text, "[^A-Z,^a-z,^0-9]") = True Then
+        ' Letters and digits pass; a space or hyphen, for example, triggers the warning and drops
+        ' the last character.
+        If Regex.IsMatch(frmMain.Uc_item_additional1.txt_category.Text, "[^A-Za-z0-9]") = True Then
             MessageBox.Show("Enter a valid category.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             frmMain.Uc_item_additional1.txt_category.Text = frmMain.Uc_item_additional1.txt_category.Text.Remove(frmMain.Uc_item_additional1.txt_category.Text.Length - 1)
         End If

@@ -241,8 +241,8 @@ Module Module_settings
     ''' <summary>
     ''' Checks the GST number against a 15-character layout: two digits, five capital letters, four
     ''' digits, one capital letter, one digit, a literal Z, then one letter or digit. For example,
-    ''' 22AAAAA0000A1Z5 passes. The pattern has no anchors, so a match anywhere in longer text also
-    ''' passes. Lowercase letters fail because the pattern is case-sensitive. An empty box and the
+    ''' 22AAAAA0000A1Z5 passes. The pattern is anchored, so the whole text must match.
+    ''' Lowercase letters fail because the pattern is case-sensitive. An empty box and the
     ''' text "GST NOT ENABLED" skip the check.
     ''' </summary>
     Sub regexForGSTIN()
@@ -250,7 +250,7 @@ Module Module_settings
         Try
 
             If frmMain.Uc_settings1.txtbGST.Text <> "" And frmMain.Uc_settings1.txtbGST.Text <> "GST NOT ENABLED" Then
-                Const str As String = "\d{2}[A-Z]{5}\d{4}[A-Z]{1}\d[Z]{1}[A-Z\d]{1}"
+                Const str As String = "^\d{2}[A-Z]{5}\d{4}[A-Z]{1}\d[Z]{1}[A-Z\d]{1}$"
                 If Regex.IsMatch(frmMain.Uc_settings1.txtbGST.Text, str) Then
                     ' A match clears only ErrorProvider1, the provider this check uses. Errors
                     ' from Savedata stay on the other providers.
@@ -564,7 +564,7 @@ Module Module_settings
 
                 MessageBox.Show("Please enter only numbers in Mobile", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
-                frmMain.Uc_settings1.txtbContact.Text = frmMain.Uc_settings1.txtbContact.Text.Remove(frmMain.Uc_settings1.txtbContact.Text.Length - 1)
+                frmMain.Uc_settings1.txtbContact.Text = Regex.Replace(frmMain.Uc_settings1.txtbContact.Text, "[^0-9]", "")
 
                 frmMain.Uc_settings1.txtbContact.SelectionStart = frmMain.Uc_settings1.txtbContact.Text.Length
 

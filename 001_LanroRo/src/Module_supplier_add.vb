@@ -590,17 +590,15 @@ Module Module_supplier_add
     End Sub
 
     ''' <summary>
-    ''' If the mobile text contains any non-digit, it shows an error, drops the last character and
-    ''' moves the caret to the end. When this runs once per keystroke, the character dropped is the
-    ''' one just typed.
+    ''' If the mobile text contains any non-digit, it shows an error, removes every non-digit and
+    ''' moves the caret to the end.
     ''' </summary>
     Public Sub regexMobile()
 
         Try
             If Regex.IsMatch(frmMain.Uc_supplier_adding1.txtb_mobile.Text, "[^0-9]") Then
                 MessageBox.Show("Please enter only numbers in Mobile", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                ' Remove(Length - 1) throws on empty text; the Catch below absorbs it.
-                frmMain.Uc_supplier_adding1.txtb_mobile.Text = frmMain.Uc_supplier_adding1.txtb_mobile.Text.Remove(frmMain.Uc_supplier_adding1.txtb_mobile.Text.Length - 1)
+                frmMain.Uc_supplier_adding1.txtb_mobile.Text = Regex.Replace(frmMain.Uc_supplier_adding1.txtb_mobile.Text, "[^0-9]", "")
                 frmMain.Uc_supplier_adding1.txtb_mobile.SelectionStart = frmMain.Uc_supplier_adding1.txtb_mobile.Text.Length
             End If
 
@@ -635,7 +633,7 @@ Module Module_supplier_add
     ''' </summary>
     Public Sub regexPAN()
         Try
-            If Regex.IsMatch(frmMain.Uc_supplier_adding1.txtb_pannum.Text, "[^0-9,^A-Z,^a-z]") Then
+            If Regex.IsMatch(frmMain.Uc_supplier_adding1.txtb_pannum.Text, "[^0-9A-Za-z]") Then
                 MessageBox.Show("Please enter only numbers in Item Pan Number", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 frmMain.Uc_supplier_adding1.txtb_pannum.Text = frmMain.Uc_supplier_adding1.txtb_pannum.Text.Remove(frmMain.Uc_supplier_adding1.txtb_pannum.Text.Length - 1)
                 Exit Sub
@@ -676,9 +674,9 @@ Module Module_supplier_add
         Try
             ' The pattern is two digits, five uppercase letters, four digits, one uppercase
             ' letter, one digit, a literal Z, then one uppercase letter or digit, 15 characters in
-            ' all; for example "27ABCDE1234F1Z5" matches. It has no ^ or $, so IsMatch looks for
-            ' the pattern anywhere in the text, and lowercase letters do not match.
-            Dim gstnoregxx As String = "\d{2}[A-Z]{5}\d{4}[A-Z]{1}\d[Z]{1}[A-Z\d]{1}"
+            ' all; for example "27ABCDE1234F1Z5" matches. It is anchored with ^ and $, so the
+            ' whole text must match, and lowercase letters do not match.
+            Dim gstnoregxx As String = "^\d{2}[A-Z]{5}\d{4}[A-Z]{1}\d[Z]{1}[A-Z\d]{1}$"
 
             If Regex.IsMatch(frmMain.Uc_supplier_adding1.txtb_gstin_number.Text, gstnoregxx) Then
                 ' ErrorProvider1 is separate from ErrorProvider7, which addSupplier uses for an

@@ -229,11 +229,11 @@ Partial Module Purchase_module
     Public Sub regexGSTIN()
         Try
             If frmMain.Uc_purchase1.txtgstin.Text <> "" Then
-                ' The pattern is not anchored, so any text that contains a matching 15-character
-                ' run passes. For example, "27ABCDE1234F1Z5" matches: 2 digits, 5 letters, 4
+                ' The pattern is anchored, so only a matching 15-character
+                ' text passes. For example, "27ABCDE1234F1Z5" matches: 2 digits, 5 letters, 4
                 ' digits, a letter, a digit, Z, then a letter or digit. Letters must be uppercase
                 ' because the match is case-sensitive.
-                Dim pattern As String = "\d{2}[A-Z]{5}\d{4}[A-Z]{1}\d[Z]{1}[A-Z\d]{1}"
+                Dim pattern As String = "^\d{2}[A-Z]{5}\d{4}[A-Z]{1}\d[Z]{1}[A-Z\d]{1}$"
 
                 If Regex.IsMatch(frmMain.Uc_purchase1.txtgstin.Text, pattern) Then
                     ' ErrorProvider.Clear removes every error shown by this provider, not only the

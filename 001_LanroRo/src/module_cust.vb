@@ -553,16 +553,14 @@ Module module_cust
         End If
     End Sub
     ''' <summary>
-    ''' If the mobile box holds any non-digit, this treats the last character as the one just typed
-    ''' and removes it; for example, 98a becomes 98.
+    ''' If the mobile box holds any non-digit, this removes every non-digit; for example, 9a8
+    ''' becomes 98.
     ''' </summary>
     Public Sub regexMobile()
         Try
             If Regex.IsMatch(frmMain.Uc_customer_adding1.txtb_mobile.Text, "[^0-9]") Then
                 MessageBox.Show("Please enter only numbers in Mobile", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                ' When a non-digit was found the text cannot be empty, so Remove(Length - 1)
-                ' always has a character to take.
-                frmMain.Uc_customer_adding1.txtb_mobile.Text = frmMain.Uc_customer_adding1.txtb_mobile.Text.Remove(frmMain.Uc_customer_adding1.txtb_mobile.Text.Length - 1)
+                frmMain.Uc_customer_adding1.txtb_mobile.Text = Regex.Replace(frmMain.Uc_customer_adding1.txtb_mobile.Text, "[^0-9]", "")
                 ' Assigning Text moves the caret to the start, so it is put back at the end for
                 ' further typing.
                 frmMain.Uc_customer_adding1.txtb_mobile.SelectionStart = frmMain.Uc_customer_adding1.txtb_mobile.Text.Length
@@ -646,7 +644,7 @@ Module module_cust
     Public Sub regexPAN()
 
         Try
-            If Regex.IsMatch(frmMain.Uc_customer_adding1.txtb_pannum.Text, "[^0-9,^A-Z,^a-z]") Then
+            If Regex.IsMatch(frmMain.Uc_customer_adding1.txtb_pannum.Text, "[^0-9A-Za-z]") Then
                 MessageBox.Show("Please enter only numbers In Item Pan Number", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 frmMain.Uc_customer_adding1.txtb_pannum.Text = frmMain.Uc_customer_adding1.txtb_pannum.Text.Remove(frmMain.Uc_customer_adding1.txtb_pannum.Text.Length - 1)
             End If
@@ -677,7 +675,7 @@ Module module_cust
     ''' </summary>
     Public Sub regexCustName()
         Try
-            If Regex.IsMatch(frmMain.Uc_customer_adding1.txtb_name.Text, "[^A-Z,^a-z,^\s]") Then
+            If Regex.IsMatch(frmMain.Uc_customer_adding1.txtb_name.Text, "[^A-Za-z\s]") Then
                 MessageBox.Show("Please enter only alphabet in Customer name", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 frmMain.Uc_customer_adding1.txtb_name.Text = frmMain.Uc_customer_adding1.txtb_name.Text.Remove(frmMain.Uc_customer_adding1.txtb_name.Text.Length - 1)
             End If
@@ -692,7 +690,7 @@ Module module_cust
     ''' </summary>
     Public Sub regexCustCode()
         Try
-            If Regex.IsMatch(frmMain.Uc_customer_adding1.txtb_code.Text, "[^0-9,^A-Z,^a-z,^\s]") Then
+            If Regex.IsMatch(frmMain.Uc_customer_adding1.txtb_code.Text, "[^0-9A-Za-z\s]") Then
                 MessageBox.Show("Please enter only numbers in Customer code", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 frmMain.Uc_customer_adding1.txtb_code.Text = frmMain.Uc_customer_adding1.txtb_code.Text.Remove(frmMain.Uc_customer_adding1.txtb_code.Text.Length - 1)
             End If
@@ -703,7 +701,7 @@ Module module_cust
 
 
     ''' <summary>
-    ''' Sets flaggst for add_cus. An empty box counts as valid; otherwise the text must contain the
+    ''' Sets flaggst for add_cus. An empty box counts as valid; otherwise the text must be the
     ''' 15-character GSTIN shape. This method marks the box through ErrorProvider1, while add_cus
     ''' reports the same failure through ErrorProvider7.
     ''' </summary>
@@ -713,7 +711,7 @@ Module module_cust
                 ' The pattern is two digits, five capitals, four digits, one capital, one digit,
                 ' the letter Z, then one capital or digit; for example, 27ABCDE1234F1Z5 matches.
                 ' Lower-case letters do not.
-                Dim gstinformat As String = "\d{2}" + "[A-Z]{5}" + "\d{4}" + "[A-Z]{1}" + "\d" + "[Z]{1}" + "[A-Z\d]{1}"
+                Dim gstinformat As String = "^\d{2}" + "[A-Z]{5}" + "\d{4}" + "[A-Z]{1}" + "\d" + "[Z]{1}" + "[A-Z\d]{1}$"
                 If System.Text.RegularExpressions.Regex.IsMatch(frmMain.Uc_customer_adding1.txtb_gstinnum.Text, gstinformat) Then
                     frmMain.Uc_customer_adding1.ErrorProvider1.Clear()
                     flaggst = True
