@@ -28,7 +28,7 @@ Module Module_Unitsettings
         For Each ROW1 As DataRow In frmMain.dtunit.Rows
             ' Only the selected company's rows are shown; a row of another company with the same
             ' unit name is ignored here.
-            If ROW1("cmpny_name") = My.Settings.company_selected Then
+            If ROW1.RowState <> DataRowState.Deleted AndAlso ROW1("cmpny_name") = My.Settings.company_selected Then
                 ' The array always holds exactly one element, so the inner loop runs once per
                 ' matching row and only serves to skip rows whose unit is empty.
                 Dim values As String() = New String() {ROW1("unit").ToString}
