@@ -55,7 +55,7 @@ Module Add_deadstock_module
                 Dim uid As String = frmMain.Uc_add_deadstock1.dgv_Stock.Rows(SelectedRow.Index).Cells(0).Value
                 ' The filter matches on code and company only, not on deadstock. All fields are
                 ' then taken from the first row that Select returns.
-                Dim mystocks() As DataRow = frmMain.dtstock.Select("item_code ='" & uid & "'and cmpny_name='" & My.Settings.company_selected & "'")
+                Dim mystocks() As DataRow = frmMain.dtstock.Select("item_code ='" & uid & "'and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
                 ' The code box is locked so the transfer later runs against the item that was
                 ' loaded, not one typed by hand.
                 frmMain.Uc_add_deadstock1.txtb_itemid.Enabled = False
@@ -189,7 +189,7 @@ Module Add_deadstock_module
                         Dim uid As String = frmMain.Uc_add_deadstock1.dgv_Stock.Rows(SelectedRow.Index).Cells("itemid").Value
                         ' Unlike dgvstockshow, this filter adds deadstock='no', so the source is
                         ' always the regular row even when a dead row with the same code exists.
-                        Dim mystocks() As DataRow = frmMain.dtstock.Select("item_code ='" & uid & "'and cmpny_name='" & My.Settings.company_selected & "'and deadstock='no'")
+                        Dim mystocks() As DataRow = frmMain.dtstock.Select("item_code ='" & uid & "'and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'and deadstock='no'")
                         If mystocks.Count > 0 Then
 
                             Dim qty_unit, qty_sunit As Double
@@ -211,7 +211,7 @@ Module Add_deadstock_module
                                 Dim drnew As DataRow = frmMain.dtstock.NewRow
                                 ' finditm holds the item's existing dead-stock row for this
                                 ' company, if there is one.
-                                Dim finditm() As DataRow = frmMain.dtstock.Select("item_code ='" & frmMain.Uc_add_deadstock1.txtb_itemid.Text & "' and deadstock='yes' and cmpny_name='" & My.Settings.company_selected & "'")
+                                Dim finditm() As DataRow = frmMain.dtstock.Select("item_code ='" & frmMain.Uc_add_deadstock1.txtb_itemid.Text & "' and deadstock='yes' and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
                                 For chat As Integer = 0 To finditm.Count - 1
                                     ' On a match, the typed quantity is added to the dead row: 5
                                     ' units there plus 2 moved gives 7, and sbunit is added to
@@ -449,7 +449,7 @@ Module Add_deadstock_module
             For Each SelectedRow As DataGridViewRow In frmMain.Uc_add_deadstock1.dgv_deadstock.SelectedRows
                 Dim uid As String = frmMain.Uc_add_deadstock1.dgv_deadstock.Rows(SelectedRow.Index).Cells("deaditemid").Value
                 Dim chkdead As String = frmMain.Uc_add_deadstock1.dgv_deadstock.Rows(SelectedRow.Index).Cells("deadstock").Value
-                Dim mystocks() As DataRow = frmMain.dtstock.Select("item_code ='" & uid & "'and cmpny_name='" & My.Settings.company_selected & "'")
+                Dim mystocks() As DataRow = frmMain.dtstock.Select("item_code ='" & uid & "'and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
                 frmMain.Uc_add_deadstock1.txtb_itemid.Enabled = False
                 For chat As Integer = 0 To mystocks.Count - 1
                     ' chkdead comes from the grid's deadstock cell, which showdeadstock always
@@ -553,7 +553,7 @@ Module Add_deadstock_module
                     For Each SelectedRow As DataGridViewRow In frmMain.Uc_add_deadstock1.dgv_deadstock.SelectedRows
                         Dim uid As String = frmMain.Uc_add_deadstock1.dgv_deadstock.Rows(SelectedRow.Index).Cells("deaditemid").Value
                         ' The source is restricted to the dead row for this code and company.
-                        Dim mystocks() As DataRow = frmMain.dtstock.Select("item_code ='" & uid & "'and cmpny_name='" & My.Settings.company_selected & "' and deadstock='yes'")
+                        Dim mystocks() As DataRow = frmMain.dtstock.Select("item_code ='" & uid & "'and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "' and deadstock='yes'")
                         If mystocks.Count > 0 Then
                             Dim sbunit As Integer = 0
 
@@ -592,7 +592,7 @@ Module Add_deadstock_module
                                 ' finditm holds the item's regular row, if one exists. c is reset
                                 ' so a result left by an earlier call cannot stop a new row being
                                 ' created.
-                                Dim finditm() As DataRow = frmMain.dtstock.Select("item_code ='" & uid1 & "' and cmpny_name='" & My.Settings.company_selected & "'and deadstock='no'")
+                                Dim finditm() As DataRow = frmMain.dtstock.Select("item_code ='" & uid1 & "' and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'and deadstock='no'")
                                 c = 0
                                 For chat As Integer = 0 To finditm.Count - 1
                                     If finditm.Count > 0 And chkdeadstock = finditm(chat).Item("deadstock") Then

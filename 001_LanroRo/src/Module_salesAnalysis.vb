@@ -16,25 +16,24 @@ Module Module_salesAnalysis
             Dim nc As Integer = 0
             Dim tblendDate As Date = frmMain.Uc_salesAnalysisvb1.dtpEndDate.Text
             Dim tblStrDate As Date = frmMain.Uc_salesAnalysisvb1.dtpStrDate.Text
-            ' CStr renders the Date in the current culture's short date format, and ParseExact
-            ' accepts it only if that text matches "dd-MMM-yy", e.g. "05-Mar-24". Any other format
-            ' throws and ends the fill.
-            Dim endDate As DateTime = DateTime.ParseExact(CStr(tblendDate), "dd-MMM-yy", Globalization.DateTimeFormatInfo.InvariantInfo)
-            Dim strDate As DateTime = DateTime.ParseExact(CStr(tblStrDate), "dd-MMM-yy", Globalization.DateTimeFormatInfo.InvariantInfo)
+            ' Only the calendar day of each picker's date is kept, whatever the current culture's
+            ' short date format.
+            Dim endDate As DateTime = tblendDate.Date
+            Dim strDate As DateTime = tblStrDate.Date
             Dim lb1 As New ListBox
             Dim tbdat As Date
             Dim rev_date As Date
             Dim rows() As DataRow
             ' The company name is joined straight into the DataTable.Select filter expression, so
             ' only invoice-header rows of the selected company are scanned.
-            rows = frmMain.dtsaleinfo.Select("cmpny_name='" & My.Settings.company_selected & "'")
+            rows = frmMain.dtsaleinfo.Select("cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
             For Each n As DataRow In rows
                 tbdat = n("inv_date")
                 Dim ddd As String = tbdat.ToShortDateString
-                ' The invoice date goes through the same text round trip, which also drops any
-                ' time of day. The range test below is therefore by whole days and includes both
+                ' The invoice date's time of day is dropped too. The range test below is
+                ' therefore by whole days and includes both
                 ' ends: an invoice on the end date itself passes.
-                rev_date = DateTime.ParseExact(ddd, "dd-MMM-yy", Globalization.DateTimeFormatInfo.InvariantInfo)
+                rev_date = tbdat.Date
 
                 Dim invoice_no As String = ""
                 Dim qty As String = ""
@@ -83,11 +82,12 @@ Module Module_salesAnalysis
                     End If
                 End If
                 For rrr As Integer = 0 To frmMain.Uc_salesAnalysisvb1.dgv_salesForecast.RowCount - 1
-                    ' Sales_qty is summed over all of the company's detail rows for this item. Val
+                    ' Sales_qty is summed over the company's detail rows for this item on the
+                    ' in-range invoices. Val
                     ' reads the leading number of each qty, so "3" and "2" give 5. The cell is
                     ' written only if at least one row matches.
                     Dim rows3 = From r As DataRow In frmMain.dtsaledet.Rows
-                               Where r("item_name") = frmMain.Uc_salesAnalysisvb1.dgv_salesForecast.Rows(rrr).Cells("item_name").Value And r("cmpny_name") = My.Settings.company_selected
+                               Where r("item_name") = frmMain.Uc_salesAnalysisvb1.dgv_salesForecast.Rows(rrr).Cells("item_name").Value And r("cmpny_name") = My.Settings.company_selected And lb1.Items.Contains(r("invoice_no").ToString)
                     Dim qty2 As Integer = 0
                     For Each row3 As DataRow In rows3
                         '' Sales qty NEED QTY FOR SALES AND Quantity in stock
@@ -101,10 +101,9 @@ Module Module_salesAnalysis
                     '' Quantity in stock
                     Dim rows4 = From txt1 As DataRow In frmMain.dtstock.Rows
                                 Where txt1("item_name") = frmMain.Uc_salesAnalysisvb1.dgv_salesForecast.Rows(rrr).Cells("item_name").Value And txt1("cmpny_name") = My.Settings.company_selected
+                    Dim stk_qty As Integer = 0
                     For Each row4 As DataRow In rows4
-                        ' stk_qty starts at zero on every pass, so Stock ends up holding only the
-                        ' last matching stock row's qty_unit, not a total.
-                        Dim stk_qty As Integer = 0
+                        ' stk_qty totals the qty_unit of every matching stock row.
                         stk_qty = stk_qty + Val(row4("qty_unit"))
 
                         frmMain.Uc_salesAnalysisvb1.dgv_salesForecast.Rows(rrr).Cells("Stock").Value = stk_qty

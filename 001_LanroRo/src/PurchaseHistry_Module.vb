@@ -368,11 +368,11 @@ Module PurchaseHistry_Module
             Dim qnty_subunit As String = frmMain.Uc_PurchaseHistory1.dgv_Purchase_histry.Rows(row.Index).Cells("qty_subunit").Value
             ' The invoice in this filter comes from CurrentRow, not from the loop's row, so with
             ' several rows selected every lookup uses the current row's invoice.
-            Dim pur_det As DataRow() = frmMain.dtpurdet.Select("invoice_no='" & frmMain.Uc_PurchaseHistory1.dgv_Purchase_histry.Rows(frmMain.Uc_PurchaseHistory1.dgv_Purchase_histry.CurrentRow.Index).Cells("bill_id").Value & "' and item_name ='" & itemname & "' and cmpny_name='" & My.Settings.company_selected & "'")
+            Dim pur_det As DataRow() = frmMain.dtpurdet.Select("invoice_no='" & frmMain.Uc_PurchaseHistory1.dgv_Purchase_histry.Rows(frmMain.Uc_PurchaseHistory1.dgv_Purchase_histry.CurrentRow.Index).Cells("bill_id").Value & "' and item_name ='" & itemname & "' and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
             ' If no detail row matches, nothing is added for this selection.
             If pur_det.Count > 0 Then
                 Dim item_code As String = pur_det(0)!item_code
-                Dim stock_det As DataRow() = frmMain.dtstock.Select("item_name ='" & itemname & "' and item_code='" & item_code & "' and cmpny_name='" & My.Settings.company_selected & "'")
+                Dim stock_det As DataRow() = frmMain.dtstock.Select("item_name ='" & itemname & "' and item_code='" & item_code & "' and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
                 With frmMain.Uc_PurchaseHistory1.Uc_PurchaseReturn1
                     ' The return grid is cleared on every pass, so it ends up holding only the
                     ' last selected row that matched, and updatPurchasehistry reads row 0.
@@ -442,7 +442,7 @@ Module PurchaseHistry_Module
             Dim sold_itmnm As String = frmMain.Uc_PurchaseHistory1.Uc_PurchaseReturn1.dgv_Purchase_Return.Rows(0).Cells(0).Value
             ' Detail rows of this invoice, item and company. Normally there is one, matched by
             ' position with the return grid rows below.
-            Dim sold_itm_det As DataRow() = frmMain.dtpurdet.Select("invoice_no= '" & frmMain.Uc_PurchaseHistory1.Uc_PurchaseReturn1.lbl_billid.Text & "' and item_name='" & sold_itmnm & "' and cmpny_name='" & My.Settings.company_selected & "'")
+            Dim sold_itm_det As DataRow() = frmMain.dtpurdet.Select("invoice_no= '" & frmMain.Uc_PurchaseHistory1.Uc_PurchaseReturn1.lbl_billid.Text & "' and item_name='" & sold_itmnm & "' and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
             Dim strg_code As IEnumerable(Of Object)
             If (sold_itm_det.Count > 0) Then
                 ' Item codes of the same detail rows. Only strg_code(0) is used, to find the stock
@@ -480,7 +480,7 @@ Module PurchaseHistry_Module
                         ' The easysell_class.dead_stock flag decides whether the stock row is
                         ' looked up among dead-stock rows ('yes') or active ones ('no').
                         If easysell_class.dead_stock = True Then
-                            rw_stock = frmMain.dtstock.Select("item_name = '" & frmMain.Uc_PurchaseHistory1.Uc_PurchaseReturn1.dgv_Purchase_Return.Rows(g).Cells("ITEM_NAME").Value & "' AND item_code='" & strg_code(0) & "' AND cmpny_name='" & My.Settings.company_selected & "' AND deadstock = 'yes'")
+                            rw_stock = frmMain.dtstock.Select("item_name = '" & frmMain.Uc_PurchaseHistory1.Uc_PurchaseReturn1.dgv_Purchase_Return.Rows(g).Cells("ITEM_NAME").Value & "' AND item_code='" & strg_code(0) & "' AND cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "' AND deadstock = 'yes'")
                             If (rw_stock.Count > 0) Then
                                 ' When the line was bought in the main unit, both counts drop. For
                                 ' example, returning 3 with 12 subunits per unit gives qty_unit -3
@@ -506,7 +506,7 @@ Module PurchaseHistry_Module
                         Else
                             ' Same rules as the dead-stock branch but for active stock. The item
                             ' name here comes from row 0 rather than row g.
-                            rw_stock = frmMain.dtstock.Select("item_name = '" & frmMain.Uc_PurchaseHistory1.Uc_PurchaseReturn1.dgv_Purchase_Return.Rows(0).Cells("ITEM_NAME").Value & "'  AND item_code='" & strg_code(0) & "' AND cmpny_name='" & My.Settings.company_selected & "' AND deadstock = 'no'")
+                            rw_stock = frmMain.dtstock.Select("item_name = '" & frmMain.Uc_PurchaseHistory1.Uc_PurchaseReturn1.dgv_Purchase_Return.Rows(0).Cells("ITEM_NAME").Value & "'  AND item_code='" & strg_code(0) & "' AND cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "' AND deadstock = 'no'")
                             If (rw_stock.Count > 0) Then
                                 If (frmMain.Uc_PurchaseHistory1.Uc_PurchaseReturn1.dgv_Purchase_Return.Rows(0).Cells("unit").Value = rw_stock(0)!unit) Then
                                     rw_stock(0)!qty_unit = rw_stock(0)!qty_unit - Val(frmMain.Uc_PurchaseHistory1.Uc_PurchaseReturn1.txtbReturnedQnty.Text)
@@ -523,7 +523,7 @@ Module PurchaseHistry_Module
                         End If
                         ' Re-reads the stock row by name and code regardless of deadstock, to show
                         ' the updated quantity.
-                        Dim itm As DataRow() = frmMain.dtstock.Select("item_name ='" & sold_itmnm & "'AND item_code='" & strg_code(0) & "'and cmpny_name='" & My.Settings.company_selected & "'")
+                        Dim itm As DataRow() = frmMain.dtstock.Select("item_name ='" & sold_itmnm & "'AND item_code='" & strg_code(0) & "'and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
                         If (itm.Count > 0) Then
                             frmMain.Uc_PurchaseHistory1.Uc_PurchaseReturn1.dgv_Purchase_Return.Rows.Clear()
                             Dim quant As String = itm(0)!qty_unit
@@ -625,7 +625,7 @@ Module PurchaseHistry_Module
                     Dim del_det As DataRow()
                     ' Fetches every detail row of the invoice. The array keeps rows marked
                     ' deleted, so its Count below is the number of lines before deletion.
-                    del_det = frmMain.dtpurdet.Select("invoice_no ='" & invoice_no & "' and cmpny_name='" & My.Settings.company_selected & "'")
+                    del_det = frmMain.dtpurdet.Select("invoice_no ='" & invoice_no & "' and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
                     For i = 0 To del_det.Count - 1
                         ' Only lines whose item_name equals the selected line's item are marked
                         ' deleted; the invoice's other lines stay.
@@ -639,7 +639,7 @@ Module PurchaseHistry_Module
                     If (del_det.Count > 1) Then
                     Else
                         Dim del_main As DataRow()
-                        del_main = frmMain.dtpurinfo.Select("invoice_no ='" & invoice_no & "' and cmpny_name='" & My.Settings.company_selected & "'")
+                        del_main = frmMain.dtpurinfo.Select("invoice_no ='" & invoice_no & "' and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
                         For j = 0 To del_main.Count - 1
                             del_main(j).Delete()
                         Next

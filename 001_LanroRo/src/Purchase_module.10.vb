@@ -14,7 +14,7 @@ Partial Module Purchase_module
             ' The DataTable.Select filter needs both the order id and the current company to
             ' match. The result is an array, which is empty when no row matches; then nothing
             ' below runs and the grid is left as clearBeforeAddGrid made it.
-            row = frmMain.dtorder.Select("Ord_id= '" & frmMain.Uc_purchase1.cmbordid.SelectedItem & "' AND cmpny_name='" & My.Settings.company_selected & "'")
+            row = frmMain.dtorder.Select("Ord_id= '" & frmMain.Uc_purchase1.cmbordid.SelectedItem & "' AND cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
             If row.Count > 0 Then
                 ' The supplier name comes from the first matched row only.
                 frmMain.Uc_purchase1.txtsupname.Text = row(0)("sup_name")
@@ -80,7 +80,7 @@ Partial Module Purchase_module
             Dim row() As DataRow
             ' Apostrophes in the typed name and address are doubled so the quote does not end the
             ' filter string early.
-            row = frmMain.dtsup.Select("sup_name = '" & frmMain.Uc_purchase1.txtsupname.Text.Replace("'", "''") & "' AND cmpny_name='" & My.Settings.company_selected & "'AND addr='" & frmMain.Uc_purchase1.txtsupadr.Text.Replace("'", "''") & "'")
+            row = frmMain.dtsup.Select("sup_name = '" & frmMain.Uc_purchase1.txtsupname.Text.Replace("'", "''") & "' AND cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'AND addr='" & frmMain.Uc_purchase1.txtsupadr.Text.Replace("'", "''") & "'")
             If row.Count > 0 Then
                 frmMain.Uc_purchase1.txtsupcode.Text = row(0)("sup_code")
                 frmMain.Uc_purchase1.txtsupadr.Text = row(0)("addr")

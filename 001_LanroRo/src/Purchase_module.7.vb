@@ -34,7 +34,7 @@ Partial Module Purchase_module
             Dim drinfo() As DataRow
             ' The lookup is by invoice number and company. If no header matches, the header update
             ' is skipped but the detail, stock and ledger steps below still run.
-            drinfo = frmMain.dtpurinfo.Select("invoice_no ='" & frmMain.Uc_purchase1.txtbillno.Text & "' AND cmpny_name='" & My.Settings.company_selected & "'")
+            drinfo = frmMain.dtpurinfo.Select("invoice_no ='" & frmMain.Uc_purchase1.txtbillno.Text & "' AND cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
             If drinfo.Count > 0 Then
                 drinfo(0).Item("bill_from") = frmMain.Uc_purchase1.cmb_billfrm.SelectedItem.ToString
                 drinfo(0).Item("invoice_no") = frmMain.Uc_purchase1.txtbillno.Text
@@ -63,7 +63,7 @@ Partial Module Purchase_module
                 End If
             End If
             Dim drbill() As DataRow
-            drbill = frmMain.dtpurdet.Select("invoice_no ='" & frmMain.Uc_purchase1.txtbillno.Text & "' AND cmpny_name='" & My.Settings.company_selected & "'")
+            drbill = frmMain.dtpurdet.Select("invoice_no ='" & frmMain.Uc_purchase1.txtbillno.Text & "' AND cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
             If drbill.Count > 0 Then
                 ' Saved detail rows and grid rows are paired by position. The grid must have at
                 ' least as many rows as drbill, in the same item order. Grid rows beyond
@@ -88,7 +88,7 @@ Partial Module Purchase_module
                     ' Reads the quantities saved before this edit so they can be subtracted from
                     ' stock. If no saved row matches item name and code, both stay 0 and the new
                     ' quantity is simply added.
-                    Dim dtqty_unit As DataRow() = frmMain.dtpurdet.Select("invoice_no ='" & frmMain.Uc_purchase1.txtbillno.Text & "' and item_name = '" + frmMain.Uc_purchase1.dgvbill.Rows(i).Cells("ITEM_NAME").Value & "' AND item_code='" + frmMain.Uc_purchase1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" & My.Settings.company_selected & "'")
+                    Dim dtqty_unit As DataRow() = frmMain.dtpurdet.Select("invoice_no ='" & frmMain.Uc_purchase1.txtbillno.Text & "' and item_name = '" + frmMain.Uc_purchase1.dgvbill.Rows(i).Cells("ITEM_NAME").Value & "' AND item_code='" + frmMain.Uc_purchase1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
                     If dtqty_unit.Count > 0 Then
                         qty_unit = dtqty_unit(0).Item("qty_unit")
                         qty_subunit = dtqty_unit(0).Item("qty_subunit")
@@ -96,7 +96,7 @@ Partial Module Purchase_module
                     End If
                     ' drinfo is reused here for dead-stock rows of the same item. Stock is only
                     ' touched when the grid row's unit equals the stock row's unit.
-                    drinfo = frmMain.dtstock.Select("item_name = '" + frmMain.Uc_purchase1.dgvbill.Rows(i).Cells("ITEM_NAME").Value & "' AND item_code='" + frmMain.Uc_purchase1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" & My.Settings.company_selected & "' AND deadstock = 'yes'")
+                    drinfo = frmMain.dtstock.Select("item_name = '" + frmMain.Uc_purchase1.dgvbill.Rows(i).Cells("ITEM_NAME").Value & "' AND item_code='" + frmMain.Uc_purchase1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "' AND deadstock = 'yes'")
                     If drinfo.Count > 0 Then
                         ' In the dead-stock branch, or_qty is the old saved subunit count, not the
                         ' new one.
@@ -114,7 +114,7 @@ Partial Module Purchase_module
                     End If
                     ' Same adjustment for the live-stock row, which is selected separately. If an
                     ' item has both a dead-stock and a live-stock row, both are changed.
-                    drinfo = frmMain.dtstock.Select("item_name = '" + frmMain.Uc_purchase1.dgvbill.Rows(i).Cells("ITEM_NAME").Value & "'  AND item_code='" + frmMain.Uc_purchase1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" & My.Settings.company_selected & "' AND deadstock = 'no'")
+                    drinfo = frmMain.dtstock.Select("item_name = '" + frmMain.Uc_purchase1.dgvbill.Rows(i).Cells("ITEM_NAME").Value & "'  AND item_code='" + frmMain.Uc_purchase1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "' AND deadstock = 'no'")
                     If drinfo.Count > 0 Then
                         ' Here or_qty is the new subunit quantity expressed in units. For example,
                         ' 30 subunits with sunt 10 gives 3, so the line above would give 20 - 2 +
@@ -141,7 +141,7 @@ Partial Module Purchase_module
             ' Ledger rows tagged 'Sales' for this bill have their credit set to the grand total and
             ' their debit set to zero, as savee posts them. The lookup still uses the old
             ' description, so rows are only rewritten, never added.
-            drsup = frmMain.dtsupled.Select("invoice_no ='" & frmMain.Uc_purchase1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected & "' and description= 'Sales' ")
+            drsup = frmMain.dtsupled.Select("invoice_no ='" & frmMain.Uc_purchase1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "' and description= 'Sales' ")
             If drsup.Count > 0 Then
                 For Each drrow As DataRow In drsup
                     drrow.Item("invoice_no") = frmMain.Uc_purchase1.txtbillno.Text
@@ -157,7 +157,7 @@ Partial Module Purchase_module
             Dim drpay() As DataRow
             ' Payment ledger rows are rewritten the same way. The debit is the amount paid:
             ' txtpaid for Credit, and the full grand total for Cash or RTGS.
-            drpay = frmMain.dtsupled.Select("invoice_no ='" & frmMain.Uc_purchase1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected & "' and description= 'Payment'")
+            drpay = frmMain.dtsupled.Select("invoice_no ='" & frmMain.Uc_purchase1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "' and description= 'Payment'")
             If drpay.Count > 0 Then
                 For Each drrow As DataRow In drpay
                     drrow.Item("invoice_no") = frmMain.Uc_purchase1.txtbillno.Text

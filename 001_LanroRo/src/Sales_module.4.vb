@@ -216,7 +216,7 @@ Partial Module Sales_module
                         ' Every earlier sale of this customer code in the selected company is
                         ' counted, whatever its pay mode. A cash bill adds 0 to the total but
                         ' still adds 1 to the bill count.
-                        rowfound_stock = frmMain.dtsaleinfo.Select("cust_code = '" & frmMain.UcSales1.txtcustcode.Text & "'and cmpny_name='" & My.Settings.company_selected & "' ")
+                        rowfound_stock = frmMain.dtsaleinfo.Select("cust_code = '" & frmMain.UcSales1.txtcustcode.Text & "'and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "' ")
                         If rowfound_stock.Count > 0 Then
 
                             For i As Integer = 0 To rowfound_stock.Count - 1 Step 1
@@ -385,7 +385,7 @@ Partial Module Sales_module
                     ' is.
                     If easysell_class.dead_stock Then
                         Dim rowfound_stock() As DataRow
-                        rowfound_stock = frmMain.dtstock.Select("item_code = '" & frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' and cmpny_name='" & My.Settings.company_selected & "' AND deadstock = 'yes'")
+                        rowfound_stock = frmMain.dtstock.Select("item_code = '" & frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "' AND deadstock = 'yes'")
                         Dim UNITUPDATE As Integer
                         If rowfound_stock.Count > 0 Then
                             ' The sub-unit calculation runs only when the line's unit is the
@@ -419,7 +419,7 @@ Partial Module Sales_module
                         ' This works the same as the dead-stock branch above but changes rows
                         ' marked deadstock = 'no'.
                         Dim rowfound_stock() As DataRow
-                        rowfound_stock = frmMain.dtstock.Select("item_code = '" & frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" & My.Settings.company_selected & "' AND deadstock = 'no'")
+                        rowfound_stock = frmMain.dtstock.Select("item_code = '" & frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "' AND deadstock = 'no'")
                         Dim UNITUPDATE As Integer
                         If rowfound_stock.Count > 0 Then
                             If frmMain.UcSales1.dgvbill.Rows(i).Cells("unit").Value = rowfound_stock(0)("unit") And unit_sub <> "" Then

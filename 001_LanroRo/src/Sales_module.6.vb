@@ -159,7 +159,7 @@ Partial Module Sales_module
         frmMain.UcSales1.txtbillno.Show()
         ' If nothing is selected, the filter compares invoice_no with an empty string. No row then
         ' matches, and only the control swap above takes effect.
-        Dim custcoderowsearch = frmMain.dtsaleinfo.Select("invoice_no = '" & frmMain.UcSales1.cmb_billno.SelectedItem & "' and cmpny_name='" & My.Settings.company_selected & "'")
+        Dim custcoderowsearch = frmMain.dtsaleinfo.Select("invoice_no = '" & frmMain.UcSales1.cmb_billno.SelectedItem & "' and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
         If custcoderowsearch.Count > 0 Then
             ' Any exception inside this block ends the load at that point without a message.
             ' Fields and rows already filled stay as they are.

@@ -75,7 +75,7 @@ Partial Module Sales_module
                 Dim sale_info_rows() As DataRow
                 ' The header is found by invoice number plus selected company, and only the first
                 ' match is edited.
-                sale_info_rows = frmMain.dtsaleinfo.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "' and cmpny_name='" & My.Settings.company_selected & "'")
+                sale_info_rows = frmMain.dtsaleinfo.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "' and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
                 If sale_info_rows.Count > 0 Then
                     sale_info_rows(0).Item("bill_to") = frmMain.UcSales1.cmb_billto.SelectedItem.ToString
                     sale_info_rows(0).Item("invoice_no") = frmMain.UcSales1.txtbillno.Text
@@ -121,7 +121,7 @@ Partial Module Sales_module
                 ' Line items are matched by position, so stored entry i gets grid row i in the
                 ' order Select returns them. The grid must hold at least as many rows as there are
                 ' stored entries, and grid rows beyond that count are not written.
-                sale_entry_rows = frmMain.dtsaledet.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected & "'")
+                sale_entry_rows = frmMain.dtsaledet.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
 
                 If sale_entry_rows.Count > 0 Then
                     For i As Integer = 0 To sale_entry_rows.Count - 1
@@ -157,7 +157,7 @@ Partial Module Sales_module
                             Dim sale_ent_rows() As DataRow
                             ' Reads this item's stored entry before its qty is overwritten further
                             ' down, so the old sale can be added back to stock.
-                            sale_ent_rows = frmMain.dtsaledet.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "' and item_name = '" + frmMain.UcSales1.dgvbill.Rows(i).Cells("ITEM_NAME").Value & "' AND item_code='" + frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" & My.Settings.company_selected & "'")
+                            sale_ent_rows = frmMain.dtsaledet.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "' and item_name = '" + frmMain.UcSales1.dgvbill.Rows(i).Cells("ITEM_NAME").Value & "' AND item_code='" + frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
                             If sale_ent_rows.Count > 0 Then
                                 ' splitQty's element 0 is taken as whole units and element 1 as
                                 ' subunits, so a stored "5" gives 5 and 0.
@@ -176,10 +176,10 @@ Partial Module Sales_module
                             ' The dead_stock flag decides whether the deadstock 'yes' rows or the
                             ' 'no' rows are adjusted.
                             If (easysell_class.dead_stock = True) Then
-                                stk_rows = frmMain.dtstock.Select("item_name = '" + frmMain.UcSales1.dgvbill.Rows(i).Cells("ITEM_NAME").Value & "' AND item_code='" + frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" & My.Settings.company_selected & "' AND deadstock = 'yes'")
+                                stk_rows = frmMain.dtstock.Select("item_name = '" + frmMain.UcSales1.dgvbill.Rows(i).Cells("ITEM_NAME").Value & "' AND item_code='" + frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "' AND deadstock = 'yes'")
 
                             Else
-                                stk_rows = frmMain.dtstock.Select("item_name = '" + frmMain.UcSales1.dgvbill.Rows(i).Cells("ITEM_NAME").Value & "'  AND item_code='" + frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" & My.Settings.company_selected & "' AND deadstock = 'no'")
+                                stk_rows = frmMain.dtstock.Select("item_name = '" + frmMain.UcSales1.dgvbill.Rows(i).Cells("ITEM_NAME").Value & "'  AND item_code='" + frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "' AND deadstock = 'no'")
                             End If
 
 
@@ -244,7 +244,7 @@ Partial Module Sales_module
                 Dim cust_led_rows() As DataRow
                 ' Only this invoice's 'Sales' ledger rows are taken, and each is rewritten to
                 ' debit the customer with the grand total.
-                cust_led_rows = frmMain.dtcustled.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected & "' and description= 'Sales' ")
+                cust_led_rows = frmMain.dtcustled.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "' and description= 'Sales' ")
                 If cust_led_rows.Count > 0 Then
                     For Each row As DataRow In cust_led_rows
                         row("invoice_no") = frmMain.UcSales1.txtbillno.Text
@@ -265,7 +265,7 @@ Partial Module Sales_module
                 ' Payment rows come from the same dtcustled table. The credit amount follows the
                 ' pay mode: the paid box for Credit, and the grand total for Cash and RTGS. Any
                 ' other mode leaves particular, credit and debit unchanged.
-                acc_led_rows = frmMain.dtcustled.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected & "' and description= 'Payment'")
+                acc_led_rows = frmMain.dtcustled.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "' and description= 'Payment'")
                 If acc_led_rows.Count > 0 Then
                     For Each row As DataRow In acc_led_rows
                         row("invoice_no") = frmMain.UcSales1.txtbillno.Text
@@ -325,7 +325,7 @@ Partial Module Sales_module
                 ' This path updates the header and line items only. It makes no stock or ledger
                 ' changes and produces no report.
                 Dim sale_info_rows() As DataRow
-                sale_info_rows = frmMain.dtsaleinfo.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "' and cmpny_name='" & My.Settings.company_selected & "'")
+                sale_info_rows = frmMain.dtsaleinfo.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "' and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
                 If sale_info_rows.Count > 0 Then
                     sale_info_rows(0).Item("bill_to") = frmMain.UcSales1.cmb_billto.SelectedItem.ToString
                     sale_info_rows(0).Item("invoice_no") = frmMain.UcSales1.txtbillno.Text
@@ -361,7 +361,7 @@ Partial Module Sales_module
                 'saleentry updating
                 Dim sale_entry_rows() As DataRow
                 ' Same positional matching as above: stored entry i takes grid row i.
-                sale_entry_rows = frmMain.dtsaledet.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected & "'")
+                sale_entry_rows = frmMain.dtsaledet.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
                 If sale_entry_rows.Count > 0 Then
                     For i As Integer = 0 To sale_entry_rows.Count - 1
                         sale_entry_rows(i).Item("item_code") = frmMain.UcSales1.dgvbill.Rows(i).Cells("Item_Code").Value

@@ -10,13 +10,13 @@ Partial Module Sales_module
         Dim y, total_rows As Integer
         Try
             If MessageBox.Show("Are you sure want to delete?", "BeltaRen EasySell", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                Dim rows1() As DataRow = frmMain.dtsaledet.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected & "'")
+                Dim rows1() As DataRow = frmMain.dtsaledet.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
                 ' When nothing matches, Count - 1 is -1, so the loop body does not run.
                 total_rows = rows1.Count - 1
                 For y = 0 To total_rows
                     rows1(y).Delete()
                 Next
-                Dim rows2() As DataRow = frmMain.dtsaleinfo.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected & "'")
+                Dim rows2() As DataRow = frmMain.dtsaleinfo.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "'and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
                 total_rows = rows2.Count - 1
                 For y = 0 To total_rows
                     rows2(y).Delete()
@@ -86,7 +86,7 @@ Partial Module Sales_module
             frmMain.UcSales1.btndel.Hide()
             frmMain.UcSales1.btndelete.Show()
             frmMain.UcSales1.txtbillno.Show()
-            Dim row() As DataRow = frmMain.dtsaleinfo.Select("invoice_no = '" + frmMain.UcSales1.cmbdel.SelectedItem + "'and cmpny_name='" & My.Settings.company_selected & "'")
+            Dim row() As DataRow = frmMain.dtsaleinfo.Select("invoice_no = '" + frmMain.UcSales1.cmbdel.SelectedItem + "'and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
             ' If no header matches, the fields keep their values and only the totals are
             ' recalculated.
             If row.Count > 0 Then
@@ -163,7 +163,7 @@ Partial Module Sales_module
                 Next
                 ' Finds this item's saved detail row in the current invoice; a new bill finds
                 ' none, so the saved quantity stays 0.
-                Dim already_added_itms As DataRow() = frmMain.dtsaledet.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "' and item_name = '" + frmMain.UcSales1.dgvbill.Rows(i).Cells("ITEM_NAME").Value & "' AND item_code='" + frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" + My.Settings.company_selected + "'")
+                Dim already_added_itms As DataRow() = frmMain.dtsaledet.Select("invoice_no ='" & frmMain.UcSales1.txtbillno.Text & "' and item_name = '" + frmMain.UcSales1.dgvbill.Rows(i).Cells("ITEM_NAME").Value & "' AND item_code='" + frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' AND cmpny_name='" + My.Settings.company_selected.Replace("'", "''") + "'")
                 qty = 0
                 qty_in_subunit = 0
                 If already_added_itms.Count > 0 Then
@@ -177,7 +177,7 @@ Partial Module Sales_module
                 End If
                 ' The stock row is matched by item code, non-dead stock, company and the unit of
                 ' the grid's current row.
-                Dim existing_itms As DataRow() = frmMain.dtstock.Select("item_code = '" & frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' AND deadstock = 'no' and cmpny_name='" & My.Settings.company_selected & "'and unit='" & frmMain.UcSales1.dgvbill.Rows(frmMain.UcSales1.dgvbill.CurrentCell.RowIndex).Cells("unit").Value & "'")
+                Dim existing_itms As DataRow() = frmMain.dtstock.Select("item_code = '" & frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' AND deadstock = 'no' and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'and unit='" & frmMain.UcSales1.dgvbill.Rows(frmMain.UcSales1.dgvbill.CurrentCell.RowIndex).Cells("unit").Value & "'")
                 If existing_itms.Count > 0 Then
                     ' Available stock is qty_unit plus the saved quantity; for example, qty_unit 3
                     ' with 2 saved allows 5. When none is available, the current row's viewqty is

@@ -1902,7 +1902,7 @@ Module report_module
                 ' Count - 2 skips the staging grid's last row, like the other hidden grids. Rows are
                 ' taken from the last up, so a row inserted below moves only rows already filled.
                 For i As Integer = dtgrep.Rows.Count - 2 To 0 Step -1
-                    Dim strowdet() As DataRow = frmMain.dtsaledet.Select("invoice_no ='" & dtgrep.Rows(i).Cells("bill_id").Value & "'  and cmpny_name='" & My.Settings.company_selected & "'")
+                    Dim strowdet() As DataRow = frmMain.dtsaledet.Select("invoice_no ='" & dtgrep.Rows(i).Cells("bill_id").Value & "'  and cmpny_name='" & Replace(My.Settings.company_selected, "'", "''") & "'")
                     For Each srowdet As DataRow In strowdet.Reverse()
                         ' Each detail row of the invoice gets a grid row of its own, in order: the
                         ' last fills the invoice's row, each one before it a copy inserted above.
