@@ -107,9 +107,9 @@ Partial Module Purchase_module
                             ' Discount amount for the whole quantity, e.g. qty 2, disc 10, price
                             ' 100 gives 2*10*100/100 = 20.
                             disc_val = CDbl(dr("qty_unit") * dr("disc") * dr("price")) / 100
-                            ' GST is applied to price less disc_val, e.g. with the numbers above
-                            ' and gst 18: 2*18*(100-20)/100 = 28.8.
-                            gst_val = CDbl(dr("qty_unit") * dr("gst") * (CDbl(dr("price")) - disc_val)) / 100
+                            ' GST is applied to the whole-quantity price less disc_val, e.g. with the
+                            ' numbers above and gst 18: 18*(2*100-20)/100 = 32.4.
+                            gst_val = CDbl(dr("gst") * (CDbl(dr("qty_unit") * dr("price")) - disc_val)) / 100
 
                             ' Values must follow the grid's column order. The fixed "0", "-" and
                             ' "N.A" entries fill columns that the stored line item doesn't supply,
@@ -130,6 +130,7 @@ Partial Module Purchase_module
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

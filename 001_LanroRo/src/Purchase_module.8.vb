@@ -44,9 +44,9 @@ Partial Module Purchase_module
                             ' × 50 / 100 = 10.
                             disamt = (row.Item("qty_unit") * row.Item("disc") * row.Item("price")) / 100
                             Dim tax As Double
-                            ' With the values above and gst 5, this gives 2 × 5 × (50 − 10) / 100
-                            ' = 4.
-                            tax = (row.Item("qty_unit") * row.Item("gst") * (CDbl(row.Item("price")) - disamt)) / 100
+                            ' With the values above and gst 5, this gives 5 × (2 × 50 − 10) / 100
+                            ' = 4.5.
+                            tax = (row.Item("gst") * (CDbl(row.Item("qty_unit") * row.Item("price")) - disamt)) / 100
                             ' The element order must match the dgvbill column order; price sits at
                             ' position 5, which dgchng relies on. The stored item_tot_amt is used
                             ' as it is, not recomputed.

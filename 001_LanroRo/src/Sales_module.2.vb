@@ -345,9 +345,9 @@ Partial Module Sales_module
                             ' Here AMOUNT is QTY × PRICE, with no sub-unit part.
                             frmMain.UcSales1.dgvbill.Rows(i).Cells("AMOUNT").Value = Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("QTY").Value) * Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("PRICE").Value)
                             frmMain.UcSales1.dgvbill.Rows(i).Cells("discamt").Value = Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("QTY").Value) * Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("PRICE").Value) * CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("disc").Value) / 100
-                            ' GST is QTY × (PRICE − discamt) × gst / 100, subtracting the line's
-                            ' total discount from the unit price.
-                            frmMain.UcSales1.dgvbill.Rows(i).Cells("GST_VALUE").Value = Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("QTY").Value) * (CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("PRICE").Value) - CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("discamt").Value)) * CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("gst").Value) / 100
+                            ' GST is (QTY × PRICE − discamt) × gst / 100, on the line's amount
+                            ' less its total discount.
+                            frmMain.UcSales1.dgvbill.Rows(i).Cells("GST_VALUE").Value = (Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("QTY").Value) * CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("PRICE").Value) - CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("discamt").Value)) * CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("gst").Value) / 100
                             ' qty_subunit grows by the unit's sub-unit factor unit_sub, not by the
                             ' typed sub-unit count.
                             frmMain.UcSales1.dgvbill.Rows(i).Cells("qty_subunit").Value = Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qty_subunit").Value) + Val(unit_sub)

@@ -203,11 +203,11 @@ Partial Module Sales_module
                 ' Sub-units are priced at price / subunit; for example, qty 2, qty_subunit 6,
                 ' price 120 and subunit 12 give 240 + 60 = 300.
                 frmMain.UcSales1.dgvbill.Rows(i).Cells("AMOUNT").Value = (CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("QTY").Value) * CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("PRICE").Value)) + (CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("qty_subunit").Value) * (CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("PRICE").Value) / subunit))
-                ' Discount and tax use viewqty directly, and tax is charged on price less discamt.
-                ' For example, viewqty 2, price 100 and disc 10 give discamt 20, and with gst 18
-                ' the tax is 2 × (100 − 20) × 18 / 100 = 28.8.
+                ' Discount and tax use viewqty directly, and tax is charged on viewqty times price
+                ' less discamt. For example, viewqty 2, price 100 and disc 10 give discamt 20, and
+                ' with gst 18 the tax is (2 × 100 − 20) × 18 / 100 = 32.4.
                 frmMain.UcSales1.dgvbill.Rows(i).Cells("discamt").Value = (CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("viewqty").Value) * CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("PRICE").Value * CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("disc").Value))) / 100
-                frmMain.UcSales1.dgvbill.Rows(i).Cells("GST_VALUE").Value = (CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("viewqty").Value) * (CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("PRICE").Value) - CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("discamt").Value)) * CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("gst").Value)) / 100
+                frmMain.UcSales1.dgvbill.Rows(i).Cells("GST_VALUE").Value = ((CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("viewqty").Value) * CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("PRICE").Value) - CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("discamt").Value)) * CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("gst").Value)) / 100
                 ' Totals are refreshed after each line, so they stay current even if a later line
                 ' exits the loop.
                 calculationForTotal()

@@ -319,6 +319,28 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub ReopenedBillShowsTheGstOfItsDiscountedLine()
+        Dim added As Double, shown As Double
+        Ui.Run(Sub()
+                   Dim main = PurOpen()
+                   main.menu_purchase.PerformClick()
+                   Dim p = main.Uc_purchase1
+                   p.txtsupname.Text = "Fresh Farms  (Market Road)"
+                   PurLine(p, "Rice 5kg", "2", "100", "120", Sub() p.txtdisc.Text = "10")
+                   added = Val(p.dgvbill.Rows(0).Cells("GST_VALUE").Value)
+                   p.cmbpay.SelectedItem = "Cash"
+                   Ui.Press("No")
+                   p.btnsave.PerformClick()
+                   Ui.Press("Yes")
+                   p.btnmodify.PerformClick()
+                   p.cmb_billno.SelectedItem = "SL1"
+                   shown = Val(p.dgvbill.Rows(0).Cells("GST_VALUE").Value)
+               End Sub)
+        ' 2 × 100 less 10 %: 180, and 5 % GST on it: 9, as when the line was added.
+        Assert.Equal({9.0, 9.0}, {added, shown})
+    End Sub
+
+    <Fact>
     Public Sub RulesOtherStateGroupPricesSubunitsAndRefusals()
         Dim seen As New List(Of String)
         Dim main As LanroRo.frmMain = Nothing
