@@ -56,6 +56,12 @@ Partial Module Purchase_module
     Public Sub gstTypeChange()
         If frmMain.Uc_purchase1.cmb_billfrm.SelectedItem = "Home" Then
             Try
+                ' Both halves are read before IGST is zeroed, so IGST 18 gives CGST 9 and SGST 9.
+                ' If IGST is not numeric, the enabled states and amounts are left as they were.
+                frmMain.Uc_purchase1.txtcgst.Text = frmMain.Uc_purchase1.txtigst.Text / 2
+                frmMain.Uc_purchase1.txtsgst.Text = frmMain.Uc_purchase1.txtigst.Text / 2
+                frmMain.Uc_purchase1.txtigst.Text = 0.0
+
                 frmMain.Uc_purchase1.txtigst.Enabled = False
                 frmMain.Uc_purchase1.lbligst.Enabled = False
 
@@ -64,18 +70,17 @@ Partial Module Purchase_module
                 frmMain.Uc_purchase1.txtsgst.Enabled = True
                 frmMain.Uc_purchase1.lblsgst.Enabled = True
 
-                ' Both halves are read before IGST is zeroed, so IGST 18 gives CGST 9 and SGST 9.
-                ' If IGST is not numeric, the boxes are already enabled but the amounts are left
-                ' as they were.
-                frmMain.Uc_purchase1.txtcgst.Text = frmMain.Uc_purchase1.txtigst.Text / 2
-                frmMain.Uc_purchase1.txtsgst.Text = frmMain.Uc_purchase1.txtigst.Text / 2
-                frmMain.Uc_purchase1.txtigst.Text = 0.0
-
             Catch ex As Exception
             End Try
 
         ElseIf frmMain.Uc_purchase1.cmb_billfrm.SelectedItem = "Away" Then
             Try
+                ' CDbl makes this numeric addition rather than string joining, so 9 and 9 give 18,
+                ' not "99".
+                frmMain.Uc_purchase1.txtigst.Text = CDbl(frmMain.Uc_purchase1.txtcgst.Text) + CDbl(frmMain.Uc_purchase1.txtsgst.Text)
+                frmMain.Uc_purchase1.txtcgst.Text = 0.0
+                frmMain.Uc_purchase1.txtsgst.Text = 0.0
+
                 frmMain.Uc_purchase1.txtigst.Enabled = True
                 frmMain.Uc_purchase1.lbligst.Enabled = True
 
@@ -83,11 +88,6 @@ Partial Module Purchase_module
                 frmMain.Uc_purchase1.lblcgst.Enabled = False
                 frmMain.Uc_purchase1.txtsgst.Enabled = False
                 frmMain.Uc_purchase1.lblsgst.Enabled = False
-                ' CDbl makes this numeric addition rather than string joining, so 9 and 9 give 18,
-                ' not "99".
-                frmMain.Uc_purchase1.txtigst.Text = CDbl(frmMain.Uc_purchase1.txtcgst.Text) + CDbl(frmMain.Uc_purchase1.txtsgst.Text)
-                frmMain.Uc_purchase1.txtcgst.Text = 0.0
-                frmMain.Uc_purchase1.txtsgst.Text = 0.0
             Catch ex As Exception
             End Try
         End If

@@ -29,6 +29,10 @@ Partial Module Sales_module
     Public Sub gstTypeChange()
         If frmMain.UcSales1.cmb_billto.SelectedItem = "Home" Then
             Try
+                frmMain.UcSales1.txtcgst.Text = frmMain.UcSales1.txtigst.Text / 2
+                frmMain.UcSales1.txtsgst.Text = frmMain.UcSales1.txtigst.Text / 2
+                frmMain.UcSales1.txtigst.Text = "0"
+
                 frmMain.UcSales1.txtigst.Enabled = False
                 frmMain.UcSales1.lbligst.Enabled = False
 
@@ -37,18 +41,18 @@ Partial Module Sales_module
                 frmMain.UcSales1.txtsgst.Enabled = True
                 frmMain.UcSales1.lblsgst.Enabled = True
 
-                frmMain.UcSales1.txtcgst.Text = frmMain.UcSales1.txtigst.Text / 2
-                frmMain.UcSales1.txtsgst.Text = frmMain.UcSales1.txtigst.Text / 2
-                frmMain.UcSales1.txtigst.Text = "0"
-
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
         ElseIf frmMain.UcSales1.cmb_billto.SelectedItem = "Away" Then
-            ' If the tax text is not numeric, the conversion throws and the catch swallows it, but
-            ' the enabled states set above stay changed.
+            ' If the tax text is not numeric, the conversion throws before any field or enabled
+            ' state changes, and the message is shown.
             Try
+                frmMain.UcSales1.txtigst.Text = CDbl(frmMain.UcSales1.txtcgst.Text) + CDbl(frmMain.UcSales1.txtsgst.Text)
+                frmMain.UcSales1.txtcgst.Text = "0"
+                frmMain.UcSales1.txtsgst.Text = "0"
+
                 frmMain.UcSales1.txtigst.Enabled = True
                 frmMain.UcSales1.lbligst.Enabled = True
 
@@ -56,12 +60,8 @@ Partial Module Sales_module
                 frmMain.UcSales1.lblcgst.Enabled = False
                 frmMain.UcSales1.txtsgst.Enabled = False
                 frmMain.UcSales1.lblsgst.Enabled = False
-
-                frmMain.UcSales1.txtigst.Text = CDbl(frmMain.UcSales1.txtcgst.Text) + CDbl(frmMain.UcSales1.txtsgst.Text)
-                frmMain.UcSales1.txtcgst.Text = "0"
-                frmMain.UcSales1.txtsgst.Text = "0"
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
         End If
