@@ -60,6 +60,7 @@ Partial Module Sales_module
                     frmMain.UcSales1.txtqty.Text = "1"
                     ' The gst list gets a placeholder and the item's rate, which is then selected
                     ' so the rate applies without user input.
+                    frmMain.UcSales1.cmbgst.Items.Clear()
                     frmMain.UcSales1.cmbgst.Items.Add("-select-")
                     frmMain.UcSales1.cmbgst.Items.Add(drItem(0)("gst"))
 
@@ -199,7 +200,7 @@ Partial Module Sales_module
     Public Sub qtyChange()
         Dim qty As Double = 0
         Dim subunit As Double = 0
-        Dim subunitnew As Double
+        Dim subunitnew As Double = 1
         Dim ans As String()
         ' Element 0 is used as whole units and element 1 as sub-units; both are converted
         ' implicitly to Double.
@@ -232,6 +233,8 @@ Partial Module Sales_module
                             frmMain.UcSales1.txtqty.Focus()
                             MessageBox.Show("Only " + CStr(Val(drItem(0)("qty_unit"))) + " in stock.", "Beltaren EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             frmMain.UcSales1.txtqty.Text = CStr(Val(drItem(0)("qty_unit")))
+                            qty = Val(drItem(0)("qty_unit"))
+                            subunit = 0
                             easysell_class.not_stock = True
                         Else
                             easysell_class.not_stock = False
@@ -249,6 +252,8 @@ Partial Module Sales_module
 
                             MessageBox.Show("Only " + CStr(Val(drItem(0)("qty_unit"))) + " in stock.", "Beltaren EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             frmMain.UcSales1.txtqty.Text = CStr(Val(drItem(0)("qty_unit")))
+                            qty = Val(drItem(0)("qty_unit"))
+                            subunit = 0
 
                             easysell_class.not_stock = True
 
@@ -272,8 +277,8 @@ Partial Module Sales_module
                        And txt("cmpny_name") = My.Settings.company_selected
                        Select txt)
 
-        ' If several rows match, the last one decides subunitnew; if none match, it keeps the
-        ' Double default of 0.
+        ' If several rows match, the last one decides subunitnew; if none match, it keeps its
+        ' starting value of 1.
         For Each arow As DataRow In qryUnit
 
             ' An empty subunit means the unit has no sub-units, and it is treated as one per unit.

@@ -147,7 +147,8 @@ Partial Module Sales_module
             ElseIf Not IsNumeric(frmMain.UcSales1.dgvbill.Item("PRICE", i).Value) Then
                 frmMain.UcSales1.dgvbill.Item(4, i).Value = "0"
             Else
-                Dim qty, qty_in_subunit, subunit As Double
+                Dim qty, qty_in_subunit As Double
+                Dim subunit As Double = 1
                 Dim qty1 As Integer
                 qty1 = 0
                 ' subunit is the number of sub-units per unit of the line's unit: 1 when the unit

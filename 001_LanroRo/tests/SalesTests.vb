@@ -350,7 +350,7 @@ Public Class SalesTests
                    Ui.Press("OK")
                    SalesLine(main, "Soap  (ITEM2)", "150")
                    rows = s.dgvbill.RowCount
-                   overStock = s.txtqty.Text
+                   overStock = s.txtqty.Text & " " & s.txtprice.Text
                    ' 1 BOX and 5 PKT of 10 to a BOX: 250 + 5 × 25, and 5% GST on it
                    SalesLine(main, "Rice 5kg  (ITEM1)", "1.5")
                    subLine = s.dgvbill.Rows(0).Cells("AMOUNT").Value & " " & s.dgvbill.Rows(0).Cells("GST_VALUE").Value
@@ -370,7 +370,8 @@ Public Class SalesTests
         Assert.Equal("Enter Customer details", noCustomer)
         Assert.Equal({"Only 100 in stock.", "Bill no. already exist."}, Ui.Messages.Where(Function(m) m.StartsWith("Only") Or m.StartsWith("Bill no")).Reverse().Take(2).Reverse())
         Assert.Equal(0, rows)
-        Assert.Equal("100", overStock)
+        ' the price is worked out for the 100 in stock at 30 each
+        Assert.Equal("100 3000.00", overStock)
         Assert.Equal("375.00 18.75", subLine)
         Assert.Equal("409", grand)
         Assert.Equal("165", stock)
