@@ -297,20 +297,18 @@ Module PurchaseHistry_Module
         End Try
     End Sub
     ''' <summary>
-    ''' Shows purchases whose invoice date text contains the current month's abbreviation.
+    ''' Shows purchases whose invoice date is in the current month of the current year.
     ''' Exceptions are swallowed, and an empty result leaves the grid empty without a message.
     ''' </summary>
     Public Sub thsmnthsaleshistry()
         Dim this_month As String
         Try
             frmMain.Uc_PurchaseHistory1.dgv_Purchase_histry.Rows.Clear()
-            ' The "MMM" abbreviation comes from the current culture, so the match only works if
-            ' inv_date's text uses the same month names.
             this_month = DateTime.Now.ToString("MMM")
-            ' Like turns inv_date into text and matches "-Mon-" anywhere in it, for example
-            ' "*-Mar-*". The year is not part of the pattern, so that month of every year matches.
+            ' The month and year of inv_date are compared with the current date, so only this
+            ' month of this year matches.
             Dim data = From sales As DataRow In frmMain.dtpurinfo.Rows Join sales1 As DataRow In frmMain.dtpurdet.Rows
-                       On sales("invoice_no") Equals sales1("invoice_no") Where sales("cmpny_name") = My.Settings.company_selected And sales1("cmpny_name") = My.Settings.company_selected And sales("inv_date") Like "*-" & this_month & "-*"
+                       On sales("invoice_no") Equals sales1("invoice_no") Where sales("cmpny_name") = My.Settings.company_selected And sales1("cmpny_name") = My.Settings.company_selected AndAlso CDate(sales("inv_date")).Month = Date.Now.Month AndAlso CDate(sales("inv_date")).Year = Date.Now.Year
                        Select sales1, sales
             For Each sales_data In data
                 Dim itm_price As Double = CDbl(sales_data.sales1("qty_unit") * sales_data.sales1("disc") * sales_data.sales1("price")) / 100
@@ -323,7 +321,7 @@ Module PurchaseHistry_Module
         End Try
     End Sub
     ''' <summary>
-    ''' Same as thsmnthsaleshistry but for the month 30 days back. this_month is computed here but
+    ''' Same as thsmnthsaleshistry but for the previous month. this_month is computed here but
     ''' the query does not use it.
     ''' </summary>
     Public Sub lastmonth()
@@ -332,11 +330,11 @@ Module PurchaseHistry_Module
 
             frmMain.Uc_PurchaseHistory1.dgv_Purchase_histry.Rows.Clear()
             this_month = DateTime.Now.ToString("MMM")
-            ' Going back 30 days does not always reach the previous month; on day 31 of a 31-day
-            ' month it lands on day 1 of the same month.
-            last_month = Now.AddDays(-30).ToString("MMM")
+            ' The month and year of inv_date are compared with those of the previous month.
+            Dim prevdt As Date = Now.AddMonths(-1)
+            last_month = prevdt.ToString("MMM")
             Dim data = From sales As DataRow In frmMain.dtpurinfo.Rows Join sales1 As DataRow In frmMain.dtpurdet.Rows
-                       On sales("invoice_no") Equals sales1("invoice_no") Where sales("cmpny_name") = My.Settings.company_selected And sales1("cmpny_name") = My.Settings.company_selected And sales("inv_date") Like "*-" & last_month & "-*"
+                       On sales("invoice_no") Equals sales1("invoice_no") Where sales("cmpny_name") = My.Settings.company_selected And sales1("cmpny_name") = My.Settings.company_selected AndAlso CDate(sales("inv_date")).Month = prevdt.Month AndAlso CDate(sales("inv_date")).Year = prevdt.Year
                        Select sales1, sales
             For Each sales_data In data
                 Dim itm_price As Double = CDbl(sales_data.sales1("qty_unit") * sales_data.sales1("disc") * sales_data.sales1("price")) / 100

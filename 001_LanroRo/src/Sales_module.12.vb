@@ -55,11 +55,9 @@ Partial Module Sales_module
                 For Each dr2 As DataRow In frmMain.dtsaledet.Rows
 
                     If dr("invoice_no") = dr2("invoice_no") Then
-                        ' The month test is a Like match on the text of inv_date with the
-                        ' abbreviated month name between hyphens. A date text without that pattern
-                        ' never matches, and the year is not checked, so the same month of any
-                        ' year is included.
-                        If dr("inv_date") Like ("*" & "-" & mnth & "-" & "*") Then
+                        ' The month test compares the month and year of inv_date with the
+                        ' current date, so only sales from this month of this year are included.
+                        If CDate(dr("inv_date")).Month = Date.Now.Month AndAlso CDate(dr("inv_date")).Year = Date.Now.Year Then
                             If dr("cmpny_name") = My.Settings.company_selected Then
                                 Dim dt As Date
                                 dt = dr("inv_date")
@@ -91,21 +89,18 @@ Partial Module Sales_module
                     tot = tot + CDbl(dr("grnd_tot"))
                     totgst = totgst + CDbl(dr("tot_gst_val"))
 
-                    ' The running totals are rounded after every addition. For example, 10.4 +
-                    ' 10.4 gives 10 and then 20, while the exact sum of 20.8 would round to 21.
-                    tot = Math.Round(tot)
-                    totgst = Math.Round(totgst)
-
-                    ' The labels change only when at least one invoice is dated today; otherwise
-                    ' they keep whatever they showed before.
-                    frmMain.Uc_dashboard1.lbltotsale.Text = tot
-                    frmMain.Uc_dashboard1.lbltotgst.Text = totgst
-
                     ' Each of today's invoices adds one chart point, labelled by customer name,
                     ' with the unrounded grnd_tot value.
                     frmMain.Uc_dashboard1.Chart1.Series(0).Points.AddXY(dr("cust_name"), dr("grnd_tot"))
                 End If
             Next
+
+            ' The totals are rounded once, after all of today's invoices are summed. The labels
+            ' are always set, so they show 0 when no invoice is dated today.
+            tot = Math.Round(tot)
+            totgst = Math.Round(totgst)
+            frmMain.Uc_dashboard1.lbltotsale.Text = tot
+            frmMain.Uc_dashboard1.lbltotgst.Text = totgst
 
 
         Catch ex As Exception
@@ -360,7 +355,7 @@ Partial Module Sales_module
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -212,8 +212,8 @@ Public Class PurchaseTests
                    h.btn_Delete.PerformClick()
                    seen.Add(rows())
                End Sub)
-        ' Supplier, item and invoice each find the line; last month finds nothing (30 days back).
-        Assert.Equal({"1", "1", "1", "1", If(Now.AddDays(-30).Month = Now.Month, "1", "0"), "1"}, seen.Take(6))
+        ' Supplier, item and invoice each find the line; last month finds nothing.
+        Assert.Equal({"1", "1", "1", "1", "0", "1"}, seen.Take(6))
         ' 2 of 12 BOX at 240 go back: 480 returned, 2400 left on the line, stock down to 10.
         Assert.Equal("480|2400", seen(6))
         Assert.Equal("0", seen(7))
