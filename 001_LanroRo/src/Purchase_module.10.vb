@@ -122,18 +122,20 @@ Partial Module Purchase_module
 
     ''' <summary>
     ''' Credit left is grand total minus paid, for example 1180 - 500 = 680. If paid exceeds the
-    ''' total, the result goes negative, as in -200. If either box is empty or not numeric, CDbl
-    ''' throws before any assignment, so neither box changes.
+    ''' total, the result goes negative, as in -200. An empty or non-numeric paid box counts as 0
+    ''' and shows 0.00; if the total is empty or not numeric, CDbl throws before any assignment,
+    ''' so neither box changes.
     ''' </summary>
     Sub calCreditAmount()
         Try
             Dim crdamt As Double
-            crdamt = CDbl(frmMain.Uc_purchase1.txtgrndtot.Text) - CDbl(frmMain.Uc_purchase1.txtpaid.Text)
+            Dim paidAmt As Double = If(IsNumeric(frmMain.Uc_purchase1.txtpaid.Text), CDbl(frmMain.Uc_purchase1.txtpaid.Text), 0)
+            crdamt = CDbl(frmMain.Uc_purchase1.txtgrndtot.Text) - paidAmt
             ' The credit box gets the Double's plain ToString, so 680.5 shows as "680.5", not
             ' "680.50". Only the paid box is reformatted to two decimals afterwards.
             frmMain.Uc_purchase1.txtcredit.Text = crdamt
 
-            frmMain.Uc_purchase1.txtpaid.Text = Format(CDbl(frmMain.Uc_purchase1.txtpaid.Text), "0.00")
+            frmMain.Uc_purchase1.txtpaid.Text = Format(paidAmt, "0.00")
         Catch ex As Exception
 
         End Try

@@ -278,13 +278,16 @@ Partial Module Purchase_module
         Next
         frmMain.Uc_purchase1.txttaxtot.Text = tottax
         frmMain.Uc_purchase1.txtdisctot.Text = totdisc
-        ' Only the fields for the current branch are written. The CGST/SGST or IGST boxes from the
-        ' other branch keep whatever value they held before.
+        ' The fields for the current branch are written. The CGST/SGST or IGST boxes from the
+        ' other branch are set to 0.
         If frmMain.Uc_purchase1.cmb_billfrm.SelectedItem = "Home" Then
             frmMain.Uc_purchase1.txtcgst.Text = tottax / 2
             frmMain.Uc_purchase1.txtsgst.Text = tottax / 2
+            frmMain.Uc_purchase1.txtigst.Text = 0
         Else
             frmMain.Uc_purchase1.txtigst.Text = tottax
+            frmMain.Uc_purchase1.txtcgst.Text = 0
+            frmMain.Uc_purchase1.txtsgst.Text = 0
 
         End If
         frmMain.Uc_purchase1.txttot.Text = grndtot

@@ -34,8 +34,8 @@ Partial Module Sales_module
     End Sub
     Sub regexQty()
         ' The class matches any character other than a digit, comma, caret or dot, so text made
-        ' only of those characters passes.
-        If Regex.IsMatch(frmMain.UcSales1.txtqty.Text, "[^0-9,^.]") Then
+        ' only of those characters passes if it also converts to a number.
+        If Regex.IsMatch(frmMain.UcSales1.txtqty.Text, "[^0-9,^.]") OrElse Not IsNumeric(frmMain.UcSales1.txtqty.Text & "0") Then
             MessageBox.Show("Please enter only numbers.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             ' Only the last typed character is dropped, which suits a check run after each
             ' keystroke; an empty box never matches, so Remove is not reached with length zero.
@@ -54,7 +54,7 @@ Partial Module Sales_module
     End Sub
     Sub regexDiscount()
         Try
-            If Regex.IsMatch(frmMain.UcSales1.txtdisc.Text, "[^0-9,^.]") Then
+            If Regex.IsMatch(frmMain.UcSales1.txtdisc.Text, "[^0-9,^.]") OrElse Not IsNumeric(frmMain.UcSales1.txtdisc.Text & "0") Then
                 MessageBox.Show("Please enter only numbers.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 frmMain.UcSales1.txtdisc.Text = frmMain.UcSales1.txtdisc.Text.Remove(frmMain.UcSales1.txtdisc.Text.Length - 1)
                 ' After a rejected character the discount is reset to "0" instead of keeping the
@@ -106,11 +106,11 @@ Partial Module Sales_module
         End If
     End Sub
     ''' <summary>
-    ''' Same check as the discount field: a rejected character resets the price to "0".
+    ''' Same check as the discount field: a rejected entry resets the price to "0".
     ''' </summary>
     Sub regexItemPrice()
         Try
-            If Regex.IsMatch(frmMain.UcSales1.txtprc.Text, "[^0-9,^.]") Then
+            If Regex.IsMatch(frmMain.UcSales1.txtprc.Text, "[^0-9,^.]") OrElse Not IsNumeric(frmMain.UcSales1.txtprc.Text & "0") Then
                 MessageBox.Show("Please enter only numbers.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 frmMain.UcSales1.txtprc.Text = frmMain.UcSales1.txtprc.Text.Remove(frmMain.UcSales1.txtprc.Text.Length - 1)
                 frmMain.UcSales1.txtprc.Text = "0"
@@ -129,7 +129,7 @@ Partial Module Sales_module
         End If
         frmMain.UcSales1.txtprc.Text = Format(CDbl(frmMain.UcSales1.txtprc.Text), "0.00")
         Dim unitqty As Double = 0
-        Dim subunitvalue As Double
+        Dim subunitvalue As Double = 1
         Dim subunitqty As Double = 0
         ' Index 0 is read as the count of whole units and index 1 as the count of sub-units.
         Dim access As String() = splitQty(frmMain.UcSales1.txtqty.Text)
@@ -256,12 +256,15 @@ Partial Module Sales_module
         frmMain.UcSales1.txttaxtot.Text = y
         frmMain.UcSales1.txtdisctot.Text = x
         ' For a "Home" bill the tax is split evenly, e.g. 36 gives CGST 18 and SGST 18; any other
-        ' choice puts the whole 36 in IGST. Only the fields for the chosen case are written.
+        ' choice puts the whole 36 in IGST. The fields of the other case are set to 0.
         If frmMain.UcSales1.cmb_billto.SelectedItem = "Home" Then
             frmMain.UcSales1.txtcgst.Text = y / 2
             frmMain.UcSales1.txtsgst.Text = y / 2
+            frmMain.UcSales1.txtigst.Text = 0
         Else
             frmMain.UcSales1.txtigst.Text = y
+            frmMain.UcSales1.txtcgst.Text = 0
+            frmMain.UcSales1.txtsgst.Text = 0
         End If
         frmMain.UcSales1.txttot.Text = z
         ' Grand total is tax plus amount minus discount, e.g. 36 + 200 - 10 = 226; extra charges
@@ -348,11 +351,12 @@ Partial Module Sales_module
     ''' </summary>
     Sub paidAmountChanges()
         Try
-            ' The subtraction converts the text implicitly; if either box is empty or not a
-            ' number, the exception is swallowed and both fields keep their old text.
-            Dim paid As Double = frmMain.UcSales1.txtgrndtot.Text - frmMain.UcSales1.txtpaid.Text
+            ' An empty or non-numeric paid box counts as 0 and shows 0.00; if the grand total
+            ' is not a number, the exception is swallowed and both fields keep their old text.
+            Dim paidAmt As Double = If(IsNumeric(frmMain.UcSales1.txtpaid.Text), CDbl(frmMain.UcSales1.txtpaid.Text), 0)
+            Dim paid As Double = frmMain.UcSales1.txtgrndtot.Text - paidAmt
             frmMain.UcSales1.txtcredit.Text = paid
-            frmMain.UcSales1.txtpaid.Text = Format(CDbl(frmMain.UcSales1.txtpaid.Text), "0.00")
+            frmMain.UcSales1.txtpaid.Text = Format(paidAmt, "0.00")
         Catch ex As Exception
         End Try
     End Sub
