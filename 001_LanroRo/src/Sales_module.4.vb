@@ -78,7 +78,7 @@ Partial Module Sales_module
                 ' runs the query against dtcust as it is at this moment.
                 Dim unselectedCellCount = From txt In frmMain.dtcust.Rows
                                           Let txt1 = CType(txt, DataRow)
-                                          Where txt1("cmpny_name") = My.Settings.company_selected And txt1("cust_code") = frmMain.UcSales1.txtcustcode.Text And txt1("cust_name") = frmMain.UcSales1.txtcustname.Text
+                                          Where txt1("cmpny_name") = My.Settings.company_selected And txt1("cust_code") = frmMain.UcSales1.txtcustcode.Text And txt1("cust_name") = Trim(frmMain.UcSales1.txtcustname.Text)
                                           Select txt1
 
                 ' For a new customer, mobile and phone are stored as "N.A" because the sales
@@ -395,10 +395,10 @@ Partial Module Sales_module
                                 ' For example, with 12 sub-units per unit, stock of 10 units
                                 ' and 120 sub-units, and a sale of 2 units plus 15 sub-units:
                                 ' 15 is at least 12, so units become 10 − 15/12 − 2 = 6.75,
-                                ' stored in an Integer as 7. Sub-units become 120 − 15 − 24 =
+                                ' rounded down to 6. Sub-units become 120 − 15 − 24 =
                                 ' 81.
                                 If Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qty_subunit").Value) >= qty_sub Then
-                                    UNITUPDATE = Val(rowfound_stock(0)("qty_unit") - (Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qty_subunit").Value) / qty_sub) - Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qTY").Value))
+                                    UNITUPDATE = Int(Val(rowfound_stock(0)("qty_unit") - (Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qty_subunit").Value) / qty_sub) - Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qTY").Value)))
                                     rowfound_stock(0)("qty_unit") = UNITUPDATE
                                 Else
                                     ' With fewer sub-units than one unit, for example 5, only
@@ -424,7 +424,7 @@ Partial Module Sales_module
                         If rowfound_stock.Count > 0 Then
                             If frmMain.UcSales1.dgvbill.Rows(i).Cells("unit").Value = rowfound_stock(0)("unit") And unit_sub <> "" Then
                                 If Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qty_subunit").Value) >= qty_sub Then
-                                    UNITUPDATE = Val(rowfound_stock(0)("qty_unit") - (Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qty_subunit").Value) / qty_sub) - Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qTY").Value))
+                                    UNITUPDATE = Int(Val(rowfound_stock(0)("qty_unit") - (Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qty_subunit").Value) / qty_sub) - Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qTY").Value)))
                                     rowfound_stock(0)("qty_unit") = UNITUPDATE
                                 Else
                                     UNITUPDATE = rowfound_stock(0)("qty_unit") - Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qTY").Value)

@@ -188,19 +188,19 @@ Partial Module Sales_module
                             ' overwritten below.
                             If stk_rows.Count > 0 Then
 
-                                ' These are Integers, so a fractional result is rounded when it is
-                                ' assigned.
+                                ' These are Integers, so a fractional result is rounded down when it
+                                ' is assigned.
                                 Dim updated_qty As Integer
                                 Dim difference_qty As Integer
 
                                 ' only qty
-                                Dim qty_div_subunit As Integer = Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qty_subunit").Value) / get_subunit_value
+                                Dim qty_div_subunit As Integer = Int(Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qty_subunit").Value) / get_subunit_value)
 
                                 ' checking the unit 
                                 If (frmMain.UcSales1.dgvbill.Rows(i).Cells("unit").Value = stk_rows(0).Item("unit")) Then
 
                                     ' updating the stock
-                                    updated_qty = (stk_rows(0).Item("qty_unit")) + (qty + subunit_qty / get_subunit_value) - Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("QTY").Value) - qty_div_subunit
+                                    updated_qty = Int((stk_rows(0).Item("qty_unit")) + (qty + subunit_qty / get_subunit_value) - Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("QTY").Value) - qty_div_subunit)
                                     ' The value added back is the old sale (qty plus subunit_qty
                                     ' divided by the factor). The value taken off is the new QTY
                                     ' plus the whole units in the new subunit count. Example with
