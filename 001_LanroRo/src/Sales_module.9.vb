@@ -158,7 +158,7 @@ Partial Module Sales_module
             ' Rows with the same customer code are excluded, so reopening that customer's own
             ' invoice number raises no warning.
             Dim allrow As DataRow() = frmMain.dtsaleinfo.Select _
-            ("invoice_no = '" & frmMain.UcSales1.txtbillno.Text.Replace("'", "''") & "' and cust_code <> '" & frmMain.UcSales1.txtcustcode.Text.Replace("'", "''") & "'  and cmpny_name='" & My.Settings.company_selected & "'")
+            ("invoice_no = '" & frmMain.UcSales1.txtbillno.Text.Replace("'", "''") & "' and cust_code <> '" & frmMain.UcSales1.txtcustcode.Text.Replace("'", "''") & "'  and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
             ' Any exception raised while filtering or showing the warning is discarded, leaving
             ' the form as it was.
             If allrow.Count > 0 Then
@@ -259,7 +259,7 @@ Partial Module Sales_module
             If frmMain.UcSales1.txtgstin.Text <> "" Then
                 ' Two digits, five capital letters, four digits, one letter, one digit, a literal
                 ' Z, then one letter or digit: 15 characters, e.g. "27ABCDE1234F1Z5" matches.
-                Dim pattern As String = "\d{2}[A-Z]{5}\d{4}[A-Z]{1}\d[Z]{1}[A-Z\d]{1}"
+                Dim pattern As String = "^\d{2}[A-Z]{5}\d{4}[A-Z]{1}\d[Z]{1}[A-Z\d]{1}$"
                 If Regex.IsMatch(frmMain.UcSales1.txtgstin.Text, pattern) Then
                     ' Clear removes every error on this provider, not only the one on the GST box.
                     frmMain.UcSales1.ErrorProvider1.Clear()
@@ -286,13 +286,18 @@ Partial Module Sales_module
     ''' Splits a chosen suggestion back into name and code: "Soap  (S01)" splits into "Soap  " and
     ''' "S01)", giving the name "Soap" and the code "S01".
     ''' </summary>
+    Private splittingItemName As Boolean
     Public Sub spli_item_name()
-        ' Text without "(" is left as typed, and the code box is not changed.
-        If frmMain.UcSales1.txtitemname.Text.Contains("(") Then
+        ' Text without "(" is left as typed, and the code box is not changed. Setting the name box
+        ' runs this again through TextChanged, and that nested call leaves the name as it is.
+        If frmMain.UcSales1.txtitemname.Text.Contains("(") AndAlso Not splittingItemName Then
             Dim parts As String()
             Dim entry As String = frmMain.UcSales1.txtitemname.Text
-            parts = entry.Split(New Char() {"("c})
+            Dim idx As Integer = entry.LastIndexOf("("c)
+            parts = New String() {entry.Substring(0, idx), entry.Substring(idx + 1)}
+            splittingItemName = True
             frmMain.UcSales1.txtitemname.Text = Trim(parts(0))
+            splittingItemName = False
             ' parts(1) always exists here because the text is known to contain "(".
             frmMain.UcSales1.txtitemcode.Text = parts(1).TrimStart("("c)
             ' Removes the closing bracket that remains after the split.
