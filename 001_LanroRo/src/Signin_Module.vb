@@ -90,6 +90,7 @@ Module Signin_Module
                     frmLogin.Uc_login1.txtbusername.Focus()
                     ErrorProvClr()
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             Else
                 ErrorProvClr()
@@ -106,6 +107,7 @@ Module Signin_Module
                     MessageBox.Show("Username already exist", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     frmLogin.Uc_Signup1.ErrorProvider1.SetError(frmLogin.Uc_Signup1.txtbname, "Username already exits!")
                     frmLogin.Uc_Signup1.txtbname.Text = ""
+                    Exit For
                 Else
                     frmLogin.Uc_Signup1.ErrorProvider1.Clear()
                 End If
@@ -116,7 +118,7 @@ Module Signin_Module
     'Regex for username
     Sub regexForUsername()
         Try
-            If System.Text.RegularExpressions.Regex.IsMatch(frmLogin.Uc_Signup1.txtbname.Text, "[^A-Z,^a-z,^0-9]") Then
+            If System.Text.RegularExpressions.Regex.IsMatch(frmLogin.Uc_Signup1.txtbname.Text, "[^A-Za-z0-9]") Then
                 MessageBox.Show("Please enter only characters and numbers.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 frmLogin.Uc_Signup1.txtbname.Text = frmLogin.Uc_Signup1.txtbname.Text.Remove(frmLogin.Uc_Signup1.txtbname.Text.Length - 1)
                 frmLogin.Uc_Signup1.txtbname.Text = ""
@@ -129,7 +131,7 @@ Module Signin_Module
     'regex for pwd
     Sub regexForPwd()
         Try
-            If System.Text.RegularExpressions.Regex.IsMatch(frmLogin.Uc_Signup1.txtbpwd.Text, "^[<,>,/]") Then
+            If System.Text.RegularExpressions.Regex.IsMatch(frmLogin.Uc_Signup1.txtbpwd.Text, "[<,>,/]") Then
                 MessageBox.Show("Please enter only characters and numbers.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 frmLogin.Uc_Signup1.txtbpwd.Text = frmLogin.Uc_Signup1.txtbpwd.Text.Remove(frmLogin.Uc_Signup1.txtbpwd.Text.Length - 1)
                 frmLogin.Uc_Signup1.txtbpwd.Text = ""

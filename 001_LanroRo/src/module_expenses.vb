@@ -398,11 +398,11 @@ Module module_expenses
 
 
     ''' <summary>
-    ''' Because of the ^ anchor, only the first character is tested against &lt;, comma, &gt; and /.
-    ''' For example, "/x" is refused while "x/" passes.
+    ''' Every character is tested against &lt;, comma, &gt; and /.
+    ''' For example, both "/x" and "x/" are refused.
     ''' </summary>
     Sub regexSup()
-        If System.Text.RegularExpressions.Regex.IsMatch(frmMain.Uc_expenses1.txtsup.Text, "^[<,>,/]") Then
+        If System.Text.RegularExpressions.Regex.IsMatch(frmMain.Uc_expenses1.txtsup.Text, "[<,>,/]") Then
             MessageBox.Show("Please enter valid name.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             frmMain.Uc_expenses1.txtsup.Text = frmMain.Uc_expenses1.txtsup.Text.Remove(frmMain.Uc_expenses1.txtsup.Text.Length - 1)
         Else
@@ -411,10 +411,10 @@ Module module_expenses
     End Sub
 
     ''' <summary>
-    ''' Same first-character rule as regexSup, applied to the invoice number.
+    ''' Same rule as regexSup, applied to the invoice number.
     ''' </summary>
     Sub regexInvoice()
-        If System.Text.RegularExpressions.Regex.IsMatch(frmMain.Uc_expenses1.txt_invoice.Text, "^[<,>,/]") Then
+        If System.Text.RegularExpressions.Regex.IsMatch(frmMain.Uc_expenses1.txt_invoice.Text, "[<,>,/]") Then
             MessageBox.Show("Please enter valid invoice no.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             frmMain.Uc_expenses1.txt_invoice.Text = frmMain.Uc_expenses1.txt_invoice.Text.Remove(frmMain.Uc_expenses1.txt_invoice.Text.Length - 1)
         Else
