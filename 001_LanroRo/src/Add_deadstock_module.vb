@@ -294,9 +294,9 @@ Module Add_deadstock_module
                                             drnew("itemsize") = frmMain.Uc_add_deadstock1.txtsize.Text
                                         End If
                                     End If
-                                    ' If the picker's text equals the current date-time, item_exp
+                                    ' If the picker is left at today's date, item_exp
                                     ' is stored as "N.A"; otherwise the picker's text is stored.
-                                    If frmMain.Uc_add_deadstock1.dtpitem_exp.Text = Date.Now Then
+                                    If frmMain.Uc_add_deadstock1.dtpitem_exp.Value.Date = Date.Today Then
                                         drnew("item_exp") = "N.A"
                                     Else
                                         drnew("item_exp") = frmMain.Uc_add_deadstock1.dtpitem_exp.Text

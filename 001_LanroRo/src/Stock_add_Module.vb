@@ -216,9 +216,9 @@ Module Stock_add_Module
                     stock.Item("itemsize") = frmMain.Uc_stockAdd1.txtsize.Text
                 End If
             End If
-            ' When the picker's text compares equal to Date.Now, the expiry is stored as "N.A".
+            ' When the picker is left at today's date, the expiry is stored as "N.A".
             ' Otherwise the picker's displayed text is stored as it is.
-            If frmMain.Uc_stockAdd1.dtpitem_exp.Text = CDate(Date.Now) Then
+            If frmMain.Uc_stockAdd1.dtpitem_exp.Value.Date = Date.Today Then
                 stock.Item("item_exp") = "N.A"
             Else
                 stock.Item("item_exp") = frmMain.Uc_stockAdd1.dtpitem_exp.Text
@@ -262,6 +262,7 @@ Module Stock_add_Module
             MessageBox.Show("Successfully Stock Added", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ClearData()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
@@ -571,13 +572,13 @@ Module Stock_add_Module
                     p(0)("deadstock") = "no"
 
                     MessageBox.Show("Modified Successfully", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    ' ClearData runs once for each updated row, so the grid is reloaded from
-                    ' dtstock after every successful edit.
-                    ClearData()
+                    ' ClearData runs once after all selected rows are handled, so the grid is
+                    ' reloaded from dtstock after the edits.
                 Else
                     MessageBox.Show("Please choose item.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
             Next
+            ClearData()
         Else
             MessageBox.Show("No data found.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
@@ -603,11 +604,11 @@ Module Stock_add_Module
                         Else
                             Exit Sub
                         End If
-                        ClearData()
                     Else
                         MessageBox.Show("Please choose item.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     End If
                 Next
+                ClearData()
             End If
         Catch ex As Exception
 
@@ -706,7 +707,7 @@ Module Stock_add_Module
                 ' order.
                 frmMain.Uc_stockAdd1.dgv_StockAdd.Rows.Clear()
                 For Each idx As DataRow In frmMain.dtstock.Rows
-                    If idx("cmpny_name") = My.Settings.company_selected And idx("deadstock") = "no" Then
+                    If idx.RowState <> DataRowState.Deleted AndAlso idx("cmpny_name") = My.Settings.company_selected AndAlso idx("deadstock") = "no" Then
                         Dim itm() As String
                         itm = New String() {idx("item_code").ToString, idx("item_name").ToString, idx("category"), idx("itemsize").ToString, idx("unit"), idx("subunit").ToString, idx("gst"), idx("hsn_code").ToString, idx("item_exp").ToString, idx("qty_unit").ToString, idx("sup_name").ToString, idx("pur_price").ToString, idx("sale_price").ToString}
                         frmMain.Uc_stockAdd1.dgv_StockAdd.Rows.Add(itm)
