@@ -292,7 +292,7 @@ Public Class chkl
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
