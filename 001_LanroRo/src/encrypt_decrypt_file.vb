@@ -90,7 +90,7 @@ Module encrypt_decrypt_file
 
                 End Using
                 Dim xmlverscan As XmlNode
-                xmlverscan = doc.SelectSingleNode("Db_Version")
+                xmlverscan = doc.SelectSingleNode("/Db_Version | /*/Db_Version")
                 If xmlverscan IsNot Nothing Then
                 Else
                     Dim newElem As XmlElement = doc.CreateElement("Db_Version", Nothing)
