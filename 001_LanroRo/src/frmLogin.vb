@@ -67,7 +67,9 @@ Public Class frmLogin
                     encrypt_decrypt_file.read_file_load()
                 End If
             Catch ex As Exception
+                easysell_class.encryp = True
                 Application.Exit()
+                Exit Sub
             End Try
 
             ' While the program runs the setting records the files as decrypted, and only the
