@@ -37,10 +37,10 @@ Partial Public Class frmMain
 
         lblshopname.Text = My.Settings.company_selected
         tool_name.Text = easysell_class.namm
-        ' In a custom format each ':' is the time separator, so "HH::mm tt" gives the 24-hour
-        ' hour, two separators, the minutes and the AM/PM designator. At five past two in the
-        ' afternoon with ':' as the separator, the label reads 14::05 PM.
-        tool_time.Text = Date.Now.ToString("HH::mm tt")                 'showing time component
+        ' In a custom format each ':' is the time separator, so "hh:mm tt" gives the 12-hour
+        ' hour, one separator, the minutes and the AM/PM designator. At five past two in the
+        ' afternoon with ':' as the separator, the label reads 02:05 PM.
+        tool_time.Text = Date.Now.ToString("hh:mm tt")                 'showing time component
         Me.WindowState = FormWindowState.Maximized
         Timer1.Start()
         ' repComma runs before any of the XML reads below, so any work it does is finished before

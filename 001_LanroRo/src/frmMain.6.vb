@@ -46,7 +46,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        tool_time.Text = Date.Now.ToString("HH::mm tt")
+        tool_time.Text = Date.Now.ToString("hh:mm tt")
     End Sub
 
     ''' <summary>The loading picture covers the window for the first tick only.</summary>
