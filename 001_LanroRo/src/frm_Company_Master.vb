@@ -8,6 +8,7 @@
 ''' </summary>
 Public Class frm_Company_Master
     Private listAllreadyDrawn As Boolean = False
+    Private loadFailed As Boolean = False
     ''' <summary>
     ''' Shared table that Load fills from the XML file and FormClosing writes back; it is Public so
     ''' other code can reach the same rows.
@@ -16,8 +17,8 @@ Public Class frm_Company_Master
 
     'Loading Form
     Private Sub frm_Company_Master_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Any exception ends this handler silently, so every handler after the failing line stays
-        ' unattached.
+        ' Any exception ends this handler and is reported, so every handler after the failing line
+        ' stays unattached.
         Try
 
             'Reading information from XML file
@@ -53,6 +54,8 @@ Public Class frm_Company_Master
             AddHandler Uc_Company_Master1.btnnext.Click, AddressOf nextOfInfo
             Uc_Company_Master1.txtbCom_name.Focus()
         Catch ex As Exception
+            loadFailed = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -63,7 +66,9 @@ Public Class frm_Company_Master
         If easysell_class.flag = False Then
             easysell_class.flag = True
             'Saving info into XML Files
-            dtcom_info.WriteXml(My.Settings.db_path & "/Company_Info.xml")
+            If Not loadFailed Then
+                dtcom_info.WriteXml(My.Settings.db_path & "/Company_Info.xml")
+            End If
 
             'if session is not closed automatically
             If easysell_class.encryp = False Then
@@ -92,6 +97,9 @@ Public Class frm_Company_Master
         Dim brushASel2 As New SolidBrush(Color.FromArgb(86, 86, 86))
         ' Index is -1 when the list has no items, and reading Items(-1) would throw.
         If e.Index < 0 Then
+            brushBG2.Dispose()
+            brushA2.Dispose()
+            brushASel2.Dispose()
             Exit Sub
         End If
         ' Selection is matched by text, so two rows with the same company name are both painted
@@ -105,6 +113,9 @@ Public Class frm_Company_Master
         ' background.
         e.Graphics.DrawString(lstbCompany_details.Items(e.Index).ToString, e.Font, brushASel2, New PointF(e.Bounds.X, e.Bounds.Y))
         e.DrawFocusRectangle()
+        brushBG2.Dispose()
+        brushA2.Dispose()
+        brushASel2.Dispose()
     End Sub
     Private Sub lstbCompany_details_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstbCompany_details.KeyDown
         ' Pressing Enter in the list does the same as clicking NEXT.
