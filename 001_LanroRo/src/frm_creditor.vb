@@ -26,7 +26,7 @@ Public Class frm_creditor
         Try
 
             Dim creditorTable As dt_easysell.report_tableDataTable = New dt_easysell.report_tableDataTable()
-            ' If this read fails, the empty catch swallows the error and nothing after it runs, so
+            ' If this read fails, the catch shows the error and nothing after it runs, so
             ' the report is never refreshed.
             creditorTable.ReadXml(My.Settings.db_path & "/Deb_Creditor.xml")
 
@@ -35,7 +35,7 @@ Public Class frm_creditor
             ' The time part is dropped, so the text holds only the date.
             dat = Date.Now.Date
             ' With no state selected this is Nothing, so the ToString call below throws and ends
-            ' the load silently.
+            ' the load with a message.
             city = frmMain.Uc_creditordebrep1.cmbstate.SelectedItem
             shn = My.Settings.shop_name
             sha = My.Settings.address
@@ -69,7 +69,7 @@ Public Class frm_creditor
             My.Computer.FileSystem.DeleteFile(My.Settings.db_path & "/Deb_Creditor.xml")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
