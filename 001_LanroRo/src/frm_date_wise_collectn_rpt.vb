@@ -32,10 +32,14 @@ Public Class frm_date_wise_collectn_rpt
             ReportViewer1.LocalReport.SetParameters(dateP)
             ReportViewer1.RefreshReport()
             ' The file is deleted only after binding and refresh, so each opening needs the file
-            ' written anew, and an exception before this line skips the delete.
+            ' written anew, and an exception before this line leaves the delete to the Catch block.
             My.Computer.FileSystem.DeleteFile(My.Settings.db_path & "/Sales_temp_Info.xml")
         Catch ex As Exception
-
+            Try
+                If My.Computer.FileSystem.FileExists(My.Settings.db_path & "/Sales_temp_Info.xml") Then My.Computer.FileSystem.DeleteFile(My.Settings.db_path & "/Sales_temp_Info.xml")
+            Catch
+            End Try
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 End Class
