@@ -20,7 +20,7 @@ Public Class frm_Datewise_profit_rpt
             ReportViewer1.LocalReport.SetParameters(New ReportParameter("total_profitP", easysell_class.total_profit))
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 End Class

@@ -17,7 +17,7 @@ Public Class frm_credit_note_rep
             ReportViewer1.LocalReport.SetParameters(New ReportParameter("dtdatp", frmMain.Uc_credit_note1.dtpFrom.Text))
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 End Class

@@ -3,7 +3,7 @@ Imports Microsoft.Reporting.WinForms
 ''' Customer ledger report, the customer side of frm_supplier_rep. On load it reads the rows that
 ''' report_module.show_Customer wrote to Customer_temp_Ledger.xml, looks up the customer's code,
 ''' mobile and address in frmMain.dtcust and passes them, with the name, the date range and today's
-''' date, to the report as parameters. Any exception stops the remaining steps with no message.
+''' date, to the report as parameters. Any exception stops the remaining steps and shows its message.
 ''' </summary>
 Public Class frm_customer_rpt
 
@@ -32,7 +32,7 @@ Public Class frm_customer_rpt
             End With
             Me.ReportViewer1.RefreshReport()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 End Class

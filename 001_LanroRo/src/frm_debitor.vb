@@ -49,7 +49,13 @@ Public Class frm_debitor
             ReportViewer1.RefreshReport()
             My.Computer.FileSystem.DeleteFile(My.Settings.db_path & "/Deb_Creditor.xml")
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Try
+                If My.Computer.FileSystem.FileExists(My.Settings.db_path & "/Deb_Creditor.xml") Then
+                    My.Computer.FileSystem.DeleteFile(My.Settings.db_path & "/Deb_Creditor.xml")
+                End If
+            Catch
+            End Try
         End Try
 
     End Sub
