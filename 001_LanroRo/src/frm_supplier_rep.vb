@@ -4,7 +4,7 @@ Imports Microsoft.Reporting.WinForms
 ''' reads the ledger rows from a temporary XML file under db_path and then deletes that file. It
 ''' looks up the supplier's code, mobile and address in frmMain.dtsup. It passes these, with the
 ''' name, date range and today's date, to the report as parameters and refreshes the viewer. Any
-''' exception stops the remaining steps with no message.
+''' exception stops the remaining steps and shows its message to the user.
 ''' </summary>
 Public Class frm_supplier_rep
     Dim idP As New ReportParameter
@@ -73,7 +73,7 @@ Public Class frm_supplier_rep
             Me.ReportViewer1.RefreshReport()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
