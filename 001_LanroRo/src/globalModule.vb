@@ -15,7 +15,7 @@ Module globalModule
         Dim pattern As String = "\A(?:[a-z0-9!#$%&'*+/=?^_`{|}~-]+(?:\.[a-z0-9!#$%&'*" & _
                                 "+/=?^_`{|}~-]+)*@(?:[a-z0-9](?:[a-z0-9-]*[a-z0-9])?\.)" & _
                                 "+[a-z0-9](?:[a-z0-9-]*[a-z0-9])?)\Z"
-        Dim emailAddressMatch As Match = Regex.Match(emailaddress, pattern)
+        Dim emailAddressMatch As Match = Regex.Match(emailaddress, pattern, RegexOptions.IgnoreCase)
         If emailAddressMatch.Success Then
             emailaddresscheck = True
         Else
@@ -289,8 +289,7 @@ Module globalModule
     Public Function getCurDate(ByVal host As String) As DateTime
         Dim result As String
         Try
-            Dim client As New TcpClient(host, 13)
-            Dim reader As New StreamReader(client.GetStream())
+            Using client As New TcpClient(host, 13), reader As New StreamReader(client.GetStream())
             LastSysTime = Date.UtcNow
             result = reader.ReadToEnd()
             Dim tmp As String = result.Substring(7, 17)
@@ -299,6 +298,7 @@ Module globalModule
                 System.Globalization.DateTimeStyles.AssumeUniversal).ToString
 
             Return CDate(tmp)
+            End Using
         Catch err As SocketException
         Catch err As Exception
 
