@@ -51,7 +51,7 @@ Module module_expenses
             ErrorProvClear()
             frmMain.Uc_expenses1.ErrorProvider3.SetError(frmMain.Uc_expenses1.txtparticular, "Enter description about particular.")
             frmMain.Uc_expenses1.txtparticular.Focus()
-        ElseIf frmMain.Uc_expenses1.txtamount.Text = "0.0" Or frmMain.Uc_expenses1.txtamount.Text = "" Then
+        ElseIf frmMain.Uc_expenses1.txtamount.Text = "0.0" Or frmMain.Uc_expenses1.txtamount.Text = "0.00" Or frmMain.Uc_expenses1.txtamount.Text = "" Then
             ErrorProvClear()
             frmMain.Uc_expenses1.ErrorProvider4.SetError(frmMain.Uc_expenses1.txtamount, "Enter amount.")
             frmMain.Uc_expenses1.txtamount.Focus()
@@ -59,7 +59,7 @@ Module module_expenses
         ElseIf frmMain.Uc_expenses1.cmb_rcm.SelectedIndex = 0 Or frmMain.Uc_expenses1.cmb_rcm.SelectedIndex = -1 Then
             ErrorProvClear()
             frmMain.Uc_expenses1.ErrorProvider2.SetError(frmMain.Uc_expenses1.cmb_rcm, "Select RCM type.")
-            frmMain.Uc_expenses1.txtamount.Focus()
+            frmMain.Uc_expenses1.cmb_rcm.Focus()
         Else
 
             ' Deferred LINQ query over dtsup. p(0) runs it and takes the gstin of the first
@@ -93,10 +93,14 @@ Module module_expenses
             dr.Item("bill_from") = frmMain.Uc_expenses1.cmb_billto.SelectedItem
             dr.Item("gstin") = gstin
             If frmMain.Uc_expenses1.txt_invoice.Text = "" Then
-                ' With no invoice number typed, the row count plus one is used. For example, 4
-                ' rows in dtexp gives "5". The count covers all companies' rows, not just the
-                ' selected one.
-                dr.Item("invoice_no") = frmMain.dtexp.Rows.Count + 1
+                ' With no invoice number typed, the row count plus one is used, raised until no
+                ' row holds it. For example, 4 rows in dtexp gives "5" when "5" is unused. The
+                ' count covers all companies' rows, not just the selected one.
+                Dim nextNo As Integer = frmMain.dtexp.Rows.Count + 1
+                While frmMain.dtexp.Select("invoice_no='" & nextNo & "'").Length > 0
+                    nextNo += 1
+                End While
+                dr.Item("invoice_no") = nextNo
             Else
                 dr.Item("invoice_no") = frmMain.Uc_expenses1.txt_invoice.Text
             End If
@@ -170,7 +174,7 @@ Module module_expenses
             ' numeric, VB converts the amount text to a number. With amount "1000" and GST "18":
             ' 1000 + 18*1000/100 = 1180. An empty GST makes Val return 0, so the value equals the
             ' amount.
-            Dim acc As String = gstin & " , " & frmMain.Uc_expenses1.txt_invoice.Text & " ,  " _
+            Dim acc As String = gstin & " , " & dr.Item("invoice_no").ToString & " ,  " _
                                 & frmMain.Uc_expenses1.dtp_date.Text & " ,  " & (frmMain.Uc_expenses1.txtamount.Text + (Val(frmMain.Uc_expenses1.txtgst.Text) * frmMain.Uc_expenses1.txtamount.Text / 100)) & " , " _
                                 & My.Settings.address & " ,  N  ,  Regular ,   ,  , " & frmMain.Uc_expenses1.txtamount.Text & " ,  , "
 
@@ -545,11 +549,11 @@ Module module_expenses
                     End If
                     MessageBox.Show("Updated Successfully.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Updated = True
-                    fillExpensesInGrid()
                 Else
                     Updated = False
                 End If
             Next
+            fillExpensesInGrid()
             ' Updated ends up as the outcome of the last selected row examined. With no selection
             ' the loop never runs, and this warning is shown.
             If Updated = False Then
@@ -582,13 +586,14 @@ Module module_expenses
                     Else
                     End If
 
-                    fillExpensesInGrid()
                 Else
+                    fillExpensesInGrid()
                     MessageBox.Show("Select row to delete.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Exit Sub
                 End If
 
             Next
+            fillExpensesInGrid()
 
         Catch ex As Exception
 
