@@ -34,13 +34,13 @@ Partial Module module_gstreturn_smry
                         Let datarw = CType(txt, DataRow)
                         Where datarw.Item("cmpny_name") = My.Settings.company_selected
                         Select datarw
-                ' With no rows for the company, nothing is added and the grid is not cleared, so
-                ' the footer below works on whatever rows the grid already holds.
+                ' With no rows for the company, nothing is added and the grid and labels are
+                ' cleared, so the footer below finds no rows to total.
                 If filtersameda.Count > 0 Then
                     cnt = 0
                     For Each row As DataRow In filtersameda
                         ' The Object-to-Date conversion throws on a value that is not a date, and
-                        ' that ends the whole block through the empty Catch.
+                        ' that ends the whole block through the Catch.
                         invdate = row("inv_date")
                         ' B2B takes every invoice of the day that carries a GSTIN, meaning any
                         ' gstin other than the text N.A., whatever its amount or tax. The day
@@ -98,8 +98,8 @@ Partial Module module_gstreturn_smry
 
                         ' B2C large takes invoices without a GSTIN (gstin N.A.) whose grand total
                         ' is above 250000, for both Home and Away. The amount test comes first,
-                        ' and CDbl throws on a grnd_tot it cannot convert, which the empty Catch
-                        ' swallows.
+                        ' and CDbl throws on a grnd_tot it cannot convert, which the Catch
+                        ' reports.
                         If CDbl(row("grnd_tot")) > 250000 Then
                             invdate = row("inv_date")
 
@@ -143,11 +143,11 @@ Partial Module module_gstreturn_smry
 
                     'CALC FOR B2cs---------------
                     For Each row As DataRow In filtersameda
-                        ' B2C small takes only Home invoices below 250000 without a GSTIN. For
+                        ' B2C small takes Home and Away invoices up to 250000 without a GSTIN. For
                         ' example, a Home invoice of 1200 with 216 of tax adds 1 to cnt and gives
                         ' SGST 108 and CGST 108.
-                        If row("bill_to") = "Home" Then
-                            If CDbl(row("grnd_tot")) < 250000 Then
+                        If row("bill_to") = "Home" Or row("bill_to") = "Away" Then
+                            If CDbl(row("grnd_tot")) <= 250000 Then
                                 invdate = row("inv_date")
 
                                 If invdate.ToShortDateString = todat And row("gstin") = "N.A." Then
@@ -161,7 +161,11 @@ Partial Module module_gstreturn_smry
                                         htax_loc = htax_loc + row("tot_gst_val")
                                         htax = htax + row("tot_gst_val")
                                     ElseIf row("bill_to") = "Away" Then
-                                        atax = 0.0
+                                        cnt_cen = cnt_cen + 1
+                                        atax_cen = atax_cen + row("tot_gst_val")
+                                        atax = atax + row("tot_gst_val")
+                                        tax_cen = tax_cen + row("tot_gst_val")
+                                        amt_cen = amt_cen + row("grnd_tot")
                                     End If
 
                                 End If
@@ -218,12 +222,17 @@ Partial Module module_gstreturn_smry
                     ttl_igst = atax
                     others = {"NIL Rated", cnt, ttl_sgst, ttl_cgst, ttl_igst, ttl_tax, ttl_amt}
 
-                    ' Any exception in this block, such as a failed conversion, ends it silently
-                    ' through the empty Catch and leaves the rows already added in the grid.
+                    ' Any exception in this block, such as a failed conversion, ends it through
+                    ' the Catch, which clears the grid and shows the error.
                     frmMain.Uc_gst_return_summary1.dgv_gst_summary.Rows.Add(others)
+                Else
+                    frmMain.Uc_gst_return_summary1.dgv_gst_summary.Rows.Clear()
+                    lblclear()
                 End If
             Catch ex As Exception
-
+                frmMain.Uc_gst_return_summary1.dgv_gst_summary.Rows.Clear()
+                lblclear()
+                MsgBox(ex.Message)
             End Try
 
         ElseIf frmdat <> todat Then
@@ -232,8 +241,8 @@ Partial Module module_gstreturn_smry
                 Dim todt, frmdt As Date
                 ' ParseExact with the invariant culture accepts only a two-digit day, a
                 ' three-letter English month and a two-digit year joined by hyphens. A picker text
-                ' in any other shape throws before the grid is cleared, so the grid keeps its
-                ' earlier rows.
+                ' in any other shape throws, and the Catch then clears the grid and shows the
+                ' error.
                 todt = Date.ParseExact(todat, "dd-MMM-yy", System.Globalization.DateTimeFormatInfo.InvariantInfo)
                 frmdt = Date.ParseExact(frmdat, "dd-MMM-yy", System.Globalization.DateTimeFormatInfo.InvariantInfo)
                 Dim invdate As Date
@@ -255,8 +264,8 @@ Partial Module module_gstreturn_smry
                         ' Round-tripping the invoice date through its short-date text drops the
                         ' time of day, so an invoice late on the last day still passes sale_dt <=
                         ' todt. It also needs the current culture's short-date pattern to be
-                        ' dd-MMM-yy; otherwise ParseExact throws on the first row, before the grid
-                        ' is cleared.
+                        ' dd-MMM-yy; otherwise ParseExact throws on the first row and the Catch
+                        ' clears the grid.
                         myrw_date = invdate.ToShortDateString
                         sale_dt = Date.ParseExact(myrw_date, "dd-MMM-yy", System.Globalization.DateTimeFormatInfo.InvariantInfo)
                         ' Both ends of the range are inclusive. The GSTIN rule is the same as in
@@ -358,10 +367,10 @@ Partial Module module_gstreturn_smry
 
                     cnt = 0
                     For Each row In filtersamedate
-                        ' This uses the same Home-only, below-250000 rule as the one-day path, so
-                        ' ttl_igst here always comes from atax as it was reset to zero above.
-                        If row("bill_to") = "Home" Then
-                            If CDbl(row("grnd_tot")) < 250000 Then
+                        ' This takes Home and Away invoices up to 250000 without a GSTIN, so
+                        ' ttl_igst here comes from the Away tax gathered in atax.
+                        If row("bill_to") = "Home" Or row("bill_to") = "Away" Then
+                            If CDbl(row("grnd_tot")) <= 250000 Then
                                 invdate = row("inv_date")
                                 myrw_date = invdate.ToShortDateString
                                 sale_dt = Date.ParseExact(myrw_date, "dd-MMM-yy", System.Globalization.DateTimeFormatInfo.InvariantInfo)
@@ -378,8 +387,11 @@ Partial Module module_gstreturn_smry
                                         tax_loc = tax_loc + row("tot_gst_val")
                                         amt_loc = amt_loc + row("grnd_tot")
                                     ElseIf row("bill_to") = "Away" Then
-
-                                        atax = 0.0
+                                        cnt_cen = cnt_cen + 1
+                                        atax_cen = atax_cen + row("tot_gst_val")
+                                        atax = atax + row("tot_gst_val")
+                                        tax_cen = tax_cen + row("tot_gst_val")
+                                        amt_cen = amt_cen + row("grnd_tot")
                                     End If
 
                                 End If
@@ -448,9 +460,14 @@ Partial Module module_gstreturn_smry
                     others = {"NIL Rated", cnt, ttl_sgst, ttl_cgst, ttl_igst, ttl_tax, ttl_amt}
 
                     frmMain.Uc_gst_return_summary1.dgv_gst_summary.Rows.Add(others)
+                Else
+                    frmMain.Uc_gst_return_summary1.dgv_gst_summary.Rows.Clear()
+                    lblclear()
                 End If
             Catch ex As Exception
-
+                frmMain.Uc_gst_return_summary1.dgv_gst_summary.Rows.Clear()
+                lblclear()
+                MsgBox(ex.Message)
             End Try
 
         End If
