@@ -66,8 +66,8 @@ Partial Module module_gstreturn_smry
                 ' total, and NIL Rated keeps those with zero tax.
                 If myTitle = "B2B" Then
                     ' Any exception inside a branch, such as a failed parse or conversion, ends
-                    ' that branch's loop silently, so rows and totals already added stay as they
-                    ' are.
+                    ' that branch's loop with a message, so rows and totals already added stay as
+                    ' they are.
                     Try
                         frmMain.Uc_gst_return_summary1.Uc_gst_return_briefsmry1.dgv_gst_brfsummary.Rows.Clear()
                         ' sl numbers the grid rows from 1 in the order dtsaleinfo returns them.
@@ -117,7 +117,7 @@ Partial Module module_gstreturn_smry
                             End If
                         Next
                     Catch ex As Exception
-
+                        MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 ElseIf myTitle = "B2C(Large)" Then
                     Try
@@ -125,9 +125,8 @@ Partial Module module_gstreturn_smry
                         frmMain.Uc_gst_return_summary1.Uc_gst_return_briefsmry1.dgv_gst_brfsummary.Rows.Clear()
                         For Each row As DataRow In srcfil
                             ' CDbl throws on a non-numeric grand total, which ends the loop
-                            ' through the empty Catch. An invoice of exactly 250000 fails this
-                            ' test and also fails the "< 250000" test in the small branch, so it
-                            ' appears in neither B2C list.
+                            ' through the Catch. An invoice of exactly 250000 fails this
+                            ' test and is left to the "<= 250000" test in the small branch.
                             If CDbl(row.Item("grnd_tot")) > 250000 Then
                                 Dim invdate As Date = row.Item("inv_date")
                                 Dim dtstr As String = invdate.ToShortDateString()
@@ -164,19 +163,19 @@ Partial Module module_gstreturn_smry
                             End If
                         Next
                     Catch ex As Exception
-
+                        MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 ElseIf myTitle = "B2C(Small)" Then
                     Try
                         sl = 0
                         frmMain.Uc_gst_return_summary1.Uc_gst_return_briefsmry1.dgv_gst_brfsummary.Rows.Clear()
                         For Each row As DataRow In srcfil
-                            ' The small branch first keeps only "Home" invoices, so everything it
-                            ' adds falls into the local totals.
-                            If row.Item("bill_to") = "Home" Then
+                            ' The small branch keeps "Home" and "Away" invoices; Home ones fall
+                            ' into the local totals and Away ones into the central totals.
+                            If row.Item("bill_to") = "Home" Or row.Item("bill_to") = "Away" Then
                                 ' For example, a grand total of 120000 passes here and one of
                                 ' 300000 is left to the large branch.
-                                If CDbl(row.Item("grnd_tot")) < 250000 Then
+                                If CDbl(row.Item("grnd_tot")) <= 250000 Then
                                     Dim invdate As Date = row.Item("inv_date")
                                     Dim dtstr As String = invdate.ToShortDateString()
                                     Dim dateobj As DateTime = DateTime.ParseExact(dtstr, "dd-MMM-yy", System.Globalization.DateTimeFormatInfo.InvariantInfo)
@@ -211,7 +210,7 @@ Partial Module module_gstreturn_smry
                             End If
                         Next
                     Catch ex As Exception
-
+                        MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 ElseIf myTitle = "NIL Rated" Then
                     Try
@@ -265,7 +264,7 @@ Partial Module module_gstreturn_smry
                             End If
                         Next
                     Catch ex As Exception
-
+                        MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 End If
 

@@ -83,7 +83,7 @@ Partial Module module_gstreturn_smry
                         End If
                     Next
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
 
             ElseIf getsel = "B2C(Large)" Then
@@ -92,8 +92,8 @@ Partial Module module_gstreturn_smry
                     frmMain.Uc_gst_return_summary1.Uc_gst_return_briefsmry1.dgv_gst_brfsummary.Rows.Clear()
                     For Each row In checkdt
                         ' Large B2C needs a grand total strictly above 250000 and gstin "N.A.".
-                        ' For example, 300000 qualifies here, while exactly 250000 appears in
-                        ' neither this list nor the small one, whose test is strictly below.
+                        ' For example, 300000 qualifies here, while exactly 250000 is left to the
+                        ' small list.
                         If row("grnd_tot") > 250000 Then
 
                             dat = row("inv_date")
@@ -133,7 +133,7 @@ Partial Module module_gstreturn_smry
                         End If
                     Next
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
 
             ElseIf getsel = "B2C(Small)" Then
@@ -141,10 +141,10 @@ Partial Module module_gstreturn_smry
                     sl = 0
                     frmMain.Uc_gst_return_summary1.Uc_gst_return_briefsmry1.dgv_gst_brfsummary.Rows.Clear()
                     For Each row In checkdt
-                        ' Small B2C takes only Home invoices with a grand total below 250000; the
-                        ' gstin and date conditions are tested inside.
-                        If row("bill_to") = "Home" Then
-                            If row("grnd_tot") < 250000 Then
+                        ' Small B2C takes Home and Away invoices with a grand total up to 250000;
+                        ' the gstin and date conditions are tested inside.
+                        If row("bill_to") = "Home" Or row("bill_to") = "Away" Then
+                            If row("grnd_tot") <= 250000 Then
 
                                 dat = row("inv_date")
                                 Dim fdt = dat.ToShortDateString
@@ -184,7 +184,7 @@ Partial Module module_gstreturn_smry
                         End If
                     Next
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
 
             ElseIf getsel = "NIL Rated" Then
@@ -240,7 +240,7 @@ Partial Module module_gstreturn_smry
 
                     Next
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
 
             End If
