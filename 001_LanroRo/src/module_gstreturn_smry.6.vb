@@ -123,7 +123,8 @@ Partial Module module_gstreturn_smry
                     frmMain.Uc_gstr2_smry1.dgv_gst_summary.Rows.Add(row3)
                 End If
             Catch ex As Exception
-
+                frmMain.Uc_gstr2_smry1.dgv_gst_summary.Rows.Clear()
+                MsgBox(ex.Message)
             End Try
         ElseIf frmdat <> todat Then
             Try
@@ -131,8 +132,8 @@ Partial Module module_gstreturn_smry
                 Dim od As DateTime
                 Dim nd As DateTime
                 ' od is the range end (To) and nd the start (From). Both picker texts must be
-                ' exactly in dd-MMM-yy form, or ParseExact throws and the empty Catch leaves the
-                ' grid as it was.
+                ' exactly in dd-MMM-yy form, or ParseExact throws and the Catch clears the grid
+                ' and shows the error.
                 od = DateTime.ParseExact(todat, "dd-MMM-yy", System.Globalization.DateTimeFormatInfo.InvariantInfo)
                 nd = DateTime.ParseExact(frmdat, "dd-MMM-yy", System.Globalization.DateTimeFormatInfo.InvariantInfo)
 
@@ -227,7 +228,8 @@ Partial Module module_gstreturn_smry
                     frmMain.Uc_gstr2_smry1.dgv_gst_summary.Rows.Add(row3)
                 End If
             Catch ex As Exception
-
+                frmMain.Uc_gstr2_smry1.dgv_gst_summary.Rows.Clear()
+                MsgBox(ex.Message)
             End Try
         End If
 
