@@ -45,8 +45,8 @@ Partial Module module_gstreturn_smry
                         billdate = CDate(es("inv_date"))
                         bind = (billdate.ToShortDateString()) 'date loaded in datatable as shortdate
                         ' The machine's short date format must also be dd-MMM-yy; if not,
-                        ' ParseExact throws and the Catch silently ends the loop, keeping only the
-                        ' rows already added.
+                        ' ParseExact throws and the Catch ends the loop, clears the grid and shows
+                        ' the error.
                         Dim cnv As Date = Date.ParseExact(bind, "dd-MMM-yy", System.Globalization.DateTimeFormatInfo.InvariantInfo)
 
                         ' A bill dated on the to-date is taken by this text match; any other bill
@@ -92,6 +92,8 @@ Partial Module module_gstreturn_smry
                         End If
                     Next
                 Catch ex As Exception
+                    frmMain.Uc_gstr2_smry1.Uc_gstr2_smrybrf1.dgv_gst_brfsummary.Rows.Clear()
+                    MsgBox(ex.Message)
                 End Try
 
 
@@ -155,6 +157,8 @@ Partial Module module_gstreturn_smry
 
                     Next
                 Catch ex As Exception
+                    frmMain.Uc_gstr2_smry1.Uc_gstr2_smrybrf1.dgv_gst_brfsummary.Rows.Clear()
+                    MsgBox(ex.Message)
                 End Try
             End If
         End If
