@@ -463,6 +463,8 @@ Module PurchaseHistry_Module
                         ' values; the table row now reflects the quantity left after the return.
                         sold_itm_det(g)!qty_unit = sold_quantity
                         sold_itm_det(g)!item_tot_amt = total_prc_minus_retudprc
+                        frmMain.Uc_PurchaseHistory1.Uc_PurchaseReturn1.lblSoldQuanty.Text = sold_quantity
+                        frmMain.Uc_PurchaseHistory1.Uc_PurchaseReturn1.lblsoldTotalPrice.Text = total_prc_minus_retudprc
                         ' Unit rows whose subunit name equals the line's unit text, for the
                         ' selected company.
                         Dim u_facto = From txt As DataRow In frmMain.dtunit.Rows Where txt("subunit") = sub_unt And txt("cmpny_name") = My.Settings.company_selected

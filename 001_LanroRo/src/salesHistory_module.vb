@@ -435,7 +435,7 @@ Module salesHistory_module
             Dim dis As Double = record.sales1.Item("qty") * record.sales1.Item("disc") * record.sales1.Item("price") / 100
             Dim gst As Double = (((record.sales1.Item("qty") * record.sales1.Item("price")) - dis) * (record.sales1.Item("gst"))) / 100
             Dim dat As DateTime = record.sales.Item("inv_date")
-            If dat.ToString("MMM") = mnth Then
+            If dat.ToString("MMM") = mnth And dat.Year = Date.Now.Year Then
                 Dim row() As String = {record.sales.Item("invoice_no"), dat.ToShortDateString(), record.sales.Item("cust_name"), record.sales1.Item("item_name"), record.sales1.Item("itemsize"), record.sales1.Item("qty"), record.sales1.Item("price"), gst, record.sales1.Item("item_tot_amt"), record.sales1.Item("unit")}
                 frmMain.Uc_salesHistory1.dgv_saleshistry.Rows.Add(row)
 
@@ -448,18 +448,18 @@ Module salesHistory_module
         End If
     End Sub
     ''' <summary>
-    ''' Lists lines from the month of the date 30 days before today. For example, on the 15th of
-    ''' March that date falls in February, so prevmnth is "Feb".
+    ''' Lists lines from the calendar month before the current one. For example, on the 15th of
+    ''' March that is February, so prevmnth is "Feb".
     ''' </summary>
     Sub lastmonth()
         Dim mnth As String = Date.Now.ToString("MMM")
-        Dim prevmnth As String = Now.AddDays(-30).ToString("MMM")
+        Dim prevdt As Date = Now.AddMonths(-1)
+        Dim prevmnth As String = prevdt.ToString("MMM")
         frmMain.Uc_salesHistory1.dgv_saleshistry.Rows.Clear()
-        ' The Like test runs on the text form of inv_date. It matches only when that text holds
-        ' the month abbreviation between two hyphens, as in dd-MMM-yyyy style text.
+        ' The month and year of inv_date are compared with those of the previous month.
         Dim query = From sales As DataRow In frmMain.dtsaleinfo.Rows Join sales1 As DataRow In frmMain.dtsaledet.Rows
                   On sales("invoice_no") Equals sales1("invoice_no")
-                    Where sales("cmpny_name") = My.Settings.company_selected And sales1("cmpny_name") = My.Settings.company_selected And sales("inv_date") Like "*-" & prevmnth & "-*"
+                    Where sales("cmpny_name") = My.Settings.company_selected And sales1("cmpny_name") = My.Settings.company_selected AndAlso CDate(sales("inv_date")).Month = prevdt.Month AndAlso CDate(sales("inv_date")).Year = prevdt.Year
                     Select New With {.sales1 = sales1, .sales = sales}
 
         For Each record In query
@@ -663,17 +663,21 @@ Module salesHistory_module
                 MessageBox.Show("Please Enter a valid sub quantity to be returned.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
-            ' With factor 1 the refund is price times units. Price 120 returning 2 gives 240, and
-            ' a line total of 600 drops to 360.
+            Dim disc_rows As DataRow() = frmMain.dtsaledet.Select("invoice_no = '" & Replace(frmMain.Uc_salesHistory1.Uc_salesReturn1.lbl_billid.Text, "'", "''") & "' and item_name='" & Replace(frmMain.Uc_salesHistory1.Uc_salesReturn1.dgv_salesReturn.Rows(0).Cells("item_name").Value, "'", "''") & "' and cmpny_name='" & Replace(My.Settings.company_selected, "'", "''") & "'")
+            Dim ret_disc As Double = If(disc_rows.Count > 0, Val(disc_rows(0)("disc")), 0)
+            ' With factor 1 the refund is price times units, less the line's discount. The line
+            ' total is stored before discount, so it drops by price times units. Price 120
+            ' returning 2 with no discount gives 240, and a line total of 600 drops to 360.
             If subun = 1 Then
-                pric = frmMain.Uc_salesHistory1.Uc_salesReturn1.dgv_salesReturn.Rows(0).Cells("price").Value * ret_un_qty
-                upDatedTotalPricee = frmMain.Uc_salesHistory1.Uc_salesReturn1.dgv_salesReturn.Rows(0).Cells("total").Value - pric
+                pric = frmMain.Uc_salesHistory1.Uc_salesReturn1.dgv_salesReturn.Rows(0).Cells("price").Value * ret_un_qty * (1 - ret_disc / 100)
+                upDatedTotalPricee = frmMain.Uc_salesHistory1.Uc_salesReturn1.dgv_salesReturn.Rows(0).Cells("total").Value - frmMain.Uc_salesHistory1.Uc_salesReturn1.dgv_salesReturn.Rows(0).Cells("price").Value * ret_un_qty
             Else
                 ' Sub-units are priced at price divided by the factor. Price 120 with factor 12
-                ' gives 10 each. Returning 1 unit and 6 sub-units refunds 120 + 60 = 180.
+                ' gives 10 each. Returning 1 unit and 6 sub-units refunds 120 + 60 = 180 before
+                ' the line's discount is taken off.
                 Dim sub_pric As Double = ret_sub_un_qty * (frmMain.Uc_salesHistory1.Uc_salesReturn1.dgv_salesReturn.Rows(0).Cells("price").Value / subun)
-                pric = frmMain.Uc_salesHistory1.Uc_salesReturn1.dgv_salesReturn.Rows(0).Cells("price").Value * ret_un_qty + sub_pric
-                upDatedTotalPricee = frmMain.Uc_salesHistory1.Uc_salesReturn1.dgv_salesReturn.Rows(0).Cells("total").Value - pric
+                pric = (frmMain.Uc_salesHistory1.Uc_salesReturn1.dgv_salesReturn.Rows(0).Cells("price").Value * ret_un_qty + sub_pric) * (1 - ret_disc / 100)
+                upDatedTotalPricee = frmMain.Uc_salesHistory1.Uc_salesReturn1.dgv_salesReturn.Rows(0).Cells("total").Value - (frmMain.Uc_salesHistory1.Uc_salesReturn1.dgv_salesReturn.Rows(0).Cells("price").Value * ret_un_qty + sub_pric)
             End If
             frmMain.Uc_salesHistory1.Uc_salesReturn1.lblUpdatedTotalPrice.Text = upDatedTotalPricee
             frmMain.Uc_salesHistory1.Uc_salesReturn1.lblAmntReturn.Text = pric
@@ -702,6 +706,7 @@ Module salesHistory_module
                         frmMain.Uc_salesHistory1.Uc_salesReturn1.dgv_salesReturn.Rows.Clear()
                         Dim row() As String = {ret_item, itm_sz, updatedQty, retrieve(i8)("price"), gst, upDatedTotalPricee, ret_unit}
                         frmMain.Uc_salesHistory1.Uc_salesReturn1.dgv_salesReturn.Rows.Add(row)
+                        frmMain.Uc_salesHistory1.Uc_salesReturn1.lblSoldQuanty.Text = updatedQty
                         ' Looks up the item code of the same detail line, which is used to find
                         ' its stock row.
                         Dim query2 = From txt As DataRow In frmMain.dtsaledet.Rows
