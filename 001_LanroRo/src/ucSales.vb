@@ -36,7 +36,7 @@ Partial Public Class ucSales
     ''' Saving a bill sends it down one of three routes: to B2B.csv when a GSTIN is entered,
     ''' otherwise to B2CS.csv or B2CL.csv depending on cmb_billto and the grand total. It then adds
     ''' a matching row to frmMain.puras. Any exception jumps straight to the Catch, which shows
-    ''' nothing. So if a CSV write throws, no puras row is added, but any line already appended
+    ''' its message. So if a CSV write throws, no puras row is added, but any line already appended
     ''' stays in the file.
     ''' </summary>
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
@@ -171,7 +171,7 @@ Partial Public Class ucSales
             ' assignment and the CSV write have succeeded.
             frmMain.puras.Rows.Add(puraDr)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
