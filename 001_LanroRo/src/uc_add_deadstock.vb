@@ -211,7 +211,11 @@ Public Class uc_add_deadstock
         End Try
         ' The copy count comes from TextBox1, which starts at "1"; for example, "3" prints three
         ' labels for each selected row.
-        Dim qty As Integer = CInt(TextBox1.Text)
+        Dim qty As Integer
+        If Not Integer.TryParse(TextBox1.Text, qty) Then
+            MsgBox("Please enter the number of copies")
+            Exit Sub
+        End If
         For Each row As DataGridViewRow In dgv_Stock.SelectedRows
 
             ' A barcode is made only when both the name and the id cell hold text. Otherwise
@@ -219,6 +223,8 @@ Public Class uc_add_deadstock
             If dgv_Stock.Rows(row.Index).Cells("item_name").Value <> "" And dgv_Stock.Rows(row.Index).Cells("itemid").Value <> "" Then
                 If MessageBox.Show("Do you want to print?", "BeltaRen EasySell", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     cre_barcode(dgv_Stock.Rows(row.Index).Cells("item_name").Value, dgv_Stock.Rows(row.Index).Cells("itemid").Value)
+                Else
+                    Continue For
                 End If
             End If
             ' Printing goes to My.Settings.defaultPrinter, not to the printer picked in ComboBox1.
@@ -241,7 +247,8 @@ Public Class uc_add_deadstock
                             End If
                         End If
                     Catch ex As Exception
-
+                        MsgBox(ex.Message)
+                        Exit For
                     End Try
                 Next varPrintCount
             Else
@@ -281,10 +288,10 @@ PrintPageEventArgs) Handles pdPrint.PrintPage
         Dim pb As New PictureBox
 
         ' The image file is named after the id; for example, id 1001 loads barcodes\1001.Jpeg from
-        ' the temp folder. If the file is missing, the print loop's Catch swallows the error.
+        ' the temp folder. If the file is missing, the print loop's Catch reports the error.
         pb.Image = Image.FromFile(IO.Path.GetTempPath & "barcodes" & "\" & barstock & ".Jpeg")
-        w = Image.FromFile(IO.Path.GetTempPath & "barcodes" & "\" & barstock & ".Jpeg").Width
-        h = Image.FromFile(IO.Path.GetTempPath & "barcodes" & "\" & barstock & ".Jpeg").Height
+        w = pb.Image.Width
+        h = pb.Image.Height
 
 
         Dim cntr As Integer
@@ -306,6 +313,12 @@ PrintPageEventArgs) Handles pdPrint.PrintPage
         ' The band at y 95 is only outlined in white; no text is drawn there.
         borderRect = New Rectangle(0, 95, 170, 15)
         e.Graphics.DrawRectangle(Pens.White, borderRect)
+
+        pb.Image.Dispose()
+        pb.Dispose()
+        CompnameFont.Dispose()
+        nameFont.Dispose()
+        stringFormat.Dispose()
 
     End Sub
 
@@ -366,12 +379,18 @@ PrintPageEventArgs) Handles pdPrint.PrintPage
         Catch ex As Exception
 
         End Try
-        Dim qty As Integer = CInt(TextBox1.Text)
+        Dim qty As Integer
+        If Not Integer.TryParse(TextBox1.Text, qty) Then
+            MsgBox("Please enter the number of copies")
+            Exit Sub
+        End If
         For Each row As DataGridViewRow In dgv_deadstock.SelectedRows
 
             If dgv_deadstock.Rows(row.Index).Cells("itemname").Value <> "" And dgv_deadstock.Rows(row.Index).Cells("deaditemid").Value <> "" Then
                 If MessageBox.Show("Do you want to print?", "BeltaRen EasySell", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     cre_barcode(dgv_deadstock.Rows(row.Index).Cells("itemname").Value, dgv_deadstock.Rows(row.Index).Cells("deaditemid").Value)
+                Else
+                    Continue For
                 End If
             End If
             If My.Settings.defaultPrinter <> "" Then
@@ -392,7 +411,8 @@ PrintPageEventArgs) Handles pdPrint.PrintPage
                             End If
                         End If
                     Catch ex As Exception
-
+                        MsgBox(ex.Message)
+                        Exit For
                     End Try
                 Next varPrintCount
             Else

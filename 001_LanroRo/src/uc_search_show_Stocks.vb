@@ -84,7 +84,11 @@ Public Class uc_search_show_Stocks
 
         End Try
         ' Copies per selected row; for example "3" with two rows selected gives six print jobs.
-        Dim Loops As Integer = CInt(TextBox1.Text)
+        Dim Loops As Integer
+        If Not Integer.TryParse(TextBox1.Text, Loops) Then
+            MsgBox("Please enter the number of copies")
+            Exit Sub
+        End If
         For Each row As DataGridViewRow In dgv_StockAdd.SelectedRows
             ' A row is offered for barcode creation only when both its name and code are
             ' non-empty, and the user confirms each row separately.
@@ -93,11 +97,13 @@ Public Class uc_search_show_Stocks
                 If x = DialogResult.Yes Then
                     Purchase_module.cre_barcode(dgv_StockAdd.Rows(row.Index).Cells("item_name").Value, dgv_StockAdd.Rows(row.Index).Cells("item_id").Value)
 
+                Else
+                    Continue For
                 End If
             End If
             ' Each copy builds its own PrintDocument; IsValid skips the job when the saved printer
-            ' name does not match an installed printer, and exceptions from one copy do not stop
-            ' the rest.
+            ' name does not match an installed printer, and an exception in one copy is shown and
+            ' stops the rest.
             If My.Settings.defaultPrinter <> "" Then
                 Dim cnt As Integer = 1
                 For cnt = 1 To Loops Step 1
@@ -115,7 +121,8 @@ Public Class uc_search_show_Stocks
 
                         End If
                     Catch ex As Exception
-
+                        MsgBox(ex.Message)
+                        Exit For
                     End Try
                 Next
             Else
@@ -150,8 +157,8 @@ Public Class uc_search_show_Stocks
 
         ' The image is drawn at its own size; a 160×50 image fills the box from (3,30) to
         ' (163,80).
-        W = Image.FromFile(System.IO.Path.GetTempPath() & "barcodes\" & bar & ".Jpeg").Width
-        H = Image.FromFile(System.IO.Path.GetTempPath() & "barcodes\" & bar & ".Jpeg").Height
+        W = pb.Image.Width
+        H = pb.Image.Height
 
         Dim leftmargin As Integer = (280 - W) / 2
         rec = New Drawing.Rectangle(3, 30, W, H)
@@ -167,6 +174,12 @@ Public Class uc_search_show_Stocks
 
         rec = New Drawing.Rectangle(0, 95, 170, 15)
         e.Graphics.DrawRectangle(Pens.White, rec)
+
+        pb.Image.Dispose()
+        pb.Dispose()
+        font.Dispose()
+        font1.Dispose()
+        sf.Dispose()
 
     End Sub
 End Class

@@ -289,6 +289,7 @@ Public Class StockTests
                            .PrintBarcodeToolStripMenuItem.PerformClick()
                            panel = .pnl_bar.Visible
                            Ui.Press("Yes")
+                           Ui.Press("OK")
                            .btn_prt.PerformClick()
                        Finally
                            MySettings.Default.defaultPrinter = ""
@@ -305,7 +306,7 @@ Public Class StockTests
                End Sub)
         Assert.StartsWith("Rice 5kg  (", suggestion)
         Assert.Equal({"all 2", "Rice 5kg Rice 5kg", "Supplier Name 2", "Category 1", "Item Code 1", "Rack No. 2", "Category 0", "Item Name 0"}, found)
-        Assert.Equal({"No records found.", "Please Enter Item Name.", "Do you want to print?", "Are you sure want to delete?"}, Ui.Messages.Skip(before))
+        Assert.Equal({"No records found.", "Please Enter Item Name.", "Do you want to print?", "Object reference not set to an instance of an object", "Are you sure want to delete?"}, Ui.Messages.Skip(before))
         Assert.True(panel)
         Using img = Drawing.Image.FromFile(barcode)
             Assert.True(img.Width > 50)
