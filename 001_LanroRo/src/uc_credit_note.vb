@@ -1,12 +1,14 @@
 Public Class uc_credit_note
 
     ''' <summary>
-    ''' From gets today's midnight and To the current time, both inside the bounds set in Load.
+    ''' From gets today's midnight and To the current time; From's cap is first moved up to today.
     ''' </summary>
     Private Sub btnReset_Click_1(sender As Object, e As System.EventArgs) Handles btnReset.Click
 
 
-        dtpFrom.Value = Now.Date
+        Dim today As Date = Date.Today
+        dtpFrom.MaxDate = today
+        dtpFrom.Value = today
         dtpTo.Value = Now
     End Sub
 
