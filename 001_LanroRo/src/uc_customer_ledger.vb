@@ -5,7 +5,8 @@
 Public Class uc_customer_ledger
 
     Private Sub btnReset_Click_1(sender As System.Object, e As System.EventArgs) Handles btnReset.Click
-        dtpFrom.Value = Now.Date
+        dtpFrom.MaxDate = Now.Date
+        dtpFrom.Value = dtpFrom.MaxDate
         ' Unlike From, the To picker keeps the current time of day.
         dtpTo.Value = Now
         txtb_name.Text = ""
