@@ -1,11 +1,14 @@
 Public Class uc_datewise_sales_report
 
     ''' <summary>
-    ''' Puts both pickers back to today, the latest date the load handler permits.
+    ''' Puts both pickers back to today, moving their cap up to today first.
     ''' </summary>
     Private Sub btnReset_Click_1(sender As System.Object, e As System.EventArgs) Handles btnReset.Click
-        dtpFrom.Value = Now.Date
-        dtpTo.Value = Now.Date
+        Dim today As Date = Date.Today
+        dtpFrom.MaxDate = today
+        dtpTo.MaxDate = today
+        dtpFrom.Value = today
+        dtpTo.Value = today
     End Sub
 
     Private Sub btnClose_Click(sender As System.Object, e As System.EventArgs) Handles btnClose.Click
