@@ -5,8 +5,9 @@
 Public Class uc_Report_History
     Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
         txtcust.Text = ""
-        ' From becomes today's midnight, which load's MaxDate of today allows; To takes the
+        ' From becomes today's midnight, which its MaxDate, moved up to today first, allows; To takes the
         ' current time, which is at or after its MinDate.
+        dtpFrom.MaxDate = Date.Today
         dtpFrom.Value = Now.Date
         dtpTo.Value = Now
     End Sub

@@ -10,7 +10,9 @@ Public Class uc_datewise_profit_rpt
     End Sub
 
     Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
-        ' Now.Date drops the time part, so it equals the Date.Today cap set at load.
+        ' Now.Date drops the time part, so it equals the Date.Today cap, moved up to today first.
+        dtpFrom.MaxDate = Date.Today
+        dtpTo.MaxDate = Date.Today
         dtpFrom.Value = Now.Date
         dtpTo.Value = Now.Date
     End Sub

@@ -8,7 +8,8 @@ Public Class uc_daybook
         frmMain.Uc_account1.Show()
     End Sub
     Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
-        ' Now.Date is today at midnight, so it never exceeds the MaxDate set on load.
+        ' Now.Date is today at midnight; the MaxDate cap is moved to today first so it is never exceeded.
+        dtpFrom.MaxDate = Date.Today
         dtpFrom.Value = Now.Date
     End Sub
 

@@ -2,6 +2,8 @@ Imports System.Data.SqlClient
 Public Class uc_gen_ledger
     Private Sub btnReset_Click_1(sender As Object, e As EventArgs) Handles btnReset.Click
         ' Now.Date drops the time part, so the range starts at midnight today.
+        dtpFrom.MaxDate = Date.Today
+        dtpTo.MaxDate = Date.Today
         dtpFrom.Value = Now.Date
         dtpTo.Value = Now
     End Sub

@@ -5,6 +5,7 @@
 Public Class uc_overall_report
 
     Private Sub btnReset_Click_1(sender As System.Object, e As System.EventArgs) Handles btnReset.Click
+        dtpFrom.MaxDate = Date.Today
         dtpFrom.Value = Now.Date
         ' Now satisfies MinDate, which is today at midnight.
         dtpTo.Value = Now

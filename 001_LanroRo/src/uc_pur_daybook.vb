@@ -5,6 +5,8 @@
 Public Class uc_pur_daybook
 
     Private Sub btn_rst_Click(sender As Object, e As EventArgs) Handles btn_rst.Click
+        dtp_From.MaxDate = Date.Today()
+        dtp_To.MaxDate = Date.Today
         dtp_From.Value = Now.Date()
         dtp_To.Value = Now
 
