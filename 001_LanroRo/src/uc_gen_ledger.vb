@@ -5,7 +5,7 @@ Public Class uc_gen_ledger
         dtpFrom.MaxDate = Date.Today
         dtpTo.MaxDate = Date.Today
         dtpFrom.Value = Now.Date
-        dtpTo.Value = Now
+        dtpTo.Value = Now.Date
     End Sub
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click

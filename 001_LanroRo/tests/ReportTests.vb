@@ -219,6 +219,27 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub ResetPutsTheRangeBackToTodayAlsoAfterMidnight()
+        Dim dates As New List(Of Date)
+        Ui.Run(Sub()
+                   Dim main = ReportsOpenMain()
+                   main.menu_account.PerformClick()
+                   main.Uc_account1.btn_gen_led.PerformClick()
+                   main.Uc_gen_ledger1.dtpTo.Value = Date.Today.AddDays(-3)
+                   main.Uc_gen_ledger1.btnReset.PerformClick()
+                   dates.Add(main.Uc_gen_ledger1.dtpTo.Value)
+                   ' The day book as the program left it open since yesterday: its cap is yesterday.
+                   main.menu_account.PerformClick()
+                   main.Uc_account1.btn_gen_daybook.PerformClick()
+                   main.Uc_daybook1.dtpFrom.Value = Date.Today.AddDays(-1)
+                   main.Uc_daybook1.dtpFrom.MaxDate = Date.Today.AddDays(-1)
+                   main.Uc_daybook1.btnReset.PerformClick()
+                   dates.Add(main.Uc_daybook1.dtpFrom.Value)
+               End Sub)
+        Assert.Equal({Date.Today, Date.Today}, dates)
+    End Sub
+
+    <Fact>
     Public Sub DashboardShowsTodaysSalesItemsTransactionsAndChart()
         Dim sale, gst As String
         Dim trans, items As String()
