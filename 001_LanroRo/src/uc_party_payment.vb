@@ -1,10 +1,12 @@
 Public Class uc_party_payment
 
     ''' <summary>
-    ''' Today equals the MaxDate set on Load, so assigning it stays within range.
+    ''' The MaxDate is moved to today first, so assigning today stays within range.
     ''' </summary>
     Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
         txtb_name.Text = ""
+        dtpFrom.MaxDate = Date.Today
+        dtpTo.MaxDate = Date.Today
         dtpFrom.Value = Now.Date
         dtpTo.Value = Now.Date
 
@@ -19,7 +21,7 @@ Public Class uc_party_payment
     End Sub
 
     ''' <summary>
-    ''' Blocks future dates, with the cap fixed at the day the control loads.
+    ''' Blocks future dates, with the cap set at the day the control loads and moved on Reset.
     ''' </summary>
     Private Sub uc_party_payment_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         dtpFrom.MaxDate = Date.Today
