@@ -8,7 +8,7 @@ Public Class uc_pur_daybook
         dtp_From.MaxDate = Date.Today()
         dtp_To.MaxDate = Date.Today
         dtp_From.Value = Now.Date()
-        dtp_To.Value = Now
+        dtp_To.Value = Now.Date()
 
     End Sub
 
