@@ -29,9 +29,13 @@ Partial Public Class uc_purchase
             My.Settings.address = "N.A"
         End If
         Dim writeline As String = Nothing
+        If Not IsNumeric(txtgrndtot.Text) OrElse Not IsNumeric(txttaxtot.Text) Then
+            MessageBox.Show("Please enter a numeric grand total and tax total.")
+            Exit Sub
+        End If
 
-        ' The line is built before the file is opened, so a grand total or tax total that CDbl
-        ' cannot convert (for example an empty box) throws here and nothing is written. Taxable
+        ' Both totals are checked first, so a grand total or tax total that CDbl cannot convert
+        ' (for example an empty box) shows a message and nothing is written. Taxable
         ' value is grand total minus tax total: 1180 and 180 give 1000. The CSV takes the GSTIN as
         ' typed, even when empty, and the date as the picker displays it. The table row instead
         ' uses "N.A" and a fixed dd/MM/yyyy form, so the two records can differ. The spaces around
