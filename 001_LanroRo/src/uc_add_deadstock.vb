@@ -184,7 +184,7 @@ Public Class uc_add_deadstock
         'Select the first item as default selected item
         If My.Settings.defaultPrinter <> "" Then
             ComboBox1.SelectedItem = My.Settings.defaultPrinter
-        Else
+        ElseIf ComboBox1.Items.Count > 0 Then
             ' Falls back to the first installed printer when no default has been saved.
             ComboBox1.SelectedIndex = 0
         End If
@@ -354,7 +354,7 @@ PrintPageEventArgs) Handles pdPrint.PrintPage
         'Select the first item as default selected item
         If My.Settings.defaultPrinter <> "" Then
             ComboBox1.SelectedItem = My.Settings.defaultPrinter
-        Else
+        ElseIf ComboBox1.Items.Count > 0 Then
             ComboBox1.SelectedIndex = 0
         End If
 

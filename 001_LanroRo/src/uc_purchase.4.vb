@@ -186,8 +186,8 @@ Partial Public Class uc_purchase
             ' imgheight receives the image's Width and imgwidth its Height. The rectangle below
             ' takes them in that order as width and height, so the barcode is drawn at its pixel
             ' dimensions.
-            imgheight = Image.FromFile(System.IO.Path.GetTempPath & "barcodes\" & bar & ".Jpeg").Width
-            imgwidth = Image.FromFile(System.IO.Path.GetTempPath & "barcodes\" & bar & ".Jpeg").Height
+            imgheight = peek.Image.Width
+            imgwidth = peek.Image.Height
             Dim lefty As Integer = (280 - imgheight) / 2
             printRect1 = New Rectangle(3, 30, imgheight, imgwidth)
             ' These quality settings must come before DrawImage. They govern how the image is
@@ -200,6 +200,12 @@ Partial Public Class uc_purchase
             e.Graphics.DrawRectangle(System.Drawing.Pens.White, printRect1)
             printRect1 = New Rectangle(0, 95, 170, 15)
             e.Graphics.DrawRectangle(System.Drawing.Pens.White, printRect1)
+            peek.Image.Dispose()
+            peek.Image = Nothing
+            peek.Dispose()
+            printFont.Dispose()
+            printFont1.Dispose()
+            sf.Dispose()
     End Sub
 
     Private Sub txtitemname_Leave(sender As System.Object, e As System.EventArgs) Handles txtitemname.Leave
@@ -219,8 +225,7 @@ Partial Public Class uc_purchase
     ''' Opens the printer panel only when both item fields are filled in. The combo is rebuilt from
     ''' the installed printers. Selecting an entry raises ComboBox1_SelectedIndexChanged_1, which
     ''' writes the selection back to My.Settings.defaultPrinter. With no saved printer, the first
-    ''' installed printer becomes the saved default. With no saved printer, at least one printer
-    ''' must be installed for index 0 to exist.
+    ''' installed printer, if any, becomes the saved default.
     ''' </summary>
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         If (txtitemcode.Text = "") Or (txtitemname.Text = "") Then
@@ -235,7 +240,7 @@ Partial Public Class uc_purchase
                 ' If the saved name is not among the installed printers, nothing is selected and
                 ' the setting stays unchanged.
                 Me.ComboBox1.SelectedItem = My.Settings.defaultPrinter
-            Else
+            ElseIf ComboBox1.Items.Count > 0 Then
                 Me.ComboBox1.SelectedIndex = 0
             End If
 
@@ -322,13 +327,15 @@ Partial Public Class uc_purchase
         If txtitemname.Text <> "" And txtitemcode.Text <> "" Then
             If MessageBox.Show("Do you want to print?", "BeltaRen EasySell", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 cre_barcode(Me.txtitemname.Text, Me.txtitemcode.Text)
+            Else
+                Exit Sub
             End If
         End If
 
         ' A saved printer name is required. It is set through ComboBox1 on the printer panel.
         If My.Settings.defaultPrinter <> "" Then
             For l As Integer = 1 To printtime
-                ' Each copy has its own Try, so a failure on one copy does not stop the copies
+                ' Each copy has its own Try; the first failure is reported and stops the copies
                 ' that follow.
                 Try
 
@@ -353,6 +360,8 @@ Partial Public Class uc_purchase
                         End If
                     End If
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit For
                 End Try
             Next
         Else

@@ -51,7 +51,7 @@ Public Class uc_search_show_Stocks
         ' My.Settings.defaultPrinter.
         If My.Settings.defaultPrinter <> "" Then
             ComboBox1.SelectedItem = My.Settings.defaultPrinter
-        Else
+        ElseIf ComboBox1.Items.Count > 0 Then
             ComboBox1.SelectedIndex = 0
         End If
         pnl_bar.Show()
