@@ -5,6 +5,8 @@
 Public Class uc_sales_rep_in_short
 
     Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
+        dtpFrom.MaxDate = Date.Today
+        dtpTo.MaxDate = Date.Today
         dtpFrom.Value = Now.Date
         dtpTo.Value = Now.Date
     End Sub
