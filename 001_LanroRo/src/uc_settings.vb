@@ -311,13 +311,13 @@ Public Class uc_settings
                 End If
 
             Next
-            ' Preselects the saved company. Any exception before Show is swallowed, and the panel
-            ' simply stays hidden.
+            ' Preselects the saved company. Any exception before Show is reported to the user, and
+            ' the panel stays hidden.
             lstbCompany_details.SelectedItem = My.Settings.company_selected
             pnl_cmpny.Show()
 
             Catch cc As Exception
-
+                MsgBox(cc.Message)
             End Try
 
         Else
@@ -326,9 +326,11 @@ Public Class uc_settings
 
     End Sub
 
-    Private Sub lstbCompany_details_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lstbCompany_details_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstbCompany_details.SelectedIndexChanged
         ' Stores the chosen name, copies it into frmMain's shop name label, then reloads the
-        ' fields through show_Company_info.
+        ' fields through show_Company_info. Clearing the list (Button1_Click) selects nothing,
+        ' which keeps the saved company.
+        If lstbCompany_details.SelectedIndex < 0 Then Exit Sub
         My.Settings.company_selected = lstbCompany_details.SelectedItem
         frmMain.lblshopname.Text = My.Settings.company_selected
         show_Company_info()
