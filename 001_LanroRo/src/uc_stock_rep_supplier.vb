@@ -11,7 +11,9 @@ Public Class uc_stock_rep_supplier
 
     Private Sub btnReset_Click(sender As System.Object, e As System.EventArgs) Handles btnReset.Click
         txtb_supname.Text = ""
-        ' Now.Date never exceeds the MaxDate set at Load, which a DateTimePicker would reject.
+        ' MaxDate is moved to today first, since a DateTimePicker rejects a Value past its MaxDate.
+        dtpFrom.MaxDate = Now.Date
+        dtpTo.MaxDate = Now.Date
         dtpFrom.Value = Now.Date
         dtpTo.Value = Now.Date
     End Sub
