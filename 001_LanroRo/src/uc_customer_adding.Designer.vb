@@ -649,7 +649,7 @@ Partial Class uc_customer_adding
         Me.txt_con_per.ForeColor = System.Drawing.Color.Black
         Me.txt_con_per.Location = New System.Drawing.Point(920, 67)
         Me.txt_con_per.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.txt_con_per.MaxLength = 10
+        Me.txt_con_per.MaxLength = 32767
         Me.txt_con_per.Name = "txt_con_per"
         Me.txt_con_per.Size = New System.Drawing.Size(168, 23)
         Me.txt_con_per.TabIndex = 13

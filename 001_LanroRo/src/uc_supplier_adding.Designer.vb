@@ -510,7 +510,7 @@ Partial Class uc_supplier_adding
         Me.txt_con_per.Font = New System.Drawing.Font("Calisto MT", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txt_con_per.ForeColor = System.Drawing.Color.Black
         Me.txt_con_per.Location = New System.Drawing.Point(895, 23)
-        Me.txt_con_per.MaxLength = 10
+        Me.txt_con_per.MaxLength = 32767
         Me.txt_con_per.Name = "txt_con_per"
         Me.txt_con_per.Size = New System.Drawing.Size(170, 23)
         Me.txt_con_per.TabIndex = 9
