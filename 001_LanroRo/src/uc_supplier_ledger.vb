@@ -3,6 +3,7 @@ Public Class uc_supplier_ledger
     Private Sub btnReset_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReset.Click
         ' Keeps only the date, since dtpFrom.MaxDate is today at midnight and a later Value would
         ' throw.
+        dtpFrom.MaxDate = Date.Today
         dtpFrom.Value = Now.Date
         dtpTo.Value = Now
     End Sub
