@@ -5,7 +5,9 @@
 Public Class uc_trial_balance
 
     Private Sub btnReset_Click_1(sender As Object, e As EventArgs) Handles btnReset.Click
-        ' Today never exceeds the MaxDate set in Load.
+        ' Today may pass the MaxDate set in Load, so move MaxDate up to today first.
+        dtpFrom.MaxDate = Date.Today
+        dtpTo.MaxDate = Date.Today
         dtpFrom.Value = Now.Date
         dtpTo.Value = Now.Date
     End Sub
