@@ -36,9 +36,16 @@ Public Class frmBackup
                     MessageBox.Show("Unable to continue! Please try again", "Uninstaller", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     uninst = False
                     Application.Exit()
+                    Return
                 End Try
             End If
         End Using
+        If installPath = "" Then
+            MessageBox.Show("Unable to continue! Please try again", "Uninstaller", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            uninst = False
+            Application.Exit()
+            Return
+        End If
         Dim fbDialogue As New FolderBrowserDialog
         If fbDialogue.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Using backup As New ZipFile
@@ -49,10 +56,10 @@ Public Class frmBackup
                     For Each fileName As String In listOfFiles
                         Label1.Text = "Backing up...."
                         Me.fileName.Text = fileName
-                        ' Entries are full paths, so a file is skipped only when its whole path
+                        ' Entries are full paths, so a file is skipped when its file name
                         ' starts with the trimmed product name. Every other file is added at the
                         ' zip root, because the archive directory is empty.
-                        If fileName.StartsWith(Application.ProductName.Substring(0, Len(Application.ProductName) - 2)) _
+                        If IO.Path.GetFileName(fileName).StartsWith(Application.ProductName.Substring(0, Len(Application.ProductName) - 2)) _
                             And fileName.EndsWith(".xml") Then
                             Continue For
                         Else
@@ -95,18 +102,17 @@ Public Class frmBackup
         Dim listOfFiles As String()
         listOfFiles = IO.Directory.GetFiles(installPath)
         Dim file As String
+        ' Subfolders are deleted recursively once, before the top-level files.
+        Dim dir() As String = IO.Directory.GetDirectories(installPath)
+        For Each myDir As String In dir
+            IO.Directory.Delete(myDir, True)
+        Next
         For Each file In listOfFiles
             ' Paths containing these names survive this loop; the batch file below names
             ' UNINSTALL.exe and DotNetZip.dll for deletion.
             If file.ToString.Contains("UNINSTALL") Or file.ToString.Contains("uninstall") Or file.ToString.Contains("DotNetZip") Then
                 Continue For
             End If
-            ' Subfolders are deleted recursively at the first file that isn't skipped, so they
-            ' remain if every top-level file was skipped.
-            Dim dir() As String = IO.Directory.GetDirectories(installPath)
-            For Each myDir As String In dir
-                IO.Directory.Delete(myDir, True)
-            Next
             IO.File.Delete(file)
         Next
         Dim sitesBatch As New StringBuilder()
