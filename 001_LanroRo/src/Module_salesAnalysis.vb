@@ -29,7 +29,6 @@ Module Module_salesAnalysis
             rows = frmMain.dtsaleinfo.Select("cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
             For Each n As DataRow In rows
                 tbdat = n("inv_date")
-                Dim ddd As String = tbdat.ToShortDateString
                 ' The invoice date's time of day is dropped too. The range test below is
                 ' therefore by whole days and includes both
                 ' ends: an invoice on the end date itself passes.

@@ -301,10 +301,8 @@ Module PurchaseHistry_Module
     ''' Exceptions are swallowed, and an empty result leaves the grid empty without a message.
     ''' </summary>
     Public Sub thsmnthsaleshistry()
-        Dim this_month As String
         Try
             frmMain.Uc_PurchaseHistory1.dgv_Purchase_histry.Rows.Clear()
-            this_month = DateTime.Now.ToString("MMM")
             ' The month and year of inv_date are compared with the current date, so only this
             ' month of this year matches.
             Dim data = From sales As DataRow In frmMain.dtpurinfo.Rows Join sales1 As DataRow In frmMain.dtpurdet.Rows
@@ -321,18 +319,14 @@ Module PurchaseHistry_Module
         End Try
     End Sub
     ''' <summary>
-    ''' Same as thsmnthsaleshistry but for the previous month. this_month is computed here but
-    ''' the query does not use it.
+    ''' Same as thsmnthsaleshistry but for the previous month.
     ''' </summary>
     Public Sub lastmonth()
-        Dim last_month, this_month As String
         Try
 
             frmMain.Uc_PurchaseHistory1.dgv_Purchase_histry.Rows.Clear()
-            this_month = DateTime.Now.ToString("MMM")
             ' The month and year of inv_date are compared with those of the previous month.
             Dim prevdt As Date = Now.AddMonths(-1)
-            last_month = prevdt.ToString("MMM")
             Dim data = From sales As DataRow In frmMain.dtpurinfo.Rows Join sales1 As DataRow In frmMain.dtpurdet.Rows
                        On sales("invoice_no") Equals sales1("invoice_no") Where sales("cmpny_name") = My.Settings.company_selected And sales1("cmpny_name") = My.Settings.company_selected AndAlso CDate(sales("inv_date")).Month = prevdt.Month AndAlso CDate(sales("inv_date")).Year = prevdt.Year
                        Select sales1, sales

@@ -41,10 +41,6 @@ Partial Module Sales_module
             frmMain.Uc_dashboard1.Chart1.Series(0).Points.Clear()
 
 
-            Dim mnth As String
-
-            mnth = Date.Now.ToString("MMM")
-
             Dim crd_dt As String = Date.Now.ToShortDateString
 
             frmMain.Uc_dashboard1.dgvtranshistory.Rows.Clear()

@@ -449,12 +449,10 @@ Module salesHistory_module
     End Sub
     ''' <summary>
     ''' Lists lines from the calendar month before the current one. For example, on the 15th of
-    ''' March that is February, so prevmnth is "Feb".
+    ''' March that is February.
     ''' </summary>
     Sub lastmonth()
-        Dim mnth As String = Date.Now.ToString("MMM")
         Dim prevdt As Date = Now.AddMonths(-1)
-        Dim prevmnth As String = prevdt.ToString("MMM")
         frmMain.Uc_salesHistory1.dgv_saleshistry.Rows.Clear()
         ' The month and year of inv_date are compared with those of the previous month.
         Dim query = From sales As DataRow In frmMain.dtsaleinfo.Rows Join sales1 As DataRow In frmMain.dtsaledet.Rows
