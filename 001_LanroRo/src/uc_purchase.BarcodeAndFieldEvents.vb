@@ -177,19 +177,18 @@ Partial Public Class uc_purchase
         e.Graphics.DrawString(My.Settings.company_selected, printFont, Brushes.Black, printRect1, sf)
         e.Graphics.DrawString(Me.txtitemname.Text, printFont1, Brushes.Black, printRect3, sf)
         e.Graphics.DrawRectangle(System.Drawing.Pens.White, printRect1)
-        Dim imgheight, imgwidth As Integer
+        Dim imgwidth, imgheight As Integer
         Dim peek As New PictureBox
             ' Loads the JPEG that cre_barcode wrote for the item code held in bar. If the file is
             ' missing, Image.FromFile throws, and the per-copy Try in btn_prt_Click_1 catches the
             ' exception.
             peek.Image = Image.FromFile(System.IO.Path.GetTempPath & "barcodes\" & bar & ".Jpeg")
-            ' imgheight receives the image's Width and imgwidth its Height. The rectangle below
-            ' takes them in that order as width and height, so the barcode is drawn at its pixel
-            ' dimensions.
-            imgheight = peek.Image.Width
-            imgwidth = peek.Image.Height
-            Dim lefty As Integer = (280 - imgheight) / 2
-            printRect1 = New Rectangle(3, 30, imgheight, imgwidth)
+            ' The rectangle below takes the image's width and height, so the barcode is drawn at
+            ' its pixel dimensions.
+            imgwidth = peek.Image.Width
+            imgheight = peek.Image.Height
+            Dim lefty As Integer = (280 - imgwidth) / 2
+            printRect1 = New Rectangle(3, 30, imgwidth, imgheight)
             ' These quality settings must come before DrawImage. They govern how the image is
             ' resampled into the destination rectangle.
             e.Graphics.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
