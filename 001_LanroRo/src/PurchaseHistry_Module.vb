@@ -300,7 +300,7 @@ Module PurchaseHistry_Module
     ''' Shows purchases whose invoice date is in the current month of the current year.
     ''' Exceptions are swallowed, and an empty result leaves the grid empty without a message.
     ''' </summary>
-    Public Sub thsmnthsaleshistry()
+    Public Sub thsmnthpurchasehistry()
         Try
             frmMain.Uc_PurchaseHistory1.dgv_Purchase_histry.Rows.Clear()
             ' The month and year of inv_date are compared with the current date, so only this
@@ -319,7 +319,7 @@ Module PurchaseHistry_Module
         End Try
     End Sub
     ''' <summary>
-    ''' Same as thsmnthsaleshistry but for the previous month.
+    ''' Same as thsmnthpurchasehistry but for the previous month.
     ''' </summary>
     Public Sub lastmonth()
         Try

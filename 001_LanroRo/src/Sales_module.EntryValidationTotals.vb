@@ -354,8 +354,8 @@ Partial Module Sales_module
             ' An empty or non-numeric paid box counts as 0 and shows 0.00; if the grand total
             ' is not a number, the exception is swallowed and both fields keep their old text.
             Dim paidAmt As Double = If(IsNumeric(frmMain.UcSales1.txtpaid.Text), CDbl(frmMain.UcSales1.txtpaid.Text), 0)
-            Dim paid As Double = frmMain.UcSales1.txtgrndtot.Text - paidAmt
-            frmMain.UcSales1.txtcredit.Text = paid
+            Dim credit As Double = frmMain.UcSales1.txtgrndtot.Text - paidAmt
+            frmMain.UcSales1.txtcredit.Text = credit
             frmMain.UcSales1.txtpaid.Text = Format(paidAmt, "0.00")
         Catch ex As Exception
         End Try

@@ -381,7 +381,7 @@ Partial Public Class frmMain
         AddHandler Uc_PurchaseHistory1.btn_seach.Click, AddressOf PurchaseHistry_Module.dgv_view
         AddHandler Uc_PurchaseHistory1.dgv_Purchase_histry.CellEnter, AddressOf PurchaseHistry_Module.dgvfrmat
         AddHandler Uc_PurchaseHistory1.btn_Showall.Click, AddressOf PurchaseHistry_Module.showall_histry
-        AddHandler Uc_PurchaseHistory1.btn_thismonth.Click, AddressOf PurchaseHistry_Module.thsmnthsaleshistry
+        AddHandler Uc_PurchaseHistory1.btn_thismonth.Click, AddressOf PurchaseHistry_Module.thsmnthpurchasehistry
         AddHandler Uc_PurchaseHistory1.btn_lastmonth.Click, AddressOf PurchaseHistry_Module.lastmonth
         AddHandler Uc_PurchaseHistory1.dgv_Purchase_histry.CellDoubleClick, AddressOf PurchaseHistry_Module.dgvselect_cell
         AddHandler Uc_PurchaseHistory1.Uc_PurchaseReturn1.btn_back.Click, AddressOf PurchaseHistry_Module.back
