@@ -31,15 +31,13 @@ Public Class frmBackup
                     Dim pathValue = registryKey.GetValue("InstallLocation")
                     installPath = pathValue.ToString
                 Catch ex As Exception
-                    ' Any failure reading InstallLocation, such as a missing value, shows an
-                    ' error, clears uninst and asks the application to exit.
-                    MessageBox.Show("Unable to continue! Please try again", "Uninstaller", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    uninst = False
-                    Application.Exit()
-                    Return
+                    ' Any failure reading InstallLocation, such as a missing value, leaves
+                    ' installPath empty.
                 End Try
             End If
         End Using
+        ' Without an install path the uninstaller shows an error, clears uninst and asks the
+        ' application to exit.
         If installPath = "" Then
             MessageBox.Show("Unable to continue! Please try again", "Uninstaller", MessageBoxButtons.OK, MessageBoxIcon.Error)
             uninst = False
