@@ -1,6 +1,7 @@
 Imports LanroRo.easysell_class
 Imports System.Linq
 Imports Microsoft.Win32
+Imports System.Security.Cryptography
 Module Signin_Module
     Sub loginLoad()
         Dim localmachine As RegistryKey
@@ -38,7 +39,13 @@ Module Signin_Module
 
             frmLogin.Uc_login1.txtbpwd.PasswordChar = "*"
 
-            frmLogin.Uc_login1.txtbpwd.Text = My.Settings.pwd
+            ' The remembered password is kept protected for this Windows user; one kept in plain
+            ' text by an earlier version is not filled in.
+            Try
+                frmLogin.Uc_login1.txtbpwd.Text = Text.Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(My.Settings.pwd), Nothing, DataProtectionScope.CurrentUser))
+            Catch ex As Exception
+                frmLogin.Uc_login1.txtbpwd.Text = ""
+            End Try
 
             frmLogin.Uc_login1.cmb_usertype.Text = My.Settings.user_type
             frmLogin.Uc_login1.chkremember.Checked = True
@@ -187,7 +194,7 @@ Module Signin_Module
                             namm = frmLogin.Uc_login1.txtbusername.Text
                             If frmLogin.Uc_login1.chkremember.Checked = True Then
                                 My.Settings.username = frmLogin.Uc_login1.txtbusername.Text
-                                My.Settings.pwd = frmLogin.Uc_login1.txtbpwd.Text
+                                My.Settings.pwd = Convert.ToBase64String(ProtectedData.Protect(Text.Encoding.UTF8.GetBytes(frmLogin.Uc_login1.txtbpwd.Text), Nothing, DataProtectionScope.CurrentUser))
                                 My.Settings.user_type = frmLogin.Uc_login1.cmb_usertype.SelectedItem
                                 My.Settings.Save()
                             Else

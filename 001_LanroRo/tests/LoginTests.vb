@@ -184,7 +184,7 @@ Public Class LoginTests
 
     <Fact>
     Public Sub LogInRefusesWrongPasswordAndRemembersTheUser()
-        Dim remembered As String = Nothing
+        Dim remembered As String = Nothing, stored As String = Nothing
         Ui.Run(Sub()
                    FreshStart("silver")
                    Program.SignUp("owner", "pw1", "ADMIN")
@@ -193,6 +193,7 @@ Public Class LoginTests
                    Assert.False(MyProject.Forms.frmMain.Visible)
                    LoginWindow().Uc_login1.chkremember.Checked = True
                    Program.LogIn("owner", "pw1", "ADMIN")
+                   stored = MySettings.Default.pwd
                    MyProject.Forms.frmMain.Close()
                    Program.Restart()
                    With LoginWindow().Uc_login1
@@ -200,6 +201,8 @@ Public Class LoginTests
                    End With
                End Sub)
         Assert.Equal("owner pw1 ADMIN True", remembered)
+        ' the remembered password is not kept as plain text
+        Assert.NotEqual("pw1", stored)
         With MySettings.Default
             .username = "" : .pwd = "" : .user_type = ""
         End With
