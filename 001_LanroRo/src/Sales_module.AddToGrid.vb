@@ -9,7 +9,7 @@ Partial Module Sales_module
     ''' it into a matching line or appending a new numbered line. A registry value chooses between
     ''' two branches. The first branch checks stock, converts sub-unit quantities and offers to add
     ''' a missing item to stock or dead stock. The second branch has no stock check, matches lines
-    ''' by name and size only, and ignores any exception. Both branches depend on shared module
+    ''' by name and size only, and shows any exception. Both branches depend on shared module
     ''' state (sn, remain_qty) and on the company-filtered rows in frmMain.dtunit and
     ''' frmMain.dtstock, and clear the entry fields once the item is added.
     ''' </summary>
@@ -309,8 +309,8 @@ Partial Module Sales_module
                 frmMain.UcSales1.ErrorProvider7.SetError(frmMain.UcSales1.cmbgst, "Select GST percent.")
                 frmMain.UcSales1.cmbgst.Focus()
             Else
-                ' An exception anywhere below ends the method silently. Grid cells already changed
-                ' stay changed and the entry fields are not reset.
+                ' An exception anywhere below ends the method with its message. Grid cells
+                ' already changed stay changed and the entry fields are not reset.
                 Try
                     Dim unit_sub As Integer = 0
                     Dim unit_rows As IEnumerable(Of DataRow) = From txt As DataRow In frmMain.dtunit.Rows.Cast(Of Object)() Where txt("cmpny_name") = My.Settings.company_selected
@@ -348,9 +348,7 @@ Partial Module Sales_module
                             ' GST is (QTY × PRICE − discamt) × gst / 100, on the line's amount
                             ' less its total discount.
                             frmMain.UcSales1.dgvbill.Rows(i).Cells("GST_VALUE").Value = (Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("QTY").Value) * CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("PRICE").Value) - CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("discamt").Value)) * CDbl(frmMain.UcSales1.dgvbill.Rows(i).Cells("gst").Value) / 100
-                            ' qty_subunit grows by the unit's sub-unit factor unit_sub, not by the
-                            ' typed sub-unit count.
-                            frmMain.UcSales1.dgvbill.Rows(i).Cells("qty_subunit").Value = Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qty_subunit").Value) + Val(unit_sub)
+                            frmMain.UcSales1.dgvbill.Rows(i).Cells("qty_subunit").Value = Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("qty_subunit").Value) + Val(qty_sub)
                             is_add = True
                             If frmMain.UcSales1.dgvbill.RowCount > 0 Then
                                 Call calculationForTotal()
@@ -370,12 +368,12 @@ Partial Module Sales_module
                         ' Size comes from the txtsize text box here, and "-" is used when it is
                         ' empty.
                         If frmMain.UcSales1.txtsize.Text <> "" Then
-                            ' These rows have 14 values, so they end at the discount amount with
-                            ' no serial or whole-unit column. The sub-unit slot holds unit_sub.
-                            Dim row111 = New String() {sn, frmMain.UcSales1.txtitemcode.Text, frmMain.UcSales1.txtitemname.Text, frmMain.UcSales1.txtsize.Text, frmMain.UcSales1.txtqty.Text, frmMain.UcSales1.cmb_unit.SelectedItem, frmMain.UcSales1.txtprc.Text, frmMain.UcSales1.txtdisc.Text, frmMain.UcSales1.cmbgst.SelectedItem, delete_sub, frmMain.UcSales1.txtprice.Text, frmMain.UcSales1.txthsn.Text, unit_sub, discount_sub}
+                            ' As in the branch above, the row ends with the sub-units, the
+                            ' discount amount, "N.A" for no serials and the whole units.
+                            Dim row111 = New String() {sn, frmMain.UcSales1.txtitemcode.Text, frmMain.UcSales1.txtitemname.Text, frmMain.UcSales1.txtsize.Text, frmMain.UcSales1.txtqty.Text, frmMain.UcSales1.cmb_unit.SelectedItem, frmMain.UcSales1.txtprc.Text, frmMain.UcSales1.txtdisc.Text, frmMain.UcSales1.cmbgst.SelectedItem, delete_sub, frmMain.UcSales1.txtprice.Text, frmMain.UcSales1.txthsn.Text, qty_sub, discount_sub, "N.A", qty}
                             frmMain.UcSales1.dgvbill.Rows.Add(row111)
                         Else
-                            Dim row111 = New String() {sn, frmMain.UcSales1.txtitemcode.Text, frmMain.UcSales1.txtitemname.Text, "-", frmMain.UcSales1.txtqty.Text, frmMain.UcSales1.cmb_unit.SelectedItem, frmMain.UcSales1.txtprc.Text, frmMain.UcSales1.txtdisc.Text, frmMain.UcSales1.cmbgst.SelectedItem, delete_sub, frmMain.UcSales1.txtprice.Text, frmMain.UcSales1.txthsn.Text, unit_sub, discount_sub}
+                            Dim row111 = New String() {sn, frmMain.UcSales1.txtitemcode.Text, frmMain.UcSales1.txtitemname.Text, "-", frmMain.UcSales1.txtqty.Text, frmMain.UcSales1.cmb_unit.SelectedItem, frmMain.UcSales1.txtprc.Text, frmMain.UcSales1.txtdisc.Text, frmMain.UcSales1.cmbgst.SelectedItem, delete_sub, frmMain.UcSales1.txtprice.Text, frmMain.UcSales1.txthsn.Text, qty_sub, discount_sub, "N.A", qty}
                             frmMain.UcSales1.dgvbill.Rows.Add(row111)
                         End If
                         If frmMain.UcSales1.dgvbill.RowCount > 0 Then
@@ -400,6 +398,7 @@ Partial Module Sales_module
                     frmMain.UcSales1.cmbsize.SelectedIndex = 0
                     frmMain.UcSales1.txtitemname.Focus()
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             End If
         End If

@@ -161,7 +161,7 @@ Partial Module Sales_module
         ' matches, and only the control swap above takes effect.
         Dim custcoderowsearch = frmMain.dtsaleinfo.Select("invoice_no = '" & frmMain.UcSales1.cmb_billno.SelectedItem & "' and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'")
         If custcoderowsearch.Count > 0 Then
-            ' Any exception inside this block ends the load at that point without a message.
+            ' Any exception inside this block ends the load at that point with its message.
             ' Fields and rows already filled stay as they are.
             Try
                 'data select invoice table
@@ -233,7 +233,7 @@ Partial Module Sales_module
                     End If
                 Next
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
         ' Totals are recomputed only when at least one item row was loaded, and the bill's

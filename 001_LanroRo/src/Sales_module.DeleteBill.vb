@@ -127,6 +127,7 @@ Partial Module Sales_module
             End If
             calculationForTotal()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

@@ -442,7 +442,7 @@ Public Class SalesTests
     End Sub
     <Fact>
     Public Sub SilverEditionBillsItemsOfTheItemListWithoutStock()
-        Dim header As DataRow = Nothing, lines As Integer = -1, cgst$ = ""
+        Dim header As DataRow = Nothing, lines As Integer = -1, cgst$ = "", units$ = ""
         Ui.Run(Sub()
                    Dim main = Program.OpenMain("silver")
                    MySettings.Default.savePrint = "no"
@@ -455,12 +455,15 @@ Public Class SalesTests
                    s.cmbstate.SelectedItem = "Kerala"
                    SalesLine(main, "Soap  (ITEM1)", "5")
                    cgst = s.txtcgst.Text & "/" & s.txtsgst.Text
+                   units = CStr(s.dgvbill.Rows(0).Cells("QTY").Value) & "/" & CStr(s.dgvbill.Rows(0).Cells("qty_subunit").Value)
                    Ui.Press("No")
                    s.btnsave.PerformClick()
                    header = main.dtsaleinfo.Rows(0)
                    lines = main.dtsaledet.Select("invoice_no = '" & header("invoice_no") & "'").Length
                End Sub)
         Assert.Equal("13.50/13.50", cgst)
+        ' the line keeps its whole units and sub-units apart, as in the other editions
+        Assert.Equal("5/0", units)
         Assert.Equal({"BL/" & Date.Today.Year & "/1", "177", "N.A."}, {header("invoice_no"), header("grnd_tot"), header("cmpny_name")})
         Assert.Equal(1, lines)
     End Sub
