@@ -434,7 +434,6 @@ Module Module_supplier_add
                         ' DataRow.Delete removes a row added since the last AcceptChanges
                         ' outright, and otherwise marks it Deleted until changes are accepted.
                         rowExist(0).Delete()
-                        ClearData()
                     Else
 
                     End If
@@ -443,6 +442,7 @@ Module Module_supplier_add
                     Exit Sub
                 End If
             Next
+            ClearData()
         Catch ex As Exception
 
         End Try
@@ -615,10 +615,10 @@ Module Module_supplier_add
     ''' </summary>
     Public Sub regexPhone()
         Try
-            If Regex.IsMatch(frmMain.Uc_supplier_adding1.txtb_phone.Text, "[^0-9],^-") Then
+            If Regex.IsMatch(frmMain.Uc_supplier_adding1.txtb_phone.Text, "[^0-9,^-]") Then
                 MessageBox.Show("Enter valid phone number.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 frmMain.Uc_supplier_adding1.txtb_phone.Text = frmMain.Uc_supplier_adding1.txtb_phone.Text.Remove(frmMain.Uc_supplier_adding1.txtb_phone.Text.Length - 1)
-                frmMain.Uc_supplier_adding1.txtb_phone.SelectionStart = frmMain.Uc_supplier_adding1.txtb_mobile.Text.Length
+                frmMain.Uc_supplier_adding1.txtb_phone.SelectionStart = frmMain.Uc_supplier_adding1.txtb_phone.Text.Length
             End If
             ' Allows at most 11 characters in the phone box, one more than the mobile box.
             frmMain.Uc_supplier_adding1.txtb_phone.MaxLength = 11

@@ -230,9 +230,6 @@ Module module_cust
                         ' AcceptChanges. Any other row is marked Deleted and stays in the table
                         ' until changes are accepted.
                         select_cust(0).Delete()
-                        ' Reloading through ClearData drops the deleted customer from the grid and
-                        ' recomputes the suggested next code.
-                        ClearData()
                     Else
 
                     End If
@@ -240,6 +237,9 @@ Module module_cust
                     MessageBox.Show("No data found for this customer.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
             Next
+            ' Reloading through ClearData drops the deleted customers from the grid and
+            ' recomputes the suggested next code.
+            ClearData()
         Catch ex As Exception
 
         End Try

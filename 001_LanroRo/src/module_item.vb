@@ -364,14 +364,14 @@ Module module_item
             If Found.Count > 0 Then
                 If MessageBox.Show("Are you sure want to delete?", "BeltaRen EasySell", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     ' DataRow.Delete marks the row deleted (or removes it if it was only added),
-                    ' and ClearData then redraws the grid from the table.
+                    ' and ClearData then redraws the grid from the table once all are asked.
                     Found(0).Delete()
-                    ClearData()
                 End If
             Else
                 MessageBox.Show("Select item to delete.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         Next
+        ClearData()
     End Sub
 
     Sub ClearData()

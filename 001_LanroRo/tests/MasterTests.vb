@@ -87,12 +87,15 @@ Public Class MasterTests
                    uc.btn_modify.PerformClick()
                    Assert.Equal("Updated Successfully.", Ui.Messages.Last())
 
-                   ' delete Chandra Stores: No keeps it, Yes removes it
+                   ' delete Chandra Stores: No keeps it, Yes removes it, together with a second selected row
                    SelectRow(uc.dgv_customer_name, 2)
                    Ui.Press("No")
                    uc.btn_delete.PerformClick()
                    Assert.Equal(3, main.dtcust.Rows.Count)
+                   AddCustomer("Devi Stores", "Beach Road Kochi", "9000000002", "Kerala")
                    SelectRow(uc.dgv_customer_name, 2)
+                   uc.dgv_customer_name.Rows(3).Selected = True
+                   Ui.Press("Yes")
                    Ui.Press("Yes")
                    uc.btn_delete.PerformClick()
                    Assert.Equal("Are you sure want to delete?", Ui.Messages.Last())
@@ -328,13 +331,16 @@ Public Class MasterTests
                    uc.cmb_search.SelectedIndex = 1
                    Assert.Equal(2, uc.dgv_view_item_id.Rows.Count)
 
-                   ' modify Soap's price in the grid, delete Rice
+                   ' modify Soap's price in the grid, delete Rice together with a second selected item
                    SelectRow(uc.dgv_view_item_id, 1)
                    uc.dgv_view_item_id.Rows(1).Cells("price").Value = "38.00"
                    Ui.Press("OK")
                    uc.btn_modify.PerformClick()
                    Assert.Equal("Updated Successfully", Ui.Messages.Last())
-                   SelectRow(uc.dgv_view_item_id, 0)
+                   AddItem("Salt 1kg", "1kg", "PCS", "5", "2501", "20")
+                   SelectRow(uc.dgv_view_item_id, 2)
+                   uc.dgv_view_item_id.Rows(0).Selected = True
+                   Ui.Press("Yes")
                    Ui.Press("Yes")
                    uc.btn_delete.PerformClick()
                    Assert.Equal(1, uc.dgv_view_item_id.Rows.Count)
@@ -465,14 +471,17 @@ Public Class MasterTests
                    Assert.Equal("Supplier code already exist.", Ui.Messages.Last())
                    Assert.Equal("", uc.txtb_suppliercode.Text)
 
-                   ' modify Fresh Farms' mobile in the grid; delete Green Valley
+                   ' modify Fresh Farms' mobile in the grid; delete Green Valley and a second selected supplier
                    uc.btn_reset.PerformClick()
+                   AddSupplier("Hill Spices", "9876501236", "Kerala", "32ABCDE1234F1Z6")
                    SelectRow(uc.dgv_supplier_name, 0)
                    uc.dgv_supplier_name.Rows(0).Cells("mob").Value = "9000011111"
                    Ui.Press("OK")
                    uc.btn_modify.PerformClick()
                    Assert.Equal("Updated Successfully.", Ui.Messages.Last())
                    SelectRow(uc.dgv_supplier_name, 1)
+                   uc.dgv_supplier_name.Rows(2).Selected = True
+                   Ui.Press("Yes")
                    Ui.Press("Yes")
                    uc.btn_delete.PerformClick()
                    Assert.Equal(1, uc.dgv_supplier_name.Rows.Count)
@@ -498,6 +507,9 @@ Public Class MasterTests
                    Ui.Press("OK")
                    Type(uc.txtb_mobile, "98x")
                    Assert.Equal("98", uc.txtb_mobile.Text)
+                   Ui.Press("OK")
+                   Type(uc.txtb_phone, "0471-2x")
+                   Assert.Equal("0471-2", uc.txtb_phone.Text)
                    LeaveBox(uc.txtb_mobile)
                    uc.cmb_state.SelectedItem = "Kerala"
                    Assert.Equal("32", uc.txtb_statecode.Text)
