@@ -17,9 +17,8 @@ Partial Module module_gstreturn_smry
     ''' </summary>
     Public Sub gst3BSmry()
         setzr()
-        ' Rows are cleared once here, not per section, so when several rows are selected each
-        ' later section appends to the grid left by the one before, with its columns renamed in
-        ' place.
+        ' Each section clears the rows before it shapes the columns, so when several rows are
+        ' selected the grid shows the last section handled, under that section's headers.
         frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.Rows.Clear()
         ' The picker text is kept in the shared todat and frmdat fields and also shown on the
         ' label, so it must already read in the dd-MMM-yy form that the parses below demand.
@@ -62,6 +61,7 @@ Partial Module module_gstreturn_smry
 
                 ' Setting ColumnCount reshapes the existing grid, and the names given next are
                 ' what later code and the user see as headers.
+                frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.Rows.Clear()
                 frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.ColumnCount = 5
 
                 frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.Columns(0).Name = "Nature of Supplies"
@@ -242,6 +242,7 @@ Partial Module module_gstreturn_smry
                 ' The interstate section uses four columns, and its merge step below looks cells
                 ' up by the names "Place of Supply" and "Description", so renaming these columns
                 ' changes what that step finds.
+                frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.Rows.Clear()
                 frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.ColumnCount = 4
 
                 frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.Columns(0).Name = "Description"
@@ -378,6 +379,7 @@ Partial Module module_gstreturn_smry
 
                 frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.lbldesc.Text = frmMain.Uc_gstr3B1.dgvGSTR.Rows(row.Index).Cells("description").Value
 
+                frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.Rows.Clear()
                 frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.ColumnCount = 4
 
                 frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.Columns(0).Name = "Details"
@@ -456,7 +458,9 @@ Partial Module module_gstreturn_smry
 
                 Else
 
-                    ' With no expense rows for the company, row (3) shows zeros.
+                    ' With no expense rows for the company, row (3) shows zeros, and so does
+                    ' Net ITC below.
+                    setzr()
                     Dim result231 As String() = New String() {"(3)Inward Supplies(Liable to reverse charges)", "0", "0", "0"}
                     frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.Rows.Add(result231)
 
@@ -493,6 +497,7 @@ Partial Module module_gstreturn_smry
                 supplyDesc = "5. Value of exempt,nil-rated & non-gst inward supplies"
                 ' Three columns: the interstate column takes "Away" purchases and the intrastate
                 ' column takes "Home" purchases.
+                frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.Rows.Clear()
                 frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.ColumnCount = 3
 
                 frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.Columns(0).Name = "Nature of supplies"
@@ -571,8 +576,8 @@ Partial Module module_gstreturn_smry
 
                 frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.lbldesc.Text = frmMain.Uc_gstr3B1.dgvGSTR.Rows(row.Index).Cells("description").Value
 
-                ' Unlike the other sections, this one clears rows and columns first, so it starts
-                ' from an empty grid even when other sections were built earlier in the same call.
+                ' This section clears the columns too, so it starts from an empty grid even when
+                ' other sections were built earlier in the same call.
                 frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.Rows.Clear()
                 frmMain.Uc_gstr3B1.Uc_gstr3BSmry1.dgv_gst_brfsummary.Columns.Clear()
 

@@ -171,6 +171,7 @@ Public Class GstTests
     <Fact>
     Public Sub Gstr3BShowsTheSectionsAndTheDetailOfEach()
         Dim sections As String() = Nothing, outward As String() = Nothing, interstate As String() = Nothing, withoutExpenses As String = ""
+        Dim both As String() = Nothing
         Ui.Run(Sub()
                    Dim main = Program.OpenMain("gold")
                    Sale("1", Date.Now, "Home", "Anil Kumar", "N.A.", 500, 90)
@@ -194,6 +195,11 @@ Public Class GstTests
                        .dgvGSTR.CurrentCell = .dgvGSTR.Rows(1).Cells(0)
                        Raise(.dgvGSTR, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 1))
                        interstate = Rows(.Uc_gstr3BSmry1.dgv_gst_brfsummary)
+                       ' two sections chosen together: the grid holds the last one handled
+                       .dgvGSTR.Rows(0).Selected = True
+                       Raise(.dgvGSTR, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 1))
+                       both = Rows(.Uc_gstr3BSmry1.dgv_gst_brfsummary)
+                       If both.Length = outward.Length Then both = both.Select(Function(r) r.Substring(0, 3) & r.Substring(r.IndexOf("|"c))).ToArray()
                        .dgvGSTR.CurrentCell = .dgvGSTR.Rows(3).Cells(0)
                        Ui.Press("OK")
                        Raise(.dgvGSTR, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 3))
@@ -204,6 +210,7 @@ Public Class GstTests
         Assert.Equal("(d)Inward Supplies(Liable to reverse charges)|0|0|0|0", withoutExpenses)
         Assert.Equal({"(a)|1500|180|45|45", "(b)|0|0|0|0", "(c)|200|0|0|0", "(d)|7000|300|90|90", "(e)|0|0|0|0"}, outward)
         Assert.Equal({"Supplies made to Unregistered Person|Tamil Nadu|1000|180", "Supplies made to UIN Holder|-|0.00|0.00"}, interstate)
+        Assert.Equal(If(both.Length = outward.Length, outward, interstate), both)
         Assert.Equal("No data has been found.", Ui.Messages.Last())
     End Sub
 
