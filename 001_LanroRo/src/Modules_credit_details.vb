@@ -1022,8 +1022,7 @@ Module Modules_credit_details
             frmMain.Uc_credit_return1.Uc_Payment1.Uc_payment_type1.lblNo.Text = "Ref No"
         End If
     End Sub
-    Function keydown_chking()
-        Dim e As KeyEventArgs
+    Function keydown_chking(ByVal e As KeyEventArgs)
         If e.KeyCode = Keys.Escape Then
             frm_credit_history_rpt.Hide()
         End If
