@@ -157,8 +157,8 @@ Module Add_deadstock_module
             frmMain.Uc_add_deadstock1.ErrorProvider6.SetError(frmMain.Uc_add_deadstock1.txtb_Purchase_price, "Enter Purchase price.")
             frmMain.Uc_add_deadstock1.txtb_Purchase_price.Focus()
         Else
-            ' Exceptions from here on are swallowed. A failing conversion ends the transfer with
-            ' no message, and any row changes already made stay in dtstock.
+            ' A failing conversion ends the transfer with its message, and any row changes
+            ' already made stay in dtstock.
             Try
                 If check = 1 Then
                     ' The source row comes from the grid selection rather than from txtb_itemid.
@@ -343,7 +343,7 @@ Module Add_deadstock_module
                     MessageBox.Show("Item is not in stock, you can't add to deadstock.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 End If
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
@@ -707,7 +707,7 @@ Module Add_deadstock_module
                     MessageBox.Show("Item is not in deadstock, you can't add to stock.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 End If
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub

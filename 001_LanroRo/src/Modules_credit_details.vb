@@ -299,7 +299,7 @@ Module Modules_credit_details
     End Sub
     ''' <summary>
     ''' Narrows the grid to open credit invoices whose customer (Sales) or supplier (otherwise)
-    ''' exactly equals the name box text. The match is case-sensitive and uses no company filter.
+    ''' exactly equals the name box text, in the selected company. The match is case-sensitive.
     ''' </summary>
     Sub Show_gridview_for_custname_invoice_no()
         If frmMain.Uc_credit_return1.cmbTransaction_type.SelectedItem = "Sales" Then
@@ -309,7 +309,7 @@ Module Modules_credit_details
                 Dim sln As Integer = 0
 
                 Dim result = From txt As DataRow In frmMain.dtsaleinfo.Rows
-                             Where txt.Field(Of String)("credit") <> "0" And txt.Field(Of String)("cust_name") = frmMain.Uc_credit_return1.txtbName.Text And txt.Field(Of String)("paymode") = "Credit"
+                             Where txt.Field(Of String)("credit") <> "0" And txt.Field(Of String)("cust_name") = frmMain.Uc_credit_return1.txtbName.Text And txt.Field(Of String)("paymode") = "Credit" And txt("cmpny_name") = My.Settings.company_selected
                 If result.Count > 0 Then
                     ' The grid is cleared only when there is at least one match. When there is
                     ' none, the rows shown before the search stay in place.
@@ -327,7 +327,7 @@ Module Modules_credit_details
                 Dim sln As Integer = 0
 
                 Dim result = From txt As DataRow In frmMain.dtpurinfo.Rows
-                             Where txt.Field(Of String)("credit") <> "0" And txt.Field(Of String)("sup_name") = frmMain.Uc_credit_return1.txtbName.Text And txt.Field(Of String)("paymode") = "Credit"
+                             Where txt.Field(Of String)("credit") <> "0" And txt.Field(Of String)("sup_name") = frmMain.Uc_credit_return1.txtbName.Text And txt.Field(Of String)("paymode") = "Credit" And txt("cmpny_name") = My.Settings.company_selected
                 If result.Count > 0 Then
                     frmMain.Uc_credit_return1.dgvCredit_details.Rows.Clear()
                     For Each items As DataRow In result
@@ -357,7 +357,7 @@ Module Modules_credit_details
                 Dim sln As Integer = 0
 
                 Dim result = From txt As DataRow In frmMain.dtsaleinfo.Rows
-                             Where txt.Field(Of String)("credit") <> "0" And txt.Field(Of String)("invoice_no") = frmMain.Uc_credit_return1.txtbInvoice_name.Text And txt.Field(Of String)("paymode") = "Credit"
+                             Where txt.Field(Of String)("credit") <> "0" And txt.Field(Of String)("invoice_no") = frmMain.Uc_credit_return1.txtbInvoice_name.Text And txt.Field(Of String)("paymode") = "Credit" And txt("cmpny_name") = My.Settings.company_selected
                 If result.Count > 0 Then
                     frmMain.Uc_credit_return1.dgvCredit_details.Rows.Clear()
                     For Each items As DataRow In result
@@ -371,7 +371,7 @@ Module Modules_credit_details
             If frmMain.Uc_credit_return1.txtbInvoice_name.Text <> "" Then
                 Dim sln As Integer = 0
                 Dim result = From txt As DataRow In frmMain.dtpurinfo.Rows
-                             Where txt.Field(Of String)("credit") <> "0" And txt.Field(Of String)("invoice_no") = frmMain.Uc_credit_return1.txtbInvoice_name.Text And txt.Field(Of String)("paymode") = "Credit"
+                             Where txt.Field(Of String)("credit") <> "0" And txt.Field(Of String)("invoice_no") = frmMain.Uc_credit_return1.txtbInvoice_name.Text And txt.Field(Of String)("paymode") = "Credit" And txt("cmpny_name") = My.Settings.company_selected
                 If result.Count > 0 Then
 
                     frmMain.Uc_credit_return1.dgvCredit_details.Rows.Clear()

@@ -358,9 +358,8 @@ Partial Module Sales_module
                     If is_add = False Then
                         Dim delete_sub As Double = 0
                         Dim discount_sub As Double = 0
-                        ' The discount uses the typed quantity text, while the GST on the next
-                        ' line uses the converted totalqty.
-                        discount_sub = frmMain.UcSales1.txtqty.Text * frmMain.UcSales1.txtprc.Text * frmMain.UcSales1.txtdisc.Text / 100
+                        ' The discount and the GST on the next line use the converted totalqty.
+                        discount_sub = totalqty * frmMain.UcSales1.txtprc.Text * frmMain.UcSales1.txtdisc.Text / 100
                         delete_sub = CDbl(frmMain.UcSales1.cmbgst.SelectedItem) * (totalqty * frmMain.UcSales1.txtprc.Text - discount_sub) / 100
                         sn = sn + 1
                         Call qtyChange()

@@ -141,12 +141,12 @@ Partial Module Sales_module
     Public Sub dgchng()
         Dim total_rows As Integer = frmMain.UcSales1.dgvbill.Rows.Count - 1
         For i As Integer = 0 To total_rows
-            ' A non-numeric qty writes "1" into column 3, and a non-numeric price writes "0" into
-            ' column 4. The line is not recalculated in this pass.
-            If Not IsNumeric(frmMain.UcSales1.dgvbill.Item("QTY", i).Value) Then
-                frmMain.UcSales1.dgvbill.Item(3, i).Value = "1"
+            ' A non-numeric typed qty is replaced by "1", and a non-numeric price by "0". The line
+            ' is not recalculated in this pass.
+            If Not IsNumeric(frmMain.UcSales1.dgvbill.Item("viewqty", i).Value) Then
+                frmMain.UcSales1.dgvbill.Item("viewqty", i).Value = "1"
             ElseIf Not IsNumeric(frmMain.UcSales1.dgvbill.Item("PRICE", i).Value) Then
-                frmMain.UcSales1.dgvbill.Item(4, i).Value = "0"
+                frmMain.UcSales1.dgvbill.Item("PRICE", i).Value = "0"
             Else
                 Dim qty, qty_in_subunit As Double
                 Dim subunit As Double = 1
@@ -178,19 +178,19 @@ Partial Module Sales_module
                     qty1 = qty_in_subunit / subunit
                 End If
                 ' The stock row is matched by item code, non-dead stock, company and the unit of
-                ' the grid's current row.
-                Dim existing_itms As DataRow() = frmMain.dtstock.Select("item_code = '" & frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' AND deadstock = 'no' and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'and unit='" & frmMain.UcSales1.dgvbill.Rows(frmMain.UcSales1.dgvbill.CurrentCell.RowIndex).Cells("unit").Value & "'")
+                ' the line.
+                Dim existing_itms As DataRow() = frmMain.dtstock.Select("item_code = '" & frmMain.UcSales1.dgvbill.Rows(i).Cells("item_code").Value & "' AND deadstock = 'no' and cmpny_name='" & My.Settings.company_selected.Replace("'", "''") & "'and unit='" & frmMain.UcSales1.dgvbill.Rows(i).Cells("unit").Value & "'")
                 If existing_itms.Count > 0 Then
                     ' Available stock is qty_unit plus the saved quantity; for example, qty_unit 3
-                    ' with 2 saved allows 5. When none is available, the current row's viewqty is
-                    ' set to qty_unit. A larger request is cut back to the saved quantity.
+                    ' with 2 saved allows 5. When none is available, the line's viewqty is set to
+                    ' qty_unit. A larger request is cut back to what is available.
                     If Val(existing_itms(0)("qty_unit")) + qty + qty1 = 0 Then
                         MessageBox.Show("Quantity is not in stock.", "Beltaren EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                        frmMain.UcSales1.dgvbill.Rows(frmMain.UcSales1.dgvbill.CurrentCell.RowIndex).Cells("viewqty").Value = existing_itms(0)("qty_unit")
+                        frmMain.UcSales1.dgvbill.Rows(i).Cells("viewqty").Value = existing_itms(0)("qty_unit")
                         Exit For
                     ElseIf Val(frmMain.UcSales1.dgvbill.Rows(i).Cells("viewqty").Value) > Val(existing_itms(0)("qty_unit") + qty + qty1) Then
                         MessageBox.Show("Only " & existing_itms(0)("qty_unit") & " in stock.", "Beltaren EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                        frmMain.UcSales1.dgvbill.Rows(i).Cells("viewqty").Value = qty + qty1
+                        frmMain.UcSales1.dgvbill.Rows(i).Cells("viewqty").Value = Val(existing_itms(0)("qty_unit") + qty + qty1)
                     End If
                 End If
                 Dim qty2, qty_in_subunit2 As Double

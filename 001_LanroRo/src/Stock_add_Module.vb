@@ -1108,9 +1108,9 @@ Module Stock_add_Module
     End Sub
 
     ''' <summary>
-    ''' One confirmation covers all selected rows. Each selected row's item_name is used to delete
-    ''' every live dtstock row of the company with that exact name. Two codes that share a name are
-    ''' therefore both removed. The grid row is then taken out of the view.
+    ''' One confirmation covers all selected rows. Each selected row's code, name and size are used
+    ''' to delete the live dtstock rows of the company that match them, so another code or size with
+    ''' the same name stays. The grid row is then taken out of the view.
     ''' </summary>
     Public Sub delstock()
         Try
@@ -1120,9 +1120,10 @@ Module Stock_add_Module
 
                 If MessageBox.Show("Are you sure want to delete?", "BeltaRen EasySell", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                     For Each idx As DataGridViewRow In frmMain.Uc_search_show_Stocks1.dgv_StockAdd.SelectedRows
+                        Dim itmcd As String = frmMain.Uc_search_show_Stocks1.dgv_StockAdd.Rows(idx.Index).Cells("item_id").Value
                         Dim itmnm As String = frmMain.Uc_search_show_Stocks1.dgv_StockAdd.Rows(idx.Index).Cells("item_name").Value
                         Dim itmsz As String = frmMain.Uc_search_show_Stocks1.dgv_StockAdd.Rows(idx.Index).Cells("itemsize").Value
-                        Dim p As DataRow() = frmMain.dtstock.Select("item_name ='" & Replace(itmnm, "'", "''") & "' and deadstock='no' and cmpny_name='" & Replace(My.Settings.company_selected, "'", "''") & "'")
+                        Dim p As DataRow() = frmMain.dtstock.Select("item_code ='" & Replace(itmcd, "'", "''") & "' and item_name ='" & Replace(itmnm, "'", "''") & "' and itemsize ='" & Replace(itmsz, "'", "''") & "' and deadstock='no' and cmpny_name='" & Replace(My.Settings.company_selected, "'", "''") & "'")
                         Dim rw As Integer = p.Count()
                         For i As Integer = 0 To (rw - 1)
                             p(i).Delete()

@@ -197,15 +197,15 @@ Module module_cust
                     End If
 
                     MessageBox.Show("Updated Successfully.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    ' ClearData reloads the grid from the table, so the grid then shows exactly
-                    ' what was saved.
-                    ClearData()
                 Else
                     ' Reached when the grid's code matches no row of this company, for instance
                     ' after the code cell was edited.
                     MessageBox.Show("Select Customer to update.", "BeltaRen EasySell", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
             Next
+            ' ClearData reloads the grid from the table once every selected row is written, so
+            ' the grid then shows exactly what was saved.
+            ClearData()
         Catch ex As Exception
 
         End Try

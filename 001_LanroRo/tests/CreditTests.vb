@@ -163,6 +163,9 @@ Public Class CreditTests
                    Dim main = CreditOpenMain()
                    CreditBill(main.dtsaleinfo, "S1", "Anil Kumar", 1000, 400)
                    CreditBill(main.dtsaleinfo, "S2", "Binu Das", 800, 0, 10)
+                   ' the same customer's bill in another company is not listed
+                   CreditBill(main.dtsaleinfo, "X9", "Binu Das", 500, 0)
+                   main.dtsaleinfo.Rows(2)("cmpny_name") = "Other Shop"
                    main.menu_crereturn.PerformClick()
                    With main.Uc_credit_return1
                        ' the title and the boxes' labels stand on the screen's white (under Mono, ActiveCaptionText is white too)

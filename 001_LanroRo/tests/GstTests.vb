@@ -101,7 +101,7 @@ Public Class GstTests
 
     <Fact>
     Public Sub Gstr1GroupsBillsByGstinAmountAndTaxWithinTheDates()
-        Dim range As String() = Nothing, totals As String = "", oneDay As String() = Nothing, empty As String() = Nothing, emptyTotals As String = ""
+        Dim range As String() = Nothing, totals As String = "", oneDay As String() = Nothing, empty As String() = Nothing, emptyTotals As String = "", hindi As String = "", noData As String = ""
         Ui.Run(Sub()
                    Dim main = Program.OpenMain("gold")
                    Sale("L1", #3/12/2025#, "Away", "Kiran", "N.A.", 300000, 54000)
@@ -128,14 +128,33 @@ Public Class GstTests
                        .dgv_gst_summary.CurrentCell = .dgv_gst_summary.Rows(0).Cells(0)
                        Ui.Press("OK")
                        Raise(.dgv_gst_summary, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                       noData = Ui.Messages.Last()
                    End With
+                   ' a start on a machine set to Hindi, whose month names are not English
+                   Dim machine = Threading.Thread.CurrentThread.CurrentCulture
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("hi-IN")
+                   Try
+                       main = Program.OpenMain("gold")
+                       Sale("L1", #3/12/2025#, "Away", "Kiran", "N.A.", 300000, 54000)
+                       main.menu_gstr1.PerformClick()
+                       With main.Uc_gst_return_summary1
+                           .dtpFrom.Value = #3/10/2025#
+                           .dtpTo.Value = #3/20/2025#
+                           .btnshow.PerformClick()
+                           hindi = Rows(.dgv_gst_summary)(1)
+                       End With
+                   Finally
+                       Threading.Thread.CurrentThread.CurrentCulture = machine
+                       Globalization.CultureInfo.DefaultThreadCurrentCulture = machine
+                   End Try
                End Sub)
         Assert.Equal({"B2B|1|0|0|0|0|800", "B2C(Large)|2|23400|23400|54000|100800|660800", "B2C(Small)|0|0|0|0|0|0", "NIL Rated|1|0|0|0|0|800"}, range)
+        Assert.Equal("B2C(Large)|1|0|0|54000|54000|354000", hindi)
         Assert.Equal("4 662400 3 308400 23400 1 354000", totals)
         Assert.Equal({"B2B|0|0|0|0|0|0", "B2C(Large)|1|0|0|54000|54000|354000", "B2C(Small)|0|0|0|0|0|0", "NIL Rated|0|0|0|0|0|0"}, oneDay)
         Assert.Equal({"B2B|0|0|0|0|0|0", "B2C(Large)|0|0|0|0|0|0", "B2C(Small)|0|0|0|0|0|0", "NIL Rated|0|0|0|0|0|0"}, empty)
         Assert.Equal("0 0 0 0", emptyTotals)
-        Assert.Equal("No data has been found.", Ui.Messages.Last())
+        Assert.Equal("No data has been found.", noData)
     End Sub
 
     <Fact>

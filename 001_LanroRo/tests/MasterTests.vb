@@ -86,6 +86,15 @@ Public Class MasterTests
                    Ui.Press("OK")
                    uc.btn_modify.PerformClick()
                    Assert.Equal("Updated Successfully.", Ui.Messages.Last())
+                   ' two selected rows are both modified
+                   SelectRow(uc.dgv_customer_name, 0)
+                   uc.dgv_customer_name.Rows(2).Selected = True
+                   uc.dgv_customer_name.Rows(0).Cells("addr").Value = "MG Road Ernakulam"
+                   uc.dgv_customer_name.Rows(2).Cells("addr").Value = "Market Puducherry"
+                   Ui.Press("OK")
+                   Ui.Press("OK")
+                   uc.btn_modify.PerformClick()
+                   Assert.Equal("MG Road Ernakulam|Market Puducherry", main.dtcust.Rows(0)("addr") & "|" & main.dtcust.Rows(2)("addr"))
 
                    ' delete Chandra Stores: No keeps it, Yes removes it, together with a second selected row
                    SelectRow(uc.dgv_customer_name, 2)
@@ -105,7 +114,7 @@ Public Class MasterTests
                        names.Add(row("cust_name") & "|" & row("addr") & "|" & row("state") & "|" & row("state_code") & "|" & row("gstin") & "|" & row("cust_type"))
                    Next
                End Sub)
-        Assert.Equal({"Anil Kumar|MG Road Kochi|Kerala|32||Group A", "Beena Traders|T Nagar Chennai|Tamil Nadu|33|33ABCDE1234F1Z5|Group A"}, names)
+        Assert.Equal({"Anil Kumar|MG Road Ernakulam|Kerala|32||Group A", "Beena Traders|T Nagar Chennai|Tamil Nadu|33|33ABCDE1234F1Z5|Group A"}, names)
     End Sub
 
     <Fact>

@@ -338,7 +338,7 @@ Public Class SalesTests
     End Sub
     <Fact>
     Public Sub BillRefusesWhatItMustAndCountsSubUnitsChargesAndRoundOff()
-        Dim noCustomer$ = "", overStock$ = "", subLine$ = "", grand$ = "", rows As Integer = -1, stock$ = ""
+        Dim noCustomer$ = "", overStock$ = "", subLine$ = "", grand$ = "", rows As Integer = -1, stock$ = "", cut$ = "", mended$ = ""
         Ui.Run(Sub()
                    Dim main = SalesOpen()
                    Dim s = main.UcSales1
@@ -361,14 +361,31 @@ Public Class SalesTests
                    Ui.Press("No")
                    s.btnsave.PerformClick()
                    stock = main.dtstock.Select("item_code = 'ITEM1'").Single()("qty_subunit")
-                   ' a bill number that another customer's bill has
                    SalesCustomerPick(main, "Beena Traders  (Anna Salai)")
+                   ' a line typed over the stock while the cursor is on another line is cut to the
+                   ' stock; a quantity or price typed as letters is put back to 1 or 0
+                   SalesLine(main, "Soap  (ITEM2)", "2")
+                   SalesLine(main, "Rice 5kg  (ITEM1)", "1")
+                   Dim endEdit = Sub(row%, column$, text$)
+                                     s.dgvbill.Rows(row).Cells(column).Value = text
+                                     GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.dgvbill, {New DataGridViewCellEventArgs(s.dgvbill.Columns(column).Index, row)})
+                                 End Sub
+                   s.dgvbill.CurrentCell = s.dgvbill.Rows(0).Cells("viewqty")
+                   Ui.Press("OK")
+                   endEdit(1, "viewqty", "30")
+                   cut = CStr(s.dgvbill.Rows(1).Cells("viewqty").Value)
+                   endEdit(0, "viewqty", "two")
+                   endEdit(0, "PRICE", "x")
+                   mended = s.dgvbill.Rows(0).Cells("viewqty").Value & " " & s.dgvbill.Rows(0).Cells("PRICE").Value
+                   ' a bill number that another customer's bill has
                    s.txtbillno.Text = "1"
                    Ui.Press("OK")
                    SalesLeave(s.txtbillno)
                End Sub)
         Assert.Equal("Enter Customer details", noCustomer)
-        Assert.Equal({"Only 100 in stock.", "Bill no. already exist."}, Ui.Messages.Where(Function(m) m.StartsWith("Only") Or m.StartsWith("Bill no")).Reverse().Take(2).Reverse())
+        Assert.Equal({"Only 100 in stock.", "Only 17 in stock.", "Bill no. already exist."}, Ui.Messages.Where(Function(m) m.StartsWith("Only") Or m.StartsWith("Bill no")).Reverse().Take(3).Reverse())
+        Assert.Equal("17", cut)
+        Assert.Equal("1 0", mended)
         Assert.Equal(0, rows)
         ' the price is worked out for the 100 in stock at 30 each
         Assert.Equal("100 3000.00", overStock)
@@ -442,7 +459,7 @@ Public Class SalesTests
     End Sub
     <Fact>
     Public Sub SilverEditionBillsItemsOfTheItemListWithoutStock()
-        Dim header As DataRow = Nothing, lines As Integer = -1, cgst$ = "", units$ = ""
+        Dim header As DataRow = Nothing, lines As Integer = -1, cgst$ = "", units$ = "", discount$ = ""
         Ui.Run(Sub()
                    Dim main = Program.OpenMain("silver")
                    MySettings.Default.savePrint = "no"
@@ -460,7 +477,15 @@ Public Class SalesTests
                    s.btnsave.PerformClick()
                    header = main.dtsaleinfo.Rows(0)
                    lines = main.dtsaledet.Select("invoice_no = '" & header("invoice_no") & "'").Length
+                   ' 1 BOX and 6 PKT of 12 is 1.5 BOX: 10 % off 1.5 × 240, and 5 % GST on the rest
+                   main.dtunit.Rows.Add(Nothing, "BOX", "PKT", "12", "N.A.")
+                   main.dtitem.Rows.Add(Nothing, "ITEM2", "Rice", "1006", "BOX", "240", "5", "N.A", "N.A.", "-", "", "", "")
+                   s.txtcustname.Text = "Anil Kumar"
+                   s.txtbilladr.Text = "MG Road"
+                   SalesLine(main, "Rice  (ITEM2)", "1.6", "10")
+                   discount = s.dgvbill.Rows(0).Cells("discamt").Value & " " & s.dgvbill.Rows(0).Cells("GST_VALUE").Value
                End Sub)
+        Assert.Equal("36 16.2", discount)
         Assert.Equal("13.50/13.50", cgst)
         ' the line keeps its whole units and sub-units apart, as in the other editions
         Assert.Equal("5/0", units)

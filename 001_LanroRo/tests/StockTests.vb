@@ -255,7 +255,7 @@ Public Class StockTests
 
     <Fact>
     Public Sub ViewStockSearchPrintBarcodeAndDelete()
-        Dim suggestion As String = "", found As New List(Of String), barcode As String = "", panel As Boolean, soapLeft As Integer = -1
+        Dim suggestion As String = "", found As New List(Of String), barcode As String = "", panel As Boolean, soapLeft As String = ""
         Dim before As Integer
         Ui.Run(Sub()
                    Dim main = StockOpen()
@@ -295,13 +295,17 @@ Public Class StockTests
                            MySettings.Default.defaultPrinter = ""
                        End Try
                        barcode = Path.Combine(Path.GetTempPath(), "barcodes", CStr(grid.Rows(0).Cells("item_id").Value) & ".Jpeg")
+                       ' Another item of the same name, under another code: it stays.
+                       Dim values = StockRow(main, "Soap", "no").ItemArray
+                       values(main.dtstock.Columns("auto_id").Ordinal) = Nothing
+                       main.dtstock.Rows.Add(values)("item_code") = "OTHER1"
                        .rdbtn_itemnm.PerformClick()
                        .txtb_search.Text = "Soap"
                        .btnsearch.PerformClick()
                        grid.Rows(0).Selected = True
                        Ui.Press("Yes")
                        .btndel.PerformClick()
-                       soapLeft = main.dtstock.Select("item_name='Soap'").Length
+                       soapLeft = String.Join(",", main.dtstock.Select("item_name='Soap'").Select(Function(r) r("item_code")))
                    End With
                End Sub)
         Assert.StartsWith("Rice 5kg  (", suggestion)
@@ -311,7 +315,7 @@ Public Class StockTests
         Using img = Drawing.Image.FromFile(barcode)
             Assert.True(img.Width > 50)
         End Using
-        Assert.Equal(0, soapLeft)
+        Assert.Equal("OTHER1", soapLeft)
     End Sub
 
     <Fact>
@@ -394,6 +398,7 @@ Public Class StockTests
                    End With
                    StockMove(main, "Rice 5kg", "25", True)
                    seen.Add(StockQty(main, "Rice 5kg", "no") & " " & StockQty(main, "Rice 5kg", "yes"))
+                   StockMove(main, "Rice 5kg", "two", True)
                    StockMove(main, "Rice 5kg", "3", True)
                    StockMove(main, "Rice 5kg", "2", True)
                    seen.Add(StockQty(main, "Rice 5kg", "no") & " " & StockQty(main, "Rice 5kg", "yes"))
@@ -410,7 +415,7 @@ Public Class StockTests
                End Sub)
         Assert.Equal("Enter Item Code.", errCode)
         Assert.Equal("30", profit)
-        Assert.Equal({"Quantity out of stock.", "Successfully DeadStock Added", "Successfully DeadStock Added", "Quantity out of stock.", "Successfully Stock Added .",
+        Assert.Equal({"Quantity out of stock.", "Conversion from string ""two"" to type 'Double' is not valid.", "Successfully DeadStock Added", "Successfully DeadStock Added", "Quantity out of stock.", "Successfully Stock Added .",
                       "Successfully DeadStock Added", "Successfully DeadStock Added", "Successfully Stock Added ."}, Ui.Messages.Skip(before))
         Assert.Equal({"20/200 ", "15/150 5/50", "20/200  0", " 20/200", "20/200  Fresh Farms"}, seen)
     End Sub
